@@ -1,0 +1,49 @@
+Partial Class Form13
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Question2HelpPanel As System.Windows.Forms.Panel
+    Friend WithEvents Question2Close As System.Windows.Forms.Label
+    Friend WithEvents Question2Help As System.Windows.Forms.Label
+    Public WithEvents Label8 As System.Windows.Forms.Label
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Public WithEvents Label38 As System.Windows.Forms.Label
+    Public WithEvents Label114 As System.Windows.Forms.Label
+    Public WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown11c As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown10c As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown4 As System.Windows.Forms.NumericUpDown
+    Public WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown6 As System.Windows.Forms.NumericUpDown
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown7c As System.Windows.Forms.NumericUpDown
+    Public WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown5 As System.Windows.Forms.NumericUpDown
+    Public WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown12 As System.Windows.Forms.NumericUpDown
+    Public WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown8 As System.Windows.Forms.NumericUpDown
+    Public WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown62 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown9 As System.Windows.Forms.NumericUpDown
+    Public WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents DomainUpDown2 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents DomainUpDown1 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents ButtonGuide As System.Windows.Forms.Button
+    Public WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents ButtonFinished As System.Windows.Forms.Button
+    Friend WithEvents ButtonReset As System.Windows.Forms.Button
+    Friend WithEvents Question1HelpPanel As System.Windows.Forms.Panel
+    Friend WithEvents Question1Close As System.Windows.Forms.Label
+    Friend WithEvents Question1Help As System.Windows.Forms.Label
+    Friend WithEvents ButtonCancel As System.Windows.Forms.Button
+    Friend WithEvents ResetTip As System.Windows.Forms.Label
+    Friend WithEvents CancelTip As System.Windows.Forms.Label
+    Friend WithEvents FinishedTip As System.Windows.Forms.Label
+    Friend WithEvents Question1 As System.Windows.Forms.Button
+    Friend WithEvents Question2 As System.Windows.Forms.Button
+    Friend WithEvents HelpTip1 As System.Windows.Forms.Label
+    Friend WithEvents HelpTip2 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+End Class

@@ -1,0 +1,62 @@
+Partial Class Form14
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents ToolTip2 As System.Windows.Forms.ToolTip
+    Friend WithEvents ToolTip3 As System.Windows.Forms.ToolTip
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetBasicStrategyMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlayStrategyMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DealtHandMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DealtHandAfterHitMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SplitHandMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SplitHandAfterHitMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UserGuide As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GameRulesToolStrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AdjustPlayToolStrip1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents DealtHandToolStrip1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DealtHandAfterHitToolStrip1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SplitHandToolStrip1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SplitHandAfterHitToolStrip1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BasicStrategyToolStrip1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Public WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
+    Public WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents TrackBar1 As System.Windows.Forms.TrackBar
+    Friend WithEvents NumericUpDown2 As System.Windows.Forms.NumericUpDown
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Public WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Public WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Public WithEvents InfoLab95 As System.Windows.Forms.Label
+    Public WithEvents InfoLab91 As System.Windows.Forms.Label
+    Public WithEvents InfoLab80 As System.Windows.Forms.Label
+    Public WithEvents InfoLab79 As System.Windows.Forms.Label
+    Public WithEvents InfoLab78 As System.Windows.Forms.Label
+    Public WithEvents InfoLab76 As System.Windows.Forms.Label
+    Public WithEvents InfoLab75 As System.Windows.Forms.Label
+    Public WithEvents InfoLab74 As System.Windows.Forms.Label
+    Public WithEvents InfoLab73 As System.Windows.Forms.Label
+    Public WithEvents InfoLab72 As System.Windows.Forms.Label
+    Public WithEvents InfoLab71 As System.Windows.Forms.Label
+    Public WithEvents InfoLab77 As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,55 @@
+Partial Class Form6
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NumericUpDown125 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents NumericUpDown124 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents NumericUpDown123 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents NumericUpDown122 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents NumericUpDown121 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents ArrowLossUp1 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown102 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents ArrowUp129 As System.Windows.Forms.Label
+    Friend WithEvents ArrowUp128 As System.Windows.Forms.Label
+    Friend WithEvents ArrowUp127 As System.Windows.Forms.Label
+    Friend WithEvents ArrowUp126 As System.Windows.Forms.Label
+    Friend WithEvents ArrowUp125 As System.Windows.Forms.Label
+    Friend WithEvents ArrowUp124 As System.Windows.Forms.Label
+    Friend WithEvents ArrowUp123 As System.Windows.Forms.Label
+    Friend WithEvents ArrowUp122 As System.Windows.Forms.Label
+    Friend WithEvents Arrow128 As System.Windows.Forms.Label
+    Friend WithEvents Arrow127 As System.Windows.Forms.Label
+    Friend WithEvents Arrow126 As System.Windows.Forms.Label
+    Friend WithEvents Arrow125 As System.Windows.Forms.Label
+    Friend WithEvents Arrow124 As System.Windows.Forms.Label
+    Friend WithEvents Arrow123 As System.Windows.Forms.Label
+    Friend WithEvents Arrow122 As System.Windows.Forms.Label
+    Friend WithEvents Arrow121 As System.Windows.Forms.Label
+    Friend WithEvents Arrow102 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown103 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents ArrowLossDown2 As System.Windows.Forms.Label
+    Friend WithEvents Arrow119 As System.Windows.Forms.Label
+    Friend WithEvents Arrow129 As System.Windows.Forms.Label
+    Friend WithEvents ArrowLossUp2 As System.Windows.Forms.Label
+    Public WithEvents LabelToStart2 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown104 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents NumericUpDown106 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents NumericUpDown105 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents NumericUpDown109 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents NumericUpDown108 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents NumericUpDown107 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents ArrowLossDown4 As System.Windows.Forms.Label
+    Friend WithEvents ArrowLossDown3 As System.Windows.Forms.Label
+    Friend WithEvents ArrowLossDown8 As System.Windows.Forms.Label
+    Friend WithEvents ArrowLossDown7 As System.Windows.Forms.Label
+    Friend WithEvents ArrowLossDown6 As System.Windows.Forms.Label
+    Friend WithEvents ArrowLossDown5 As System.Windows.Forms.Label
+    Friend WithEvents Arrow103 As System.Windows.Forms.Label
+    Friend WithEvents Arrow105 As System.Windows.Forms.Label
+    Friend WithEvents Arrow104 As System.Windows.Forms.Label
+    Friend WithEvents Arrow109 As System.Windows.Forms.Label
+    Friend WithEvents Arrow108 As System.Windows.Forms.Label
+    Friend WithEvents Arrow107 As System.Windows.Forms.Label
+    Friend WithEvents Arrow106 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown139 As System.Windows.Forms.DomainUpDown
+    Friend WithEvents NumericUpDown138 As System.Windows.Forms.DomainUpDown
+End Class
