@@ -1,0 +1,443 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Form9
+    Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.LabelTitle = New System.Windows.Forms.Label()
+        Me.LabelUpCard = New System.Windows.Forms.Label()
+        Me.LabelRules = New System.Windows.Forms.Label()
+        Me.Option6 = New System.Windows.Forms.Label()
+        Me.Option5 = New System.Windows.Forms.Label()
+        Me.Option10 = New System.Windows.Forms.Label()
+        Me.Option4 = New System.Windows.Forms.Label()
+        Me.Option9 = New System.Windows.Forms.Label()
+        Me.Option8 = New System.Windows.Forms.Label()
+        Me.Option7 = New System.Windows.Forms.Label()
+        Me.Option3 = New System.Windows.Forms.Label()
+        Me.Option1 = New System.Windows.Forms.Label()
+        Me.Option18 = New System.Windows.Forms.Label()
+        Me.Option19 = New System.Windows.Forms.Label()
+        Me.Option20 = New System.Windows.Forms.Label()
+        Me.Option2 = New System.Windows.Forms.Label()
+        Me.Option14 = New System.Windows.Forms.Label()
+        Me.Option13 = New System.Windows.Forms.Label()
+        Me.Option12 = New System.Windows.Forms.Label()
+        Me.Option11 = New System.Windows.Forms.Label()
+        Me.Option17 = New System.Windows.Forms.Label()
+        Me.Option16 = New System.Windows.Forms.Label()
+        Me.Option15 = New System.Windows.Forms.Label()
+        Me.InfoLab71 = New System.Windows.Forms.Label()
+        Me.InfoLab72 = New System.Windows.Forms.Label()
+        Me.InfoLab73 = New System.Windows.Forms.Label()
+        Me.InfoLab74 = New System.Windows.Forms.Label()
+        Me.InfoLab75 = New System.Windows.Forms.Label()
+        Me.InfoLab76 = New System.Windows.Forms.Label()
+        Me.InfoLab77 = New System.Windows.Forms.Label()
+        Me.InfoLab78 = New System.Windows.Forms.Label()
+        Me.InfoLab79 = New System.Windows.Forms.Label()
+        Me.InfoLab80 = New System.Windows.Forms.Label()
+        Me.InfoLab91 = New System.Windows.Forms.Label()
+        Me.InfoLab92 = New System.Windows.Forms.Label()
+        Me.ButtonClose = New System.Windows.Forms.Button()
+        Me.SuspendLayout()
+        '
+        'LabelTitle
+        '
+        Me.LabelTitle.Location = New System.Drawing.Point(10, 8)
+        Me.LabelTitle.Name = "LabelTitle"
+        Me.LabelTitle.Size = New System.Drawing.Size(400, 22)
+        Me.LabelTitle.Text = "Split Hand After Hit"
+        Me.LabelTitle.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold)
+        '
+        'LabelUpCard
+        '
+        Me.LabelUpCard.Location = New System.Drawing.Point(70, 30)
+        Me.LabelUpCard.Name = "LabelUpCard"
+        Me.LabelUpCard.Size = New System.Drawing.Size(340, 14)
+        Me.LabelUpCard.Text = "Dealer's Up Card"
+        Me.LabelUpCard.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'LabelRules
+        '
+        Me.LabelRules.Location = New System.Drawing.Point(506, 30)
+        Me.LabelRules.Name = "LabelRules"
+        Me.LabelRules.Size = New System.Drawing.Size(230, 14)
+        Me.LabelRules.Text = "Game Rules"
+        '
+        'Option6
+        '
+        Me.Option6.Location = New System.Drawing.Point(416, 56)
+        Me.Option6.Name = "Option6"
+        Me.Option6.Size = New System.Drawing.Size(18, 17)
+        Me.Option6.Text = "R"
+        Me.Option6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Option6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Option5
+        '
+        Me.Option5.Location = New System.Drawing.Point(416, 74)
+        Me.Option5.Name = "Option5"
+        Me.Option5.Size = New System.Drawing.Size(18, 17)
+        Me.Option5.Text = "R"
+        Me.Option5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Option5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Option10
+        '
+        Me.Option10.Location = New System.Drawing.Point(416, 92)
+        Me.Option10.Name = "Option10"
+        Me.Option10.Size = New System.Drawing.Size(18, 17)
+        Me.Option10.Text = "D"
+        Me.Option10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Option10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Option4
+        '
+        Me.Option4.Location = New System.Drawing.Point(436, 92)
+        Me.Option4.Name = "Option4"
+        Me.Option4.Size = New System.Drawing.Size(18, 17)
+        Me.Option4.Text = "R"
+        Me.Option4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Option4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Option9
+        '
+        Me.Option9.Location = New System.Drawing.Point(416, 110)
+        Me.Option9.Name = "Option9"
+        Me.Option9.Size = New System.Drawing.Size(18, 17)
+        Me.Option9.Text = "D"
+        Me.Option9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Option9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Option8
+        '
+        Me.Option8.Location = New System.Drawing.Point(416, 128)
+        Me.Option8.Name = "Option8"
+        Me.Option8.Size = New System.Drawing.Size(18, 17)
+        Me.Option8.Text = "D"
+        Me.Option8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Option8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Option7
+        '
+        Me.Option7.Location = New System.Drawing.Point(416, 146)
+        Me.Option7.Name = "Option7"
+        Me.Option7.Size = New System.Drawing.Size(18, 17)
+        Me.Option7.Text = "D"
+        Me.Option7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Option7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Option3
+        '
+        Me.Option3.Location = New System.Drawing.Point(416, 164)
+        Me.Option3.Name = "Option3"
+        Me.Option3.Size = New System.Drawing.Size(18, 17)
+        Me.Option3.Text = "R"
+        Me.Option3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Option3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Option1
+        '
+        Me.Option1.Location = New System.Drawing.Point(416, 182)
+        Me.Option1.Name = "Option1"
+        Me.Option1.Size = New System.Drawing.Size(18, 17)
+        Me.Option1.Text = "R"
+        Me.Option1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Option1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Option18
+        '
+        Me.Option18.Location = New System.Drawing.Point(416, 200)
+        Me.Option18.Name = "Option18"
+        Me.Option18.Size = New System.Drawing.Size(18, 17)
+        Me.Option18.Text = "R"
+        Me.Option18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Option18.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Option19
+        '
+        Me.Option19.Location = New System.Drawing.Point(416, 218)
+        Me.Option19.Name = "Option19"
+        Me.Option19.Size = New System.Drawing.Size(18, 17)
+        Me.Option19.Text = "R"
+        Me.Option19.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Option19.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Option20
+        '
+        Me.Option20.Location = New System.Drawing.Point(416, 236)
+        Me.Option20.Name = "Option20"
+        Me.Option20.Size = New System.Drawing.Size(18, 17)
+        Me.Option20.Text = "R"
+        Me.Option20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Option20.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Option2
+        '
+        Me.Option2.Location = New System.Drawing.Point(416, 254)
+        Me.Option2.Name = "Option2"
+        Me.Option2.Size = New System.Drawing.Size(18, 17)
+        Me.Option2.Text = "R"
+        Me.Option2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Option2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Option14
+        '
+        Me.Option14.Location = New System.Drawing.Point(416, 344)
+        Me.Option14.Name = "Option14"
+        Me.Option14.Size = New System.Drawing.Size(18, 17)
+        Me.Option14.Text = "D"
+        Me.Option14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Option14.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Option13
+        '
+        Me.Option13.Location = New System.Drawing.Point(416, 362)
+        Me.Option13.Name = "Option13"
+        Me.Option13.Size = New System.Drawing.Size(18, 17)
+        Me.Option13.Text = "D"
+        Me.Option13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Option13.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Option12
+        '
+        Me.Option12.Location = New System.Drawing.Point(416, 380)
+        Me.Option12.Name = "Option12"
+        Me.Option12.Size = New System.Drawing.Size(18, 17)
+        Me.Option12.Text = "D"
+        Me.Option12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Option12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Option11
+        '
+        Me.Option11.Location = New System.Drawing.Point(416, 398)
+        Me.Option11.Name = "Option11"
+        Me.Option11.Size = New System.Drawing.Size(18, 17)
+        Me.Option11.Text = "D"
+        Me.Option11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Option11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Option17
+        '
+        Me.Option17.Location = New System.Drawing.Point(416, 416)
+        Me.Option17.Name = "Option17"
+        Me.Option17.Size = New System.Drawing.Size(18, 17)
+        Me.Option17.Text = "D"
+        Me.Option17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Option17.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Option16
+        '
+        Me.Option16.Location = New System.Drawing.Point(416, 434)
+        Me.Option16.Name = "Option16"
+        Me.Option16.Size = New System.Drawing.Size(18, 17)
+        Me.Option16.Text = "D"
+        Me.Option16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Option16.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Option15
+        '
+        Me.Option15.Location = New System.Drawing.Point(416, 452)
+        Me.Option15.Name = "Option15"
+        Me.Option15.Size = New System.Drawing.Size(18, 17)
+        Me.Option15.Text = "D"
+        Me.Option15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Option15.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'InfoLab71
+        '
+        Me.InfoLab71.Location = New System.Drawing.Point(506, 56)
+        Me.InfoLab71.Name = "InfoLab71"
+        Me.InfoLab71.Size = New System.Drawing.Size(230, 18)
+        Me.InfoLab71.Text = ""
+        '
+        'InfoLab72
+        '
+        Me.InfoLab72.Location = New System.Drawing.Point(506, 76)
+        Me.InfoLab72.Name = "InfoLab72"
+        Me.InfoLab72.Size = New System.Drawing.Size(230, 18)
+        Me.InfoLab72.Text = ""
+        '
+        'InfoLab73
+        '
+        Me.InfoLab73.Location = New System.Drawing.Point(506, 96)
+        Me.InfoLab73.Name = "InfoLab73"
+        Me.InfoLab73.Size = New System.Drawing.Size(230, 18)
+        Me.InfoLab73.Text = ""
+        '
+        'InfoLab74
+        '
+        Me.InfoLab74.Location = New System.Drawing.Point(506, 116)
+        Me.InfoLab74.Name = "InfoLab74"
+        Me.InfoLab74.Size = New System.Drawing.Size(230, 18)
+        Me.InfoLab74.Text = ""
+        '
+        'InfoLab75
+        '
+        Me.InfoLab75.Location = New System.Drawing.Point(506, 136)
+        Me.InfoLab75.Name = "InfoLab75"
+        Me.InfoLab75.Size = New System.Drawing.Size(230, 18)
+        Me.InfoLab75.Text = ""
+        '
+        'InfoLab76
+        '
+        Me.InfoLab76.Location = New System.Drawing.Point(506, 156)
+        Me.InfoLab76.Name = "InfoLab76"
+        Me.InfoLab76.Size = New System.Drawing.Size(230, 18)
+        Me.InfoLab76.Text = ""
+        '
+        'InfoLab77
+        '
+        Me.InfoLab77.Location = New System.Drawing.Point(506, 176)
+        Me.InfoLab77.Name = "InfoLab77"
+        Me.InfoLab77.Size = New System.Drawing.Size(230, 18)
+        Me.InfoLab77.Text = ""
+        '
+        'InfoLab78
+        '
+        Me.InfoLab78.Location = New System.Drawing.Point(506, 196)
+        Me.InfoLab78.Name = "InfoLab78"
+        Me.InfoLab78.Size = New System.Drawing.Size(230, 18)
+        Me.InfoLab78.Text = ""
+        '
+        'InfoLab79
+        '
+        Me.InfoLab79.Location = New System.Drawing.Point(506, 216)
+        Me.InfoLab79.Name = "InfoLab79"
+        Me.InfoLab79.Size = New System.Drawing.Size(230, 18)
+        Me.InfoLab79.Text = ""
+        '
+        'InfoLab80
+        '
+        Me.InfoLab80.Location = New System.Drawing.Point(506, 236)
+        Me.InfoLab80.Name = "InfoLab80"
+        Me.InfoLab80.Size = New System.Drawing.Size(230, 18)
+        Me.InfoLab80.Text = ""
+        '
+        'InfoLab91
+        '
+        Me.InfoLab91.Location = New System.Drawing.Point(506, 256)
+        Me.InfoLab91.Name = "InfoLab91"
+        Me.InfoLab91.Size = New System.Drawing.Size(230, 18)
+        Me.InfoLab91.Text = ""
+        '
+        'InfoLab92
+        '
+        Me.InfoLab92.Location = New System.Drawing.Point(506, 276)
+        Me.InfoLab92.Name = "InfoLab92"
+        Me.InfoLab92.Size = New System.Drawing.Size(230, 18)
+        Me.InfoLab92.Text = ""
+        '
+        'ButtonClose
+        '
+        Me.ButtonClose.Location = New System.Drawing.Point(636, 514)
+        Me.ButtonClose.Name = "ButtonClose"
+        Me.ButtonClose.Size = New System.Drawing.Size(100, 30)
+        Me.ButtonClose.Text = "Close"
+        Me.ButtonClose.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.ButtonClose.UseVisualStyleBackColor = False
+        '
+        'Form9
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.Lavender
+        Me.CancelButton = Me.ButtonClose
+        Me.ClientSize = New System.Drawing.Size(746, 556)
+        Me.Controls.Add(Me.LabelTitle)
+        Me.Controls.Add(Me.LabelUpCard)
+        Me.Controls.Add(Me.LabelRules)
+        Me.Controls.Add(Me.Option6)
+        Me.Controls.Add(Me.Option5)
+        Me.Controls.Add(Me.Option10)
+        Me.Controls.Add(Me.Option4)
+        Me.Controls.Add(Me.Option9)
+        Me.Controls.Add(Me.Option8)
+        Me.Controls.Add(Me.Option7)
+        Me.Controls.Add(Me.Option3)
+        Me.Controls.Add(Me.Option1)
+        Me.Controls.Add(Me.Option18)
+        Me.Controls.Add(Me.Option19)
+        Me.Controls.Add(Me.Option20)
+        Me.Controls.Add(Me.Option2)
+        Me.Controls.Add(Me.Option14)
+        Me.Controls.Add(Me.Option13)
+        Me.Controls.Add(Me.Option12)
+        Me.Controls.Add(Me.Option11)
+        Me.Controls.Add(Me.Option17)
+        Me.Controls.Add(Me.Option16)
+        Me.Controls.Add(Me.Option15)
+        Me.Controls.Add(Me.InfoLab71)
+        Me.Controls.Add(Me.InfoLab72)
+        Me.Controls.Add(Me.InfoLab73)
+        Me.Controls.Add(Me.InfoLab74)
+        Me.Controls.Add(Me.InfoLab75)
+        Me.Controls.Add(Me.InfoLab76)
+        Me.Controls.Add(Me.InfoLab77)
+        Me.Controls.Add(Me.InfoLab78)
+        Me.Controls.Add(Me.InfoLab79)
+        Me.Controls.Add(Me.InfoLab80)
+        Me.Controls.Add(Me.InfoLab91)
+        Me.Controls.Add(Me.InfoLab92)
+        Me.Controls.Add(Me.ButtonClose)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "Form9"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Split Hand After Hit"
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents LabelTitle As System.Windows.Forms.Label
+    Friend WithEvents LabelUpCard As System.Windows.Forms.Label
+    Friend WithEvents LabelRules As System.Windows.Forms.Label
+    Friend WithEvents Option6 As System.Windows.Forms.Label
+    Friend WithEvents Option5 As System.Windows.Forms.Label
+    Friend WithEvents Option10 As System.Windows.Forms.Label
+    Friend WithEvents Option4 As System.Windows.Forms.Label
+    Friend WithEvents Option9 As System.Windows.Forms.Label
+    Friend WithEvents Option8 As System.Windows.Forms.Label
+    Friend WithEvents Option7 As System.Windows.Forms.Label
+    Friend WithEvents Option3 As System.Windows.Forms.Label
+    Friend WithEvents Option1 As System.Windows.Forms.Label
+    Friend WithEvents Option18 As System.Windows.Forms.Label
+    Friend WithEvents Option19 As System.Windows.Forms.Label
+    Friend WithEvents Option20 As System.Windows.Forms.Label
+    Friend WithEvents Option2 As System.Windows.Forms.Label
+    Friend WithEvents Option14 As System.Windows.Forms.Label
+    Friend WithEvents Option13 As System.Windows.Forms.Label
+    Friend WithEvents Option12 As System.Windows.Forms.Label
+    Friend WithEvents Option11 As System.Windows.Forms.Label
+    Friend WithEvents Option17 As System.Windows.Forms.Label
+    Friend WithEvents Option16 As System.Windows.Forms.Label
+    Friend WithEvents Option15 As System.Windows.Forms.Label
+    Friend WithEvents InfoLab71 As System.Windows.Forms.Label
+    Friend WithEvents InfoLab72 As System.Windows.Forms.Label
+    Friend WithEvents InfoLab73 As System.Windows.Forms.Label
+    Friend WithEvents InfoLab74 As System.Windows.Forms.Label
+    Friend WithEvents InfoLab75 As System.Windows.Forms.Label
+    Friend WithEvents InfoLab76 As System.Windows.Forms.Label
+    Friend WithEvents InfoLab77 As System.Windows.Forms.Label
+    Friend WithEvents InfoLab78 As System.Windows.Forms.Label
+    Friend WithEvents InfoLab79 As System.Windows.Forms.Label
+    Friend WithEvents InfoLab80 As System.Windows.Forms.Label
+    Friend WithEvents InfoLab91 As System.Windows.Forms.Label
+    Friend WithEvents InfoLab92 As System.Windows.Forms.Label
+    Friend WithEvents ButtonClose As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,113 @@
+Partial Module Module1_General
+    Private ReadOnly UpCards() As String = {"D2", "D3", "D4", "D5", "D6", "D7", "D8", "D9", "DT", "DA"}
+    Private ReadOnly PairRows() As String = {"P22", "P33", "P44", "P55", "P66", "P77", "P88", "P99", "PTT", "PAA"}
+    ' Rows whose forbidden double or surrender stands instead of hitting: soft 18, 19 and hard 17.
+    Private ReadOnly StandRows() As String = {"PA7", "PA8", "PS18", "PS19", "SPA7", "SPA8", "SpPS18", "SpPS19", "P17", "PH17", "SP17", "SpPH17"}
+
+    Private Function Cell(name As String) As String
+        Return GetType(Module1_General).GetField(name).GetValue(Nothing)
+    End Function
+
+    Private Sub SetCell(name As String, value As String)
+        GetType(Module1_General).GetField(name).SetValue(Nothing, value)
+    End Sub
+
+    ''' <summary>
+    ''' Every chart row that the strategy subs read, with the PlayStrategy index of its 2 up-card
+    ''' (the chart file layout: dealt hand, after hit, split hand, split hand after hit).
+    ''' </summary>
+    Private Function CellRows() As Dictionary(Of String, Integer)
+        Dim rows As New Dictionary(Of String, Integer)
+        For t = 5 To 17 : rows("P" & t) = 10 * (t - 5) : Next
+        For t = 2 To 8 : rows("PA" & t) = 150 + 10 * (t - 2) : rows("SPA" & t) = 770 + 10 * (t - 2) : Next
+        For i = 0 To 9 : rows(PairRows(i)) = 240 + 10 * i : Next
+        For t = 6 To 17 : rows("PH" & t) = 340 + 10 * (t - 6) : rows("SpPH" & t) = 860 + 10 * (t - 6) : Next
+        For t = 13 To 19 : rows("PS" & t) = 500 + 10 * (t - 13) : rows("SpPS" & t) = 1020 + 10 * (t - 13) : Next
+        For t = 4 To 17 : rows("SP" & t) = 590 + 10 * (t - 4) : Next
+        rows("SPAA") = 760
+        Return rows
+    End Function
+
+    ''' <summary>The 34 insurance cells, in the dealt chart's row order (PlayStrategy(1110 ... 1143)).</summary>
+    Private Function InsuranceCells() As List(Of String)
+        Dim cells As New List(Of String)
+        For t = 5 To 19 : cells.Add("IP" & t & "DA") : Next
+        For t = 2 To 9 : cells.Add("IPA" & t & "DA") : Next
+        cells.Add("IPATDA")
+        For Each p In PairRows : cells.Add("I" & p & "DA") : Next
+        Return cells
+    End Function
+
+    ''' <summary>
+    ''' Copies the chart in use, PlayStrategy, into the cell variables that the strategy subs read,
+    ''' and the 34 insurance codes into the IP cells.
+    ''' </summary>
+    Sub PLAYstrategyTOarray()
+        For Each row In CellRows()
+            For c = 0 To 9
+                SetCell(row.Key & UpCards(c), PlayStrategy(row.Value + c))
+            Next
+        Next
+        Dim insurance = InsuranceCells()
+        For k = 0 To 33
+            SetCell(insurance(k), PlayStrategy(1110 + k))
+        Next
+    End Sub
+
+    ''' <summary>A letter that the rules forbid in these rows becomes H, or S on soft 18, 19 and hard 17.</summary>
+    Private Sub Forbid(letter As String, rows As String)
+        For Each row In rows.Split(" "c)
+            For Each up In UpCards
+                If Cell(row & up) = letter Then SetCell(row & up, If(Array.IndexOf(StandRows, row) >= 0, "S", "H"))
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Changes the cell variables (never PlayStrategy) where the game rules forbid the play the
+    ''' chart gives, so the chart survives a change of rules. SETplayOPTIONSperRULES runs first.
+    ''' </summary>
+    Sub SETplaySTRATEGYperRULES()
+        If InsuranceAvail = "No" Then
+            For Each name In InsuranceCells() : SetCell(name, "-") : Next
+        End If
+
+        ' Without splits a pair plays as the total of its two cards.
+        If MaxNumberSplits = 0 Then
+            Dim sameTotal() As Integer = {-1, 10, 30, 50, 70, 90, 110, 130, -1, -1}
+            Dim noPair() As String = {"H", "", "", "", "", "", "", "", "S", "H"}
+            For i = 0 To 9
+                For c = 0 To 9
+                    If Cell(PairRows(i) & UpCards(c)) = "P" Then
+                        SetCell(PairRows(i) & UpCards(c), If(sameTotal(i) < 0, noPair(i), PlayStrategy(sameTotal(i) + c)))
+                    End If
+                Next
+            Next
+        End If
+
+        Const AfterHitHard = "PH6 PH7 PH8 PH12 PH13 PH14 PH15 PH16 PH17"
+        Const SplitHard = "SP4 SP5 SP6 SP7 SP8 SP12 SP13 SP14 SP15 SP16 SP17"
+        Const SplitAfterHitHard = "SpPH6 SpPH7 SpPH8 SpPH12 SpPH13 SpPH14 SpPH15 SpPH16 SpPH17"
+        If Surrender = "No" Then Forbid("R", "P5 P6 P7 P8 P12 P13 P14 P15 P16 P17 P22 P33 P44 P66 P77 P88 " & AfterHitHard & " " & SplitHard & " " & SplitAfterHitHard)
+        If SurrenderOnAny = "No" Then Forbid("R", AfterHitHard & " " & SplitAfterHitHard)
+        If SurrenderAfterSplit = "No" Then Forbid("R", SplitHard & " " & SplitAfterHitHard)
+
+        ' Form3 tests the 10-11 rule first, the other charts the 9-11 rule, as their options do.
+        If DblOnly1011 = "Yes" Then
+            Forbid("D", "P8 P9 P44")
+        ElseIf DblOnly91011 = "Yes" Then
+            Forbid("D", "P8 P44")
+        End If
+        If DblOnly91011 = "Yes" Then
+            Forbid("D", "PH8 SP8 SpPH8")
+        ElseIf DblOnly1011 = "Yes" Then
+            Forbid("D", "PH8 PH9 SP8 SP9 SpPH8 SpPH9")
+        End If
+        Const AfterHitSoft = "PS13 PS14 PS15 PS16 PS17 PS18 PS19"
+        Const SplitAfterHitSoft = "SpPS13 SpPS14 SpPS15 SpPS16 SpPS17 SpPS18 SpPS19"
+        Const SplitSoft = "SPA2 SPA3 SPA4 SPA5 SPA6 SPA7 SPA8"
+        If DoubleOnSoft = "No" Then Forbid("D", "PA2 PA3 PA4 PA5 PA6 PA7 PA8 " & AfterHitSoft & " " & SplitSoft & " " & SplitAfterHitSoft)
+        If DoubleAfterDraw = "No" Then Forbid("D", "PH8 PH9 PH10 PH11 SpPH8 SpPH9 SpPH10 SpPH11 " & AfterHitSoft & " " & SplitAfterHitSoft)
+        If DoubleAfterSplit = "No" Then Forbid("D", "SP8 SP9 SP10 SP11 SpPH8 SpPH9 SpPH10 SpPH11 " & SplitSoft & " " & SplitAfterHitSoft)
+    End Sub
+End Module
