@@ -231,6 +231,8 @@ Partial Public Class Form14
             intx = intx + 1
         End While
         srStrategy.Close()
+        ' The file holds no insurance codes (PlayStrategy(1110 ... 1143)): none is taken.
+        For intx = 1110 To 1143 : PlayStrategy(intx) = "-" : Next
         ' This is called only after all 1110 lines are loaded, and the rule-based adjustment below
         ' then works on the converted array.
         PLAYstrategyTOarray()

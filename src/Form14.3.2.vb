@@ -368,6 +368,7 @@ YESpeek:
                 intLineNum = intLineNum + 1
             Loop Until intLineNum > 1109
             objReader.Close()
+            For intLineNum = 1110 To 1143 : PlayStrategy(intLineNum) = "-" : Next
 
             ' Both calls run only after the reader is closed and all 1110 entries and colours are
             ' filled.
