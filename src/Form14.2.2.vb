@@ -83,15 +83,10 @@ Partial Public Class Form14
         Form1.Close()
 
     End Sub
-    Private Sub Form14_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        InsuranceAll = "No"
-
-        ' Form 2
-        Form2.ComboBox1.Text = Form2.ComboBox1.Items.Item(5).ToString
-        Form2.ComboBox2.Text = Form2.ComboBox2.Items.Item(4).ToString
-        ' This runs before the rule labels below are filled from the BasicRule values.
-        SETplayOPTIONSperRULES()
-
+    ''' <summary>
+    ''' Copies the rule texts that SETplayOPTIONSperRULES made to the four charts and this form.
+    ''' </summary>
+    Sub SHOWgameRULES()
         ' Update Info Forms with Basic Game Rules
         ' Form 3
         Form3.InfoLab71.Text = BasicRule6
@@ -205,6 +200,20 @@ Partial Public Class Form14
             Form9.InfoLab91.Text = BasicRule10
         End If
         Form9.InfoLab92.Text = BasicRule12
+    End Sub
+
+    Private Sub Form14_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        ' CheckBox1 is the inverse of GenInstruction. Form14_Shown sets it again the same way.
+        If My.Settings.GenInstruction = False Then CheckBox1.Checked = True Else CheckBox1.Checked = False
+        InsuranceAll = "No"
+
+        ' Form 2
+        Form2.ComboBox1.Text = Form2.ComboBox1.Items.Item(5).ToString
+        Form2.ComboBox2.Text = Form2.ComboBox2.Items.Item(4).ToString
+        ' This runs before the rule labels below are filled from the BasicRule values.
+        SETplayOPTIONSperRULES()
+
+        SHOWgameRULES()
 
         ' Intialize Action Arrays for Game Play
         ' All Possible Starting Hand Combinations (4-deck version)
@@ -267,8 +276,10 @@ Partial Public Class Form14
         ' Activate General Instructions if requested
         If My.Settings.GenInstruction = True Then
             HelpOnStartPanel.Visible = True
+            CheckBox1.Checked = False
         Else
             HelpOnStartPanel.Visible = False
+            CheckBox1.Checked = True
         End If
         ' With the optimizer setting on, Form7 opens modally and the rest of startup waits until
         ' it closes. With it off, Form7 is never shown here and only its CheckBox1 is set.

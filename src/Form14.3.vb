@@ -432,7 +432,7 @@ Partial Public Class Form14
     ''' Stops a running simulation and returns the form to its idle state. Until InitialStart
     ''' exceeds 2, each call only adds one to it and changes nothing else.
     ''' </summary>
-    Private Sub Form14_Resize(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form14_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         If InitialStart > 2 Then
             ResetSimulation = "No"
             BetStrategyQuestion.Enabled = True
@@ -532,7 +532,7 @@ Partial Public Class Form14
     ''' This only ever enables Button1, and only when CheckBox3 is clear and BALANCE is zero or
     ''' below. It never disables it.
     ''' </summary>
-    Private Sub CheckBox3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox3.CheckedChanged
         If CheckBox3.Checked = False And BALANCE <= 0 Then
             Button1.Enabled = True
         End If
@@ -567,18 +567,18 @@ Partial Public Class Form14
     ''' <summary>
     ''' Shows the start-up help panel on demand, whatever the saved GenInstruction setting is.
     ''' </summary>
-    Private Sub GenInstructionsToolStripMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GenInstructionsToolStripMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GenInstructionsToolStripMenu.Click, GeneralInstructions.Click
         HelpOnStartPanel.Visible = True
     End Sub
 
-    Private Sub ToolStripUpradeInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripUpradeInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripUpradeInfo.Click
         Form7.ShowDialog()
     End Sub
 
     ''' <summary>
     ''' Same action as ToolStripUpradeInfo_Click: both open Form7 modally.
     ''' </summary>
-    Private Sub UpgradeInfoToolStripMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpgradeInfoToolStripMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpgradeInfoToolStripMenu.Click, UpgradeMenu.Click
         Form7.ShowDialog()
     End Sub
 End Class
