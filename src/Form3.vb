@@ -4,7 +4,8 @@
 ''' </summary>
 Public Class Form3
 
-    Private Sub Form3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Public Sub New()
+        InitializeComponent()
         BuildChart(Me, {
             ChartRow("5", 0, "HR", "R", Option52), _
             ChartRow("6", 10, "HR", "R", Option42), _
@@ -82,13 +83,6 @@ Public Class Form3
     End Sub
 
     Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
-        Me.Hide()
-    End Sub
-
-    Private Sub Form3_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If e.CloseReason = CloseReason.UserClosing Then
-            e.Cancel = True
-            Me.Hide()
-        End If
+        Me.Close()
     End Sub
 End Class

@@ -4,7 +4,8 @@
 ''' </summary>
 Public Class Form4
 
-    Private Sub Form4_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Public Sub New()
+        InitializeComponent()
         BuildChart(Me, {
             ChartRow("6", 340, "HR", "R", Option6), _
             ChartRow("7", 350, "HR", "R", Option5), _
@@ -39,13 +40,6 @@ Public Class Form4
     End Sub
 
     Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
-        Me.Hide()
-    End Sub
-
-    Private Sub Form4_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If e.CloseReason = CloseReason.UserClosing Then
-            e.Cancel = True
-            Me.Hide()
-        End If
+        Me.Close()
     End Sub
 End Class

@@ -4,7 +4,8 @@
 ''' </summary>
 Public Class Form5
 
-    Private Sub Form5_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Public Sub New()
+        InitializeComponent()
         BuildChart(Me, {
             ChartRow("4", 590, "HR", "R", Option7), _
             ChartRow("5", 600, "HR", "R", Option6), _
@@ -41,13 +42,6 @@ Public Class Form5
     End Sub
 
     Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
-        Me.Hide()
-    End Sub
-
-    Private Sub Form5_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If e.CloseReason = CloseReason.UserClosing Then
-            e.Cancel = True
-            Me.Hide()
-        End If
+        Me.Close()
     End Sub
 End Class

@@ -312,4 +312,12 @@ ByVal e As System.EventArgs)
         ButtonFinished.BackColor = Color.LightSteelBlue
         FinishedTip.Visible = False
     End Sub
+
+    ''' <summary>
+    ''' Mono gives back the forms that ShowDialog disabled only when the dialog is closed; this one
+    ''' ends by hiding, so it hands them back as it hides.
+    ''' </summary>
+    Private Sub Form6_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
+        If Not Visible AndAlso Modal Then OnFormClosed(New FormClosedEventArgs(CloseReason.None))
+    End Sub
 End Class

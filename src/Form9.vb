@@ -4,7 +4,8 @@
 ''' </summary>
 Public Class Form9
 
-    Private Sub Form9_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Public Sub New()
+        InitializeComponent()
         BuildChart(Me, {
             ChartRow("6", 860, "HR", "R", Option6), _
             ChartRow("7", 870, "HR", "R", Option5), _
@@ -39,13 +40,6 @@ Public Class Form9
     End Sub
 
     Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
-        Me.Hide()
-    End Sub
-
-    Private Sub Form9_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If e.CloseReason = CloseReason.UserClosing Then
-            e.Cancel = True
-            Me.Hide()
-        End If
+        Me.Close()
     End Sub
 End Class

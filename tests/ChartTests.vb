@@ -75,14 +75,16 @@ Public Class ChartTests
 
     <Fact>
     Public Sub ClickOnAChartCellChangesThePlay()
-        Dim chart = MyProject.Forms.Form3
-        chart.Show()
-        Dim cell = chart.Controls("Cell70")          'hard 12 against a 2
-        Assert.Equal("H", cell.Text)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cell, {EventArgs.Empty})
+        Dim cell As Control = Nothing
+        Answer("Form3", Sub(chart)
+                            cell = chart.Controls("Cell70")          'hard 12 against a 2
+                            Assert.Equal("H", cell.Text)
+                            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cell, {EventArgs.Empty})
+                            chart.Hide()
+                        End Sub)
+        MainWindow().DealtHandMenu.PerformClick()
         Assert.Equal("S", cell.Text)
         Assert.Equal("S", Module1_General.P12D2)
         Assert.Equal(Color.Crimson, cell.BackColor)
-        chart.Hide()
     End Sub
 End Class

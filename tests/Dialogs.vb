@@ -1,0 +1,30 @@
+Imports System.Linq
+
+' Answers a modal dialog from inside its own message loop, as a user would.
+Friend Module Dialogs
+    Sub Answer(name As String, action As Action(Of Form))
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = name AndAlso f.Visible)
+                                   If dialog IsNot Nothing Then
+                                       timer.Stop()
+                                       timer.Dispose()
+                                       action(dialog)
+                                   End If
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>The program started anew, as it starts: Form1 shows Form14 with the default rules.</summary>
+    Function MainWindow() As Form14
+        With Blackjack_Simulation2.My.MyProject.Forms
+            .Form14 = Nothing
+            .Form1 = Nothing
+            .Form2 = Nothing
+            Blackjack_Simulation2.My.MySettings.Default.OptimizerOn = False
+            .Form1.Show()
+            Application.DoEvents()
+            Return .Form14
+        End With
+    End Function
+End Module
