@@ -7,7 +7,7 @@ Partial Public Class Form13
     ''' controls can be edited. It reads the controls only after the first-visit reset, so on the
     ''' first visit the result add factors are recorded as 0.
     ''' </summary>
-    Private Sub Form13_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form13_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         Dim formBackColor As Color
         If UserGuideOpened = "Yes" Then
             Form10.Visible = True

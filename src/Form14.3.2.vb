@@ -550,8 +550,8 @@ YESpeek:
             Else
                 BETINITL = Form6.NumericUpDown101.Text
                 PresetPosition = 101
-                LOSSLIMITINCR = Val(Form6.NumericUpDown10.Text)
-                INCRGOAL = Val(Form6.NumericUpDown11.Text)
+                LOSSLIMITINCR = Val(Form6.NumericUpDown11.Text)
+                INCRGOAL = Val(Form6.NumericUpDown10.Text)
                 BankRoll = Val(Form6.NumericUpDown7.Text)
                 STARTBAL = Val(Form6.NumericUpDown7.Text)
             End If

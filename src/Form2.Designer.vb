@@ -124,7 +124,7 @@ Partial Class Form2
         Me.GroupBox2.Controls.Add(Me.RadioButton15)
         Me.GroupBox2.Location = New System.Drawing.Point(12, 140)
         Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.Size = New System.Drawing.Size(260, 140)
+        Me.GroupBox2.Size = New System.Drawing.Size(260, 150)
         Me.GroupBox2.Text = "Blackjack Pays"
         '
         'RadioButton16
@@ -168,7 +168,7 @@ Partial Class Form2
         Me.GroupBox3.Controls.Add(Me.RadioButton12)
         Me.GroupBox3.Controls.Add(Me.RadioButton13)
         Me.GroupBox3.Controls.Add(Me.RadioButton20)
-        Me.GroupBox3.Location = New System.Drawing.Point(12, 288)
+        Me.GroupBox3.Location = New System.Drawing.Point(12, 298)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(260, 96)
         Me.GroupBox3.Text = "Blackjack Tie"
@@ -199,7 +199,7 @@ Partial Class Form2
         '
         Me.GroupBox4.Controls.Add(Me.RadioButton17)
         Me.GroupBox4.Controls.Add(Me.RadioButton18)
-        Me.GroupBox4.Location = New System.Drawing.Point(12, 392)
+        Me.GroupBox4.Location = New System.Drawing.Point(12, 402)
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(260, 72)
         Me.GroupBox4.Text = "Dealer on Soft 17"
@@ -469,7 +469,7 @@ Partial Class Form2
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.Lavender
         Me.CancelButton = Me.ButtonClose
-        Me.ClientSize = New System.Drawing.Size(850, 474)
+        Me.ClientSize = New System.Drawing.Size(850, 484)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.GroupBox3)

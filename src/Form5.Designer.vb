@@ -383,8 +383,6 @@ Partial Class Form5
         '
         'Form5
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.Lavender
         Me.CancelButton = Me.ButtonClose
         Me.ClientSize = New System.Drawing.Size(746, 592)

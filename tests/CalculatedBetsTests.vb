@@ -1,0 +1,73 @@
+Imports Blackjack_Simulation2.My
+
+' The Calculated Bets page (Form13) as the main window opens it.
+Public Class CalculatedBetsTests
+
+    <Fact>
+    Public Sub MartingaleFinishedReachesTheRun()
+        Dim main = MainWindow()
+        Dim lossMult, lossAdd, winMult, winAdd, start As Decimal
+        Answer("Form13", Sub(f)
+                             Dim page = DirectCast(f, Form13)
+                             page.NumericUpDown9.Value = 5
+                             page.RadioButton1.Checked = True
+                             lossMult = page.NumericUpDown12.Value : lossAdd = page.NumericUpDown5.Value
+                             winMult = page.NumericUpDown4.Value : winAdd = page.NumericUpDown6.Value
+                             start = page.NumericUpDown9.Value
+                             page.ButtonFinished.PerformClick()
+                         End Sub)
+        main.CalcWagersMenu.PerformClick()
+        Assert.Equal({2D, 0D, 0D, 5D}, {lossMult, lossAdd, winMult, winAdd})
+        Assert.Equal("Yes", Module1_General.ResetSimulation)
+        Assert.True(Module1_General.Martingale)
+        Assert.True(main.Label57.Enabled)
+        Assert.True(main.Enabled)
+
+        ' The main window's reset reads the page into the values the run uses.
+        Answer("Form11", Sub(f) DirectCast(f, Form11).Button1.PerformClick())
+        main.SetBasicStrategyMenu.PerformClick()
+        Assert.Equal(start, CDec(Module1_General.BETINITL))
+        Assert.Equal("BETxA+B", Module1_General.LossStrategy)
+        Assert.Equal(2.0, Module1_General.LossPreWagerMult)
+        Assert.Equal(0.0, Module1_General.WinPreWagerMult)
+        Assert.Equal(5.0, Module1_General.WinPreWagerAdd)
+        Assert.Equal(CDbl(MyProject.Forms.Form13.NumericUpDown7c.Value), Module1_General.BALANCE)
+    End Sub
+
+    <Fact>
+    Public Sub CancelRestoresWhatThePageOpenedWith()
+        Dim main = MainWindow()
+        Dim bankroll As Decimal, paroli As Boolean
+        Answer("Form13", Sub(f)
+                             Dim page = DirectCast(f, Form13)
+                             bankroll = page.NumericUpDown7c.Value
+                             paroli = page.RadioButton2.Checked
+                             page.RadioButton2.Checked = Not paroli
+                             page.NumericUpDown7c.Value = bankroll + 100
+                             page.ButtonCancel.PerformClick()
+                         End Sub)
+        main.CalcWagersToolStrip.PerformClick()
+        Assert.Equal(bankroll, MyProject.Forms.Form13.NumericUpDown7c.Value)
+        Assert.Equal(paroli, MyProject.Forms.Form13.RadioButton2.Checked)
+        Assert.Equal("No", Module1_General.ResetSimulation)
+        Assert.True(main.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub ResetSetsTheDefaultsAndUserSetup()
+        Dim main = MainWindow()
+        Dim values As Decimal() = Nothing, userSetup As Boolean
+        Answer("Form13", Sub(f)
+                             Dim page = DirectCast(f, Form13)
+                             page.RadioButton3.Checked = True
+                             page.ButtonReset.PerformClick()
+                             values = {page.NumericUpDown7c.Value, page.NumericUpDown9.Value, page.NumericUpDown8.Value, page.NumericUpDown10c.Value, page.NumericUpDown12.Value}
+                             userSetup = page.RadioButton5.Checked
+                             page.ButtonFinished.PerformClick()
+                         End Sub)
+        main.CalcWagersMenu.PerformClick()
+        Assert.Equal({100D, 1D, 10D, 10D, 1D}, values)
+        Assert.True(userSetup)
+        Assert.True(Module1_General.UserSetUp)
+    End Sub
+End Class
