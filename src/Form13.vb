@@ -700,11 +700,19 @@ Partial Public Class Form13
 
     End Sub
 
+    Private shownOnce As Boolean
+
     ''' <summary>
-    ''' Mono gives back the forms that ShowDialog disabled only when the dialog is closed; this one
-    ''' ends by hiding, so it hands them back as it hides.
+    ''' Mono gives back the forms that ShowDialog disabled only when the dialog is closed, and
+    ''' raises Shown only once for a dialog that hides instead. This one ends by hiding, so it hands
+    ''' them back as it hides, and runs Form13_Shown itself each later time it is shown.
     ''' </summary>
     Private Sub Form13_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         If Not Visible AndAlso Modal Then OnFormClosed(New FormClosedEventArgs(CloseReason.None))
+        If Visible AndAlso shownOnce Then Form13_Shown(Me, EventArgs.Empty)
+    End Sub
+
+    Private Sub Form13_ShownOnce(sender As Object, e As EventArgs) Handles Me.Shown
+        shownOnce = True
     End Sub
 End Class

@@ -8,7 +8,7 @@ Partial Public Class Form6
     ''' after the reset so the first copy holds the reset indexes.
     ''' </summary>
     Private Sub Form6_Shown(sender As Object, _
-ByVal e As System.EventArgs)
+ByVal e As System.EventArgs) Handles Me.Shown
 
         ' Only the exact string "Loss" selects the first branch. Any other value, including an
         ' empty or unset one, shows the win layout.
@@ -313,11 +313,19 @@ ByVal e As System.EventArgs)
         FinishedTip.Visible = False
     End Sub
 
+    Private shownOnce As Boolean
+
     ''' <summary>
-    ''' Mono gives back the forms that ShowDialog disabled only when the dialog is closed; this one
-    ''' ends by hiding, so it hands them back as it hides.
+    ''' Mono gives back the forms that ShowDialog disabled only when the dialog is closed, and
+    ''' raises Shown only once for a dialog that hides instead. This one ends by hiding, so it hands
+    ''' them back as it hides, and runs Form6_Shown itself each later time it is shown.
     ''' </summary>
     Private Sub Form6_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         If Not Visible AndAlso Modal Then OnFormClosed(New FormClosedEventArgs(CloseReason.None))
+        If Visible AndAlso shownOnce Then Form6_Shown(Me, EventArgs.Empty)
+    End Sub
+
+    Private Sub Form6_ShownOnce(sender As Object, e As EventArgs) Handles Me.Shown
+        shownOnce = True
     End Sub
 End Class

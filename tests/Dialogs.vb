@@ -9,7 +9,8 @@ Friend Module Dialogs
                                    If dialog IsNot Nothing Then
                                        timer.Stop()
                                        timer.Dispose()
-                                       action(dialog)
+                                       ' Queued behind the dialog's own Shown.
+                                       dialog.BeginInvoke(Sub() action(dialog))
                                    End If
                                End Sub
         timer.Start()
