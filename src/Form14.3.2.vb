@@ -457,220 +457,228 @@ YESpeek:
             Form5.Refresh()
             Form9.Refresh()
 
-            ' From here on every session counter, run length and display string is zeroed, so a
-            ' new strategy never starts with the previous session's statistics.
-            NewHand = "Yes"
-            StopPoint = ""
-            CLEARcardsANDdata()
-            ' HANDNU starts at 1 but is displayed as HANDNU - 1, so the screen shows 0 hands
-            ' played. After the first hand is dealt and HANDNU becomes 2, it shows 1.
-            HANDNU = 1
-            DealerBJNumber = 0
-            PlayerBJNumber = 0
-            ' The string concatenation happens before Format, and the "" format leaves it
-            ' unchanged. Zero counts show as "0 / 0".
-            BlackjacksNumberDisp = Format(PlayerBJNumber & " / " & DealerBJNumber, "")
-            InfoLab34.Text = BlackjacksNumberDisp
-            PlayerBustNumber = 0
-            PLAYERBUSTPERCENT = 0.0
-            ' "###0.000" always shows three decimals with no thousands separator. Zero shows as
-            ' "0.000" and 1234.5 as "1234.500".
-            PlayerBustPercentDisp = Format(PLAYERBUSTPERCENT, "###0.000")
-            InfoLab31.Text = PlayerBustPercentDisp
-            DealerBustNumber = 0
-            DEALERBUSTPERCENT = 0.0
-            DealerBustPercentDisp = Format(DEALERBUSTPERCENT, "###0.000")
-            InfoLab32.Text = DealerBustPercentDisp
-            SurrenderNumber = 0
-            SURRENDERPERCENT = 0.0
-            SurrenderPercentDisp = Format(SURRENDERPERCENT, "###0.000")
-            InfoLab33.Text = SurrenderPercentDisp
-            WINNU = 0
-            LOSSNU = 0
-            Gains = 0
-            Losses = 0
-            GainRun = 0
-            LossRun = 0
-            GainRunMax = 0
-            LossRunMax = 0
-            GainRunMaxDisp = "0"
-            LossRunMaxDisp = "0"
-            PlayerBJRun = 0
-            PlayerBJRunMax = 0
-            PlayerBJRunMaxDisp = "0"
-            PlayerBJNumberCurrent = 0
-            DealtHandBustRun = 0
-            DealtHandBustRunMax = 0
-            DealtHandBustRunMaxDisp = "0"
-            DealerBJRun = 0
-            DealerBJRunMax = 0
-            DealerBJNumberCurrent = 0
-            DealerBJRunMaxDisp = "0"
-            DealerBustRun = 0
-            DealerBustRunMax = 0
-            DealerBustRunMaxDisp = "0"
-            PUSHNU = 0
-            SPLITNU = 0
-            DOUBLENU = 0
-            DOUBLEWINNU = 0
-            DOUBLELOSSNU = 0
-
-            LimitReached = "No"
-            LossLimitNumber = 0
-            ProfitGoalNumber = 0
-            ' Shown as profit goals reached / loss limits reached, both "0 / 0" after the reset.
-            ProfitLossDisp = Format(ProfitGoalNumber & " / " & LossLimitNumber, "")
-            InfoLab59.Text = ProfitLossDisp
-            BalGreaterBankrollCount = 0
-            BalGreaterBankrollPercent = 0.0
-            Button1.Text = "Start"
-            Button6.Enabled = False
-            Chart2.Series("Series2").Points.Clear()
-            Chart2.Hide()
-            Label19.Visible = False
-            ' RadioButton3 selects the incremental progression, whose settings come from Form13's
-            ' numeric controls. Otherwise the preset settings come from Form6's text. Val returns
-            ' 0 for text that does not start with a number.
-            If RadioButton3.Checked Then
-                'get SELECTED incrementing LOSS LIMIT,WIN GOAL,BANKROLL
-                BETINITL = Form13.NumericUpDown9.Value
-                LOSSLIMITINCR = Form13.NumericUpDown10c.Value
-                INCRGOAL = Form13.NumericUpDown11c.Value
-                BankRoll = Form13.NumericUpDown7c.Value
-                STARTBAL = Form13.NumericUpDown7c.Value
-
-                ' RadioButton5 picks which Form13 control supplies the minimum bet unit.
-                If Form13.RadioButton5.Checked Then 'get SELECTED Unit for Bets
-                    MINBET = Form13.NumericUpDown62.Value
-                Else
-                    MINBET = Form13.NumericUpDown1.Value
-                End If
-                MAXBET = Form13.NumericUpDown8.Value
-
-            Else
-                BETINITL = Form6.NumericUpDown101.Text
-                PresetPosition = 101
-                LOSSLIMITINCR = Val(Form6.NumericUpDown11.Text)
-                INCRGOAL = Val(Form6.NumericUpDown10.Text)
-                BankRoll = Val(Form6.NumericUpDown7.Text)
-                STARTBAL = Val(Form6.NumericUpDown7.Text)
-            End If
-
-            WINPERCENT = 0.0
-            BetTotal = 0.0
-            WLAmountNet = 0.0
-            DOUBLEWINPERCENT = 0.0
-            LimitReached = "No"
-            BETHAND1 = BETINITL
-            ' BALANCE starts equal to the bankroll taken from whichever form supplied it above.
-            STARTBAL = BankRoll
-            BALANCE = STARTBAL
-            InfoLab64.Text = ""
-            InfoLab66.Text = ""
-            InfoLab86.Text = "0.00"
-            InfoLab86.ForeColor = Color.Black
-            ' "###0" has no decimals or separator. 12345 shows as "12345".
-            HANDNUdisp = Format(HANDNU - 1, "###0")
-            InfoLab25.Text = HANDNUdisp
-            BETHAND1disp = Format(BETHAND1, "###0.00")
-            InfoLab24.Text = "0.00"
-            BetTotaldisp = Format(BetTotal, "###0.00")
-            InfoLab11.Text = "0.00"
-            WINNUdisp = Format(WINNU, "###0")
-            LOSSNUdisp = Format(LOSSNU, "###0")
-            InfoLab53.Text = WINNUdisp & " / " & LOSSNUdisp
-            InfoLab54.Text = Format(Gains & " / " & Losses, "")
-            PUSHNUdisp = Format(PUSHNU, "###0")
-            InfoLab55.Text = PUSHNUdisp
-            WLAmountNetdisp = Format(WLAmountNet, "###0.00")
-            InfoLab12.Text = WLAmountNetdisp
-            InfoLab12.ForeColor = Color.Black
-            InfoLab41.Text = GainRunMaxDisp
-            InfoLab42.Text = LossRunMaxDisp
-            InfoLab43.Text = PlayerBJRunMaxDisp
-            InfoLab45.Text = DealtHandBustRunMaxDisp
-            InfoLab44.Text = DealerBJRunMaxDisp
-            InfoLab46.Text = DealerBustRunMaxDisp
-            WINPERCENTdisp = Format(WINPERCENT, "###0.000")
-            InfoLab61.Text = WINPERCENTdisp
-            BALANCEdisp = Format(BALANCE, "###0.00")
-            InfoLab52.Text = BALANCEdisp
-            InfoLab52.ForeColor = Color.Black
-            SPLITNUdisp = Format(SPLITNU, "###0")
-            InfoLab56.Text = SPLITNUdisp
-            DOUBLENUdisp = Format(DOUBLENU, "###0")
-            InfoLab57.Text = DOUBLENUdisp
-            DOUBLEWINPERCENTdisp = Format(DOUBLEWINPERCENT, "###0.000")
-            InfoLab58.Text = DOUBLEWINPERCENTdisp
-            BankRolldisp = Format(BankRoll, "###0.00")
-            InfoLab1.Text = BankRolldisp
-            WinGoaldisp = Format(INCRGOAL, "###0")
-            InfoLab81.Text = WinGoaldisp
-            LossLimitdisp = Format(LOSSLIMITINCR, "###0")
-            InfoLab82.Text = LossLimitdisp
-            StartWagerdisp = Format(BETINITL, "###0")
-            InfoLab83.Text = StartWagerdisp
-            MinimumBetdisp = Format(MINBET, "###0")
-            InfoLab84.Text = MinimumBetdisp
-            MaximumBetdisp = Format(MAXBET, "###0")
-            InfoLab85.Text = MaximumBetdisp
-
-            ' Loss and win progression rules are read only for the incremental setup. With the
-            ' preset setup, LossStrategy, WinStrategy and their multipliers and addends keep their
-            ' earlier values.
-            If RadioButton3.Checked Then 'INCR Strategy is Selected
-                ' RadioButton6 takes the custom loss rule from DomainUpDown1 and
-                ' NumericUpDown12/5. Otherwise the rule comes from DomainUpDown3 and
-                ' NumericUpDown3/2.
-                If Form13.RadioButton6.Checked Then 'Custom Strategy is set
-                    ' Only the exact text "Add" selects the plus form. Any other text, including
-                    ' an empty one, selects the minus form.
-                    If Form13.DomainUpDown1.Text = "Add" Then
-                        LossStrategy = "BETxA+B"
-                    Else
-                        LossStrategy = "BETxA-B"
-                    End If
-                    LossPreWagerMult = Form13.NumericUpDown12.Value
-                    LossPreWagerAdd = Form13.NumericUpDown5.Value
-                Else
-                    If Form13.DomainUpDown3.Text = "Add" Then
-                        LossStrategy = "BETxA+B"
-                    Else
-                        LossStrategy = "BETxA-B"
-                    End If
-                    LossPreWagerMult = Form13.NumericUpDown3.Value
-                    LossPreWagerAdd = Form13.NumericUpDown2.Value
-                End If
-
-                ' RadioButton8 takes the custom win rule from DomainUpDown2 and NumericUpDown4/6.
-                ' Otherwise the rule comes from DomainUpDown4 and NumericUpDown7/10.
-                If Form13.RadioButton8.Checked Then 'Custom Strategy is set
-                    If Form13.DomainUpDown2.Text = "Add" Then
-                        WinStrategy = "BETxC+D"
-                    Else
-                        WinStrategy = "BETxC-D"
-                    End If
-                    WinPreWagerMult = Form13.NumericUpDown4.Value
-                    WinPreWagerAdd = Form13.NumericUpDown6.Value
-                Else
-                    If Form13.DomainUpDown4.Text = "Add" Then
-                        WinStrategy = "BETxC+D"
-                    Else
-                        WinStrategy = "BETxC-D"
-                    End If
-                    WinPreWagerMult = Form13.NumericUpDown7.Value
-                    WinPreWagerAdd = Form13.NumericUpDown10.Value
-                End If
-            End If
-
-            ' All four follow-up bets restart at the initial wager, so none of them carries a
-            ' value over from the previous session.
-            AfterLossLimitBet = BETINITL
-            AfterWinGoalBet = BETINITL
-            NextBetLessThanMin = BETINITL
-            NextBetGreaterThanMax = BETINITL
+            RESETstatistics()
 
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Zeroes the statistics and reads the bet settings of the strategy in use (Form13 for
+    ''' Calculated, Form6 for Pre-Set) for the next run.
+    ''' </summary>
+    Sub RESETstatistics()
+        ' From here on every session counter, run length and display string is zeroed, so a
+        ' new strategy never starts with the previous session's statistics.
+        NewHand = "Yes"
+        StopPoint = ""
+        CLEARcardsANDdata()
+        ' HANDNU starts at 1 but is displayed as HANDNU - 1, so the screen shows 0 hands
+        ' played. After the first hand is dealt and HANDNU becomes 2, it shows 1.
+        HANDNU = 1
+        DealerBJNumber = 0
+        PlayerBJNumber = 0
+        ' The string concatenation happens before Format, and the "" format leaves it
+        ' unchanged. Zero counts show as "0 / 0".
+        BlackjacksNumberDisp = Format(PlayerBJNumber & " / " & DealerBJNumber, "")
+        InfoLab34.Text = BlackjacksNumberDisp
+        PlayerBustNumber = 0
+        PLAYERBUSTPERCENT = 0.0
+        ' "###0.000" always shows three decimals with no thousands separator. Zero shows as
+        ' "0.000" and 1234.5 as "1234.500".
+        PlayerBustPercentDisp = Format(PLAYERBUSTPERCENT, "###0.000")
+        InfoLab31.Text = PlayerBustPercentDisp
+        DealerBustNumber = 0
+        DEALERBUSTPERCENT = 0.0
+        DealerBustPercentDisp = Format(DEALERBUSTPERCENT, "###0.000")
+        InfoLab32.Text = DealerBustPercentDisp
+        SurrenderNumber = 0
+        SURRENDERPERCENT = 0.0
+        SurrenderPercentDisp = Format(SURRENDERPERCENT, "###0.000")
+        InfoLab33.Text = SurrenderPercentDisp
+        WINNU = 0
+        LOSSNU = 0
+        Gains = 0
+        Losses = 0
+        GainRun = 0
+        LossRun = 0
+        GainRunMax = 0
+        LossRunMax = 0
+        GainRunMaxDisp = "0"
+        LossRunMaxDisp = "0"
+        PlayerBJRun = 0
+        PlayerBJRunMax = 0
+        PlayerBJRunMaxDisp = "0"
+        PlayerBJNumberCurrent = 0
+        DealtHandBustRun = 0
+        DealtHandBustRunMax = 0
+        DealtHandBustRunMaxDisp = "0"
+        DealerBJRun = 0
+        DealerBJRunMax = 0
+        DealerBJNumberCurrent = 0
+        DealerBJRunMaxDisp = "0"
+        DealerBustRun = 0
+        DealerBustRunMax = 0
+        DealerBustRunMaxDisp = "0"
+        PUSHNU = 0
+        SPLITNU = 0
+        DOUBLENU = 0
+        DOUBLEWINNU = 0
+        DOUBLELOSSNU = 0
+
+        LimitReached = "No"
+        LossLimitNumber = 0
+        ProfitGoalNumber = 0
+        ' Shown as profit goals reached / loss limits reached, both "0 / 0" after the reset.
+        ProfitLossDisp = Format(ProfitGoalNumber & " / " & LossLimitNumber, "")
+        InfoLab59.Text = ProfitLossDisp
+        BalGreaterBankrollCount = 0
+        BalGreaterBankrollPercent = 0.0
+        Button1.Text = "Start"
+        Button6.Enabled = False
+        Chart2.Series("Series2").Points.Clear()
+        Chart2.Hide()
+        Label19.Visible = False
+        ' RadioButton3 selects the incremental progression, whose settings come from Form13's
+        ' numeric controls. Otherwise the preset settings come from Form6's text. Val returns
+        ' 0 for text that does not start with a number.
+        If RadioButton3.Checked Then
+            'get SELECTED incrementing LOSS LIMIT,WIN GOAL,BANKROLL
+            BETINITL = Form13.NumericUpDown9.Value
+            LOSSLIMITINCR = Form13.NumericUpDown10c.Value
+            INCRGOAL = Form13.NumericUpDown11c.Value
+            BankRoll = Form13.NumericUpDown7c.Value
+            STARTBAL = Form13.NumericUpDown7c.Value
+
+            ' RadioButton5 picks which Form13 control supplies the minimum bet unit.
+            If Form13.RadioButton5.Checked Then 'get SELECTED Unit for Bets
+                MINBET = Form13.NumericUpDown62.Value
+            Else
+                MINBET = Form13.NumericUpDown1.Value
+            End If
+            MAXBET = Form13.NumericUpDown8.Value
+
+        Else
+            BETINITL = Form6.NumericUpDown101.Text
+            PresetPosition = 101
+            LOSSLIMITINCR = Val(Form6.NumericUpDown11.Text)
+            INCRGOAL = Val(Form6.NumericUpDown10.Text)
+            BankRoll = Val(Form6.NumericUpDown7.Text)
+            STARTBAL = Val(Form6.NumericUpDown7.Text)
+        End If
+
+        WINPERCENT = 0.0
+        BetTotal = 0.0
+        WLAmountNet = 0.0
+        DOUBLEWINPERCENT = 0.0
+        LimitReached = "No"
+        BETHAND1 = BETINITL
+        ' BALANCE starts equal to the bankroll taken from whichever form supplied it above.
+        STARTBAL = BankRoll
+        BALANCE = STARTBAL
+        InfoLab64.Text = ""
+        InfoLab66.Text = ""
+        InfoLab86.Text = "0.00"
+        InfoLab86.ForeColor = Color.Black
+        ' "###0" has no decimals or separator. 12345 shows as "12345".
+        HANDNUdisp = Format(HANDNU - 1, "###0")
+        InfoLab25.Text = HANDNUdisp
+        BETHAND1disp = Format(BETHAND1, "###0.00")
+        InfoLab24.Text = "0.00"
+        BetTotaldisp = Format(BetTotal, "###0.00")
+        InfoLab11.Text = "0.00"
+        WINNUdisp = Format(WINNU, "###0")
+        LOSSNUdisp = Format(LOSSNU, "###0")
+        InfoLab53.Text = WINNUdisp & " / " & LOSSNUdisp
+        InfoLab54.Text = Format(Gains & " / " & Losses, "")
+        PUSHNUdisp = Format(PUSHNU, "###0")
+        InfoLab55.Text = PUSHNUdisp
+        WLAmountNetdisp = Format(WLAmountNet, "###0.00")
+        InfoLab12.Text = WLAmountNetdisp
+        InfoLab12.ForeColor = Color.Black
+        InfoLab41.Text = GainRunMaxDisp
+        InfoLab42.Text = LossRunMaxDisp
+        InfoLab43.Text = PlayerBJRunMaxDisp
+        InfoLab45.Text = DealtHandBustRunMaxDisp
+        InfoLab44.Text = DealerBJRunMaxDisp
+        InfoLab46.Text = DealerBustRunMaxDisp
+        WINPERCENTdisp = Format(WINPERCENT, "###0.000")
+        InfoLab61.Text = WINPERCENTdisp
+        BALANCEdisp = Format(BALANCE, "###0.00")
+        InfoLab52.Text = BALANCEdisp
+        InfoLab52.ForeColor = Color.Black
+        SPLITNUdisp = Format(SPLITNU, "###0")
+        InfoLab56.Text = SPLITNUdisp
+        DOUBLENUdisp = Format(DOUBLENU, "###0")
+        InfoLab57.Text = DOUBLENUdisp
+        DOUBLEWINPERCENTdisp = Format(DOUBLEWINPERCENT, "###0.000")
+        InfoLab58.Text = DOUBLEWINPERCENTdisp
+        BankRolldisp = Format(BankRoll, "###0.00")
+        InfoLab1.Text = BankRolldisp
+        WinGoaldisp = Format(INCRGOAL, "###0")
+        InfoLab81.Text = WinGoaldisp
+        LossLimitdisp = Format(LOSSLIMITINCR, "###0")
+        InfoLab82.Text = LossLimitdisp
+        StartWagerdisp = Format(BETINITL, "###0")
+        InfoLab83.Text = StartWagerdisp
+        MinimumBetdisp = Format(MINBET, "###0")
+        InfoLab84.Text = MinimumBetdisp
+        MaximumBetdisp = Format(MAXBET, "###0")
+        InfoLab85.Text = MaximumBetdisp
+
+        ' Loss and win progression rules are read only for the incremental setup. With the
+        ' preset setup, LossStrategy, WinStrategy and their multipliers and addends keep their
+        ' earlier values.
+        If RadioButton3.Checked Then 'INCR Strategy is Selected
+            ' RadioButton6 takes the custom loss rule from DomainUpDown1 and
+            ' NumericUpDown12/5. Otherwise the rule comes from DomainUpDown3 and
+            ' NumericUpDown3/2.
+            If Form13.RadioButton6.Checked Then 'Custom Strategy is set
+                ' Only the exact text "Add" selects the plus form. Any other text, including
+                ' an empty one, selects the minus form.
+                If Form13.DomainUpDown1.Text = "Add" Then
+                    LossStrategy = "BETxA+B"
+                Else
+                    LossStrategy = "BETxA-B"
+                End If
+                LossPreWagerMult = Form13.NumericUpDown12.Value
+                LossPreWagerAdd = Form13.NumericUpDown5.Value
+            Else
+                If Form13.DomainUpDown3.Text = "Add" Then
+                    LossStrategy = "BETxA+B"
+                Else
+                    LossStrategy = "BETxA-B"
+                End If
+                LossPreWagerMult = Form13.NumericUpDown3.Value
+                LossPreWagerAdd = Form13.NumericUpDown2.Value
+            End If
+
+            ' RadioButton8 takes the custom win rule from DomainUpDown2 and NumericUpDown4/6.
+            ' Otherwise the rule comes from DomainUpDown4 and NumericUpDown7/10.
+            If Form13.RadioButton8.Checked Then 'Custom Strategy is set
+                If Form13.DomainUpDown2.Text = "Add" Then
+                    WinStrategy = "BETxC+D"
+                Else
+                    WinStrategy = "BETxC-D"
+                End If
+                WinPreWagerMult = Form13.NumericUpDown4.Value
+                WinPreWagerAdd = Form13.NumericUpDown6.Value
+            Else
+                If Form13.DomainUpDown4.Text = "Add" Then
+                    WinStrategy = "BETxC+D"
+                Else
+                    WinStrategy = "BETxC-D"
+                End If
+                WinPreWagerMult = Form13.NumericUpDown7.Value
+                WinPreWagerAdd = Form13.NumericUpDown10.Value
+            End If
+        End If
+
+        ' All four follow-up bets restart at the initial wager, so none of them carries a
+        ' value over from the previous session.
+        AfterLossLimitBet = BETINITL
+        AfterWinGoalBet = BETINITL
+        NextBetLessThanMin = BETINITL
+        NextBetGreaterThanMax = BETINITL
     End Sub
 
 

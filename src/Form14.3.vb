@@ -434,79 +434,87 @@ Partial Public Class Form14
     ''' </summary>
     Private Sub Form14_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         If InitialStart > 2 Then
-            ResetSimulation = "No"
-            BetStrategyQuestion.Enabled = True
-            DelayQuestion.Enabled = True
-            ModeQuestion.Enabled = True
-            BetStrategyUsing = BetStrategyToUse
-            ' CardSimulation follows HandStepThru: "No" gives "No", and any other value gives
-            ' "Yes".
-            If HandStepThru = "No" Then
-                CardSimulation = "No"
-            Else
-                CardSimulation = "Yes"
-            End If
-            TrackBar1.Focus()
-            ' The running counter is set to SimulationLimit, and its value before the stop is kept
-            ' in SimStopCount. With RadioButton1 checked this uses SimulationCount, otherwise
-            ' HandCount. For example, SimulationCount 37 with SimulationLimit 500 leaves
-            ' SimStopCount 37 and SimulationCount 500.
-            If RadioButton1.Checked = True Then
-                SimStopCount = SimulationCount
-                SimulationCount = SimulationLimit
-            Else
-                SimStopCount = HandCount
-                HandCount = SimulationLimit
-            End If
-            ' Setting SimStop to "Yes" also lets the three help buttons open their panels again.
-            SimStop = "Yes"
-            GameRulesMenu.Enabled = True
-            GameRulesToolStrip.Enabled = True
-            DealtHandMenu.Enabled = True
-            DealtHandToolStrip1.Enabled = True
-            DealtHandAfterHitMenu.Enabled = True
-            DealtHandAfterHitToolStrip1.Enabled = True
-            ' The four split-hand entries stay disabled while Form2.RadioButton8 is checked.
-            ' Otherwise they are re-enabled with the rest of the menus.
-            If Form2.RadioButton8.Checked = True Then
-                SplitHandMenu.Enabled = False
-                SplitHandToolStrip1.Enabled = False
-                SplitHandAfterHitMenu.Enabled = False
-                SplitHandAfterHitToolStrip1.Enabled = False
-            Else
-                SplitHandMenu.Enabled = True
-
-                SplitHandToolStrip1.Enabled = True
-                SplitHandAfterHitMenu.Enabled = True
-                SplitHandAfterHitToolStrip1.Enabled = True
-            End If
-            ExitMenu.Enabled = True
-            AdjustBettingToolStrip.Enabled = True
-            BettingStrategyMenu.Enabled = True
-            CalcWagersToolStrip.Enabled = True
-            AdjustPlayToolStrip1.Enabled = True
-            BasicStrategyToolStrip1.Enabled = True
-            BettingStrategyMenu.Enabled = True
-            SetBasicStrategyMenu.Enabled = True
-            PlayStrategyMenu.Enabled = True
-            ' Button9 is disabled and set to PaleGoldenrod. Its hover and leave handlers recolor
-            ' it only while it is enabled, so this colour stays until it is enabled again.
-            Button9.Enabled = False
-            Button9.BackColor = Color.PaleGoldenrod
-            Button6.Enabled = False
-            NumericUpDown2.Enabled = True
-            Button1.Enabled = True
-            RadioButton1.Enabled = True
-            RadioButton2.Enabled = True
-            RadioButton3.Enabled = True
-            RadioButton4.Enabled = True
-            ResetSimulation = "No"
-            ' Form10 is hidden when the simulation stops, as it is before the wager dialogs open.
-            If Form10.Visible = True Then
-                Form10.Visible = False
-            End If
+            STOPsimulation()
         Else
             InitialStart = InitialStart + 1
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Stops a running simulation and returns the form to its idle state: the stop routine of
+    ''' Form14_Resize, also run by Stop (Button9).
+    ''' </summary>
+    Sub STOPsimulation()
+        ResetSimulation = "No"
+        BetStrategyQuestion.Enabled = True
+        DelayQuestion.Enabled = True
+        ModeQuestion.Enabled = True
+        BetStrategyUsing = BetStrategyToUse
+        ' CardSimulation follows HandStepThru: "No" gives "No", and any other value gives
+        ' "Yes".
+        If HandStepThru = "No" Then
+            CardSimulation = "No"
+        Else
+            CardSimulation = "Yes"
+        End If
+        TrackBar1.Focus()
+        ' The running counter is set to SimulationLimit, and its value before the stop is kept
+        ' in SimStopCount. With RadioButton1 checked this uses SimulationCount, otherwise
+        ' HandCount. For example, SimulationCount 37 with SimulationLimit 500 leaves
+        ' SimStopCount 37 and SimulationCount 500.
+        If RadioButton1.Checked = True Then
+            SimStopCount = SimulationCount
+            SimulationCount = SimulationLimit
+        Else
+            SimStopCount = HandCount
+            HandCount = SimulationLimit
+        End If
+        ' Setting SimStop to "Yes" also lets the three help buttons open their panels again.
+        SimStop = "Yes"
+        GameRulesMenu.Enabled = True
+        GameRulesToolStrip.Enabled = True
+        DealtHandMenu.Enabled = True
+        DealtHandToolStrip1.Enabled = True
+        DealtHandAfterHitMenu.Enabled = True
+        DealtHandAfterHitToolStrip1.Enabled = True
+        ' The four split-hand entries stay disabled while Form2.RadioButton8 is checked.
+        ' Otherwise they are re-enabled with the rest of the menus.
+        If Form2.RadioButton8.Checked = True Then
+            SplitHandMenu.Enabled = False
+            SplitHandToolStrip1.Enabled = False
+            SplitHandAfterHitMenu.Enabled = False
+            SplitHandAfterHitToolStrip1.Enabled = False
+        Else
+            SplitHandMenu.Enabled = True
+
+            SplitHandToolStrip1.Enabled = True
+            SplitHandAfterHitMenu.Enabled = True
+            SplitHandAfterHitToolStrip1.Enabled = True
+        End If
+        ExitMenu.Enabled = True
+        AdjustBettingToolStrip.Enabled = True
+        BettingStrategyMenu.Enabled = True
+        CalcWagersToolStrip.Enabled = True
+        AdjustPlayToolStrip1.Enabled = True
+        BasicStrategyToolStrip1.Enabled = True
+        BettingStrategyMenu.Enabled = True
+        SetBasicStrategyMenu.Enabled = True
+        PlayStrategyMenu.Enabled = True
+        ' Button9 is disabled and set to PaleGoldenrod. Its hover and leave handlers recolor
+        ' it only while it is enabled, so this colour stays until it is enabled again.
+        Button9.Enabled = False
+        Button9.BackColor = Color.PaleGoldenrod
+        Button6.Enabled = False
+        NumericUpDown2.Enabled = True
+        Button1.Enabled = True
+        RadioButton1.Enabled = True
+        RadioButton2.Enabled = True
+        RadioButton3.Enabled = True
+        RadioButton4.Enabled = True
+        ResetSimulation = "No"
+        ' Form10 is hidden when the simulation stops, as it is before the wager dialogs open.
+        If Form10.Visible = True Then
+            Form10.Visible = False
         End If
     End Sub
 

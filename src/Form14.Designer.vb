@@ -380,7 +380,7 @@ Partial Class Form14
         Me.CheckBox6.AutoSize = True
         Me.CheckBox6.CheckAlign = System.Drawing.ContentAlignment.TopLeft
         Me.CheckBox6.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.CheckBox6.Location = New System.Drawing.Point(9, 142)
+        Me.CheckBox6.Location = New System.Drawing.Point(9, 162)
         Me.CheckBox6.Name = "CheckBox6"
         Me.CheckBox6.Size = New System.Drawing.Size(121, 18)
         Me.CheckBox6.TabIndex = 3361
@@ -410,7 +410,7 @@ Partial Class Form14
         Me.CheckBox5.AutoSize = True
         Me.CheckBox5.CheckAlign = System.Drawing.ContentAlignment.TopLeft
         Me.CheckBox5.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.CheckBox5.Location = New System.Drawing.Point(129, 144)
+        Me.CheckBox5.Location = New System.Drawing.Point(129, 162)
         Me.CheckBox5.Name = "CheckBox5"
         Me.CheckBox5.Size = New System.Drawing.Size(133, 18)
         Me.CheckBox5.TabIndex = 3360

@@ -626,7 +626,7 @@ Partial Class Form6
         Me.NumericUpDown101.Items.AddRange(StepAmounts(False))
         Me.NumericUpDown101.ReadOnly = True
         Me.NumericUpDown101.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.NumericUpDown101.SelectedIndex = 288
+        Me.NumericUpDown101.SelectedIndex = 289
         Me.NumericUpDown101.Location = New System.Drawing.Point(1, 118)
         Me.NumericUpDown101.Size = New System.Drawing.Size(62, 22)
         Me.Controls.Add(Me.NumericUpDown101)

@@ -785,6 +785,11 @@ Partial Public Class Form6
 
         ' Referring to Form14 by its class name uses the Visual Basic default instance, which is
         ' created on first access if it does not yet exist.
+        ' Which steps are shown, so the run knows where each row ends.
+        For key = 101 To 199
+            Dim found = Controls.Find("NumericUpDown" & key, False)
+            If found.Length > 0 Then PreSetStrategyVis(key) = found(0).Visible.ToString
+        Next
         Form14.Label57.Enabled = True
         ' Hide must stay last. Every Visible read above would return False once the form is
         ' hidden, and unlike Close, Hide keeps this instance and its control values for the next
