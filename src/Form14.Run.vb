@@ -33,7 +33,7 @@ Partial Public Class Form14
     Private ReadOnly Suits() As String = {"♣", "♠", "♦", "♥"}
     Private Hands As New List(Of Hand), Dealer As New Hand
     Private ShoeShuffled As Boolean
-    Private ReferenceBalance, LastInitialBet, Insurance As Double
+    Private ReferenceBalance, Insurance As Double
 
     Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton1.CheckedChanged
         ' Simulations run without cards, and the stop conditions under Panel10 show.
@@ -111,10 +111,9 @@ Partial Public Class Form14
     End Sub
 
     ''' <summary>The bankroll, the start bet and the reference point of the loss limit and profit goal.</summary>
-    Private Sub NEWbankroll()
+    Sub NEWbankroll()
         BALANCE = STARTBAL
         BETHAND1 = BETINITL
-        LastInitialBet = BETINITL
         ReferenceBalance = BALANCE
         PresetPosition = 101
     End Sub
@@ -425,7 +424,7 @@ Partial Public Class Form14
         ElseIf net <> 0 Then
             Dim lossSide = net < 0
             Dim byBet = If(lossSide, Form13.RadioButton6.Checked, Form13.RadioButton8.Checked)
-            Dim base = If(byBet, LastInitialBet, Math.Abs(net))
+            Dim base = If(byBet, bet, Math.Abs(net))
             Dim mult = If(lossSide, LossPreWagerMult, WinPreWagerMult), add = If(lossSide, LossPreWagerAdd, WinPreWagerAdd)
             If If(lossSide, LossStrategy, WinStrategy).Contains("-") Then add = -add
             bet = If(mult = 0, add, base * mult + add)
@@ -439,7 +438,6 @@ Partial Public Class Form14
             If bet > MAXBET Then bet = NextBetGreaterThanMax
         End If
         BETHAND1 = bet
-        LastInitialBet = bet
     End Sub
 
     ''' <summary>

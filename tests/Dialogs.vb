@@ -22,6 +22,10 @@ Friend Module Dialogs
             .Form14 = Nothing
             .Form1 = Nothing
             .Form2 = Nothing
+            .Form6 = Nothing
+            .Form13 = Nothing
+            Module1_General.ShowForm6Sequence = 0
+            Module1_General.ToStrategyPageFirstTime = "Yes"
             Blackjack_Simulation2.My.MySettings.Default.OptimizerOn = False
             .Form1.Show()
             Application.DoEvents()
