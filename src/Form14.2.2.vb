@@ -63,7 +63,7 @@ Partial Public Class Form14
         SetBasicStrategyMenu.Enabled = True
         PlayStrategyMenu.Enabled = True
 
-        ' Disable Undo All Changes Button
+        ' Disable the Stop Button
         Button9.Enabled = False
         ' Undo is disabled and recoloured together, so its colour stays in step with its enabled
         ' state.

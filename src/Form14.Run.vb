@@ -55,8 +55,7 @@ Partial Public Class Form14
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         RESETstatistics()
-        CLEARcardsANDdata()
-        SHOWstatistics()
+        Panel7.Visible = False
     End Sub
 
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
@@ -171,7 +170,7 @@ Partial Public Class Form14
         If SimStop = "No" Then
             SimComplete = "Yes"
             STOPsimulation()
-            If BETHAND1 > BALANCE AndAlso CheckBox3.Checked Then Button1.Enabled = False
+            If RadioButton2.Checked AndAlso CheckBox3.Checked AndAlso BETHAND1 > BALANCE Then Button1.Enabled = False
         End If
         Button1.Text = "Continue"
         Button6.Enabled = True
