@@ -241,8 +241,8 @@ Partial Public Class Form14
 
     ''' <summary>Plays one hand to its end: split, double, surrender, stand, or hit until the decider stops.</summary>
     Private Sub PlayHand(h As Hand)
-        If h.SplitHand AndAlso h.Cards(0) = 1 AndAlso DrawToSplitAces = "No" Then
-            h.Decision = "STAND"     ' a split ace takes one card
+        If h.SplitHand AndAlso h.Cards(0) = 1 AndAlso DrawToSplitAces = "No" AndAlso Not (h.Cards(1) = 1 AndAlso FirstPlay(h) = "P") Then
+            h.Decision = "STAND"     ' a split ace takes one card, unless it is split again
             Return
         End If
         Select Case FirstPlay(h)

@@ -408,14 +408,14 @@ Partial Class Form2
         Me.CheckBox14.AutoSize = True
         Me.CheckBox14.Location = New System.Drawing.Point(10, 44)
         Me.CheckBox14.Name = "CheckBox14"
-        Me.CheckBox14.Text = "Five-card 21 stands (wins)"
+        Me.CheckBox14.Text = "Stand on a five-card 21"
         '
         'CheckBox15
         '
         Me.CheckBox15.AutoSize = True
         Me.CheckBox15.Location = New System.Drawing.Point(10, 68)
         Me.CheckBox15.Name = "CheckBox15"
-        Me.CheckBox15.Text = "Six-card 20 or less stands (wins)"
+        Me.CheckBox15.Text = "Stand on six cards under 21"
         '
         'CheckBox13
         '

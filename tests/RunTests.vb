@@ -81,6 +81,7 @@ Public Class RunTests
         Dim splits = Module1_General.SPLITNU
         Assert.Equal(20.0, Round(main, 8, 6, 8, 10, 10, 10, 10)) '8-8 splits into two 18s, dealer busts
         Assert.Equal(splits + 1, Module1_General.SPLITNU)
+        Assert.Equal(20.0, Round(main, 1, 6, 1, 10, 5, 9, 10))   'split aces take one card each: A-5 stands
         Assert.Equal(-10.0, Round(main, 10, 10, 9, 10))        'dealer 20 beats 19
         Module1_General.TiesLost = "Yes"
         Assert.Equal(-10.0, Round(main, 10, 10, 10, 10))       'a lost tie
