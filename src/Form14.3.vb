@@ -33,27 +33,7 @@ Partial Public Class Form14
     ''' </summary>
     Private Sub ContextMenuStrip1_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStrip1.Opening
         If ToolTip2.Active = True Then
-            ' Form10 is hidden before the modal dialog opens. UserGuideOpened records whether it
-            ' had been showing ("Yes") or not ("No"), and nothing here shows it again.
-            If Form10.Visible = True Then
-                UserGuideOpened = "Yes"
-                Form10.Visible = False
-            Else
-                UserGuideOpened = "No"
-            End If
-            TrackBar1.Focus()
-            ' BetStrategyToUse picks the dialog: "Calculated" opens Form13, and any other value,
-            ' including "Pre-Set", opens Form6. Label57 is disabled on both paths, but only the
-            ' Form6 path sets Form6VisibilityChanged. ShowDialog blocks here until the dialog
-            ' closes, so the Opened handler and its Close run only after that.
-            If BetStrategyToUse = "Calculated" Then
-                Label57.Enabled = False
-                Form13.ShowDialog()
-            Else
-                Form6VisibilityChanged = "Yes"
-                Label57.Enabled = False
-                Form6.ShowDialog()
-            End If
+            SHOWbetSTRATEGY(BetStrategyToUse)
         End If
     End Sub
 

@@ -36,8 +36,10 @@ Partial Public Class Form14
     End Sub
 
     ''' <summary>
-    ''' Opens a bet strategy page as ContextMenuStrip1_Opening does: the user guide is put away and
-    ''' Label57 is disabled until the page's Finished or Cancel enables it again.
+    ''' Opens a bet strategy page: "Calculated" opens Form13, any other value Form6. The user guide
+    ''' is put away first (UserGuideOpened records whether it was showing, and the page shows it
+    ''' again), and Label57 is disabled until the page's Finished or Cancel enables it again.
+    ''' ShowDialog blocks until the page closes.
     ''' </summary>
     Sub SHOWbetSTRATEGY(strategy As String)
         If Form10.Visible = True Then
