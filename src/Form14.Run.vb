@@ -67,18 +67,18 @@ Partial Public Class Form14
     ''' (ResetSimulation "Yes"), first resets the statistics and the bets.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim counter As Integer
+        Dim reached As Integer
         If Button1.Text <> "Continue" OrElse ResetSimulation = "Yes" Then
             RESETstatistics()
             SimulationCount = 0
             HandCount = 0
             NEWbankroll()
         Else
-            counter = SimStopCount
+            reached = SimStopCount
         End If
         SimulationLimit = NumericUpDown2.Value
-        If counter >= SimulationLimit Then SimulationLimit = counter + NumericUpDown2.Value
-        If RadioButton1.Checked Then SimulationCount = counter Else HandCount = counter
+        If reached >= SimulationLimit Then SimulationLimit = reached + NumericUpDown2.Value
+        If RadioButton1.Checked Then SimulationCount = reached Else HandCount = reached
         SimStop = "No"
         SimComplete = "No"
         BetStrategyUsing = BetStrategyToUse
