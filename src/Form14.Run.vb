@@ -307,14 +307,14 @@ Partial Public Class Form14
         Deal(Hands(0)) : Deal(Dealer) : Deal(Hands(0)) : Deal(Dealer)
         VDCARDA = Dealer.Cards(0)
         Dim first = Hands(0), dealerBJ = Dealer.Cards.Count = 2 AndAlso Dealer.High() = 21
-        FirstPlay(first)
+        Dim opening = FirstPlay(first)     'also sets the cards and counts INSURANCEbet reads
         Insurance = 0
         If VDCARDA = 1 AndAlso InsuranceAvail = "Yes" AndAlso Not first.Blackjack() Then
             INSURANCEbet()
             If InsurStrategy = "Yes" Then Insurance = bet / 2
         End If
         Dim peek = (DealerPeek = "WithAor10" AndAlso (VDCARDA = 1 OrElse VDCARDA = 10)) OrElse (DealerPeek = "WithAonly" AndAlso VDCARDA = 1)
-        Dim early = Surrender = "Yes" AndAlso SurrenderEarly = "Yes" AndAlso Not first.Blackjack() AndAlso FirstPlay(first) = "R"
+        Dim early = Surrender = "Yes" AndAlso SurrenderEarly = "Yes" AndAlso Not first.Blackjack() AndAlso opening = "R"
         If early Then
             first.Surrendered = True
             first.Decision = "SURRENDER"
