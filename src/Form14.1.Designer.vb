@@ -36,6 +36,7 @@ Partial Class Form14
         InitializeComponentPart4()
         InitializeComponentPart5()
         Me.HelpToolStripMenuItem.DropDownItems.Add(Me.ShowOnStartUp)
+        Me.KeyPreview = True
         'The mode, the help buttons and their hints lie over Panel3.
         For Each front As System.Windows.Forms.Control In New System.Windows.Forms.Control() {Me.RadioButton1, Me.RadioButton2, Me.ModeQuestion, Me.DelayQuestion, Me.HelpTipMode, Me.HelpTipDelay, Me.Label13}
             front.BringToFront()

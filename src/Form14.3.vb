@@ -500,7 +500,8 @@ Partial Public Class Form14
 
     ''' <summary>
     ''' The box works against the setting: checked stores GenInstruction False. The setting is saved
-    ''' and reloaded on every change, so each click persists at once.
+    ''' and reloaded on every change, so each click persists at once; the Help menu's check mark
+    ''' follows it.
     ''' </summary>
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked Then
@@ -510,6 +511,7 @@ Partial Public Class Form14
         End If
         My.Settings.Save()
         My.Settings.Reload()
+        ShowOnStartUp.Checked = My.Settings.GenInstruction
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

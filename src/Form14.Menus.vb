@@ -84,11 +84,8 @@ Partial Public Class Form14
         ButtonGuide.BackColor = Color.LightSalmon
     End Sub
 
-    ''' <summary>The GenInstruction setting, saved; CheckBox1 shows its inverse.</summary>
+    ''' <summary>CheckBox1, the inverse of the menu's check mark, saves the GenInstruction setting.</summary>
     Private Sub ShowOnStartUp_Click(sender As Object, e As EventArgs) Handles ShowOnStartUp.Click
-        My.Settings.GenInstruction = ShowOnStartUp.Checked
-        My.Settings.Save()
-        My.Settings.Reload()
         CheckBox1.Checked = Not ShowOnStartUp.Checked
     End Sub
 

@@ -62,6 +62,11 @@ Partial Public Class Form14
         STOPsimulation()
     End Sub
 
+    ''' <summary>Esc in a run presses Stop: under Mono the CancelButton is not pressed while the run loops.</summary>
+    Private Sub Form14_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.Escape And SimStop = "No" Then Button9.PerformClick()
+    End Sub
+
     ''' <summary>
     ''' Start, or Continue with the same statistics. A start, or a change of bet settings
     ''' (ResetSimulation "Yes"), first resets the statistics and the bets.
@@ -76,6 +81,7 @@ Partial Public Class Form14
         Else
             reached = SimStopCount
         End If
+        TAKEtypedNUMBERS(NumericUpDown2)
         SimulationLimit = NumericUpDown2.Value
         If reached >= SimulationLimit Then SimulationLimit = reached + NumericUpDown2.Value
         If RadioButton1.Checked Then SimulationCount = reached Else HandCount = reached
@@ -90,7 +96,7 @@ Partial Public Class Form14
         ModeQuestion.Enabled = False
         For Each item As ToolStripItem In {GameRulesMenu, GameRulesToolStrip, DealtHandMenu, DealtHandToolStrip1, DealtHandAfterHitMenu, DealtHandAfterHitToolStrip1,
                 SplitHandMenu, SplitHandToolStrip1, SplitHandAfterHitMenu, SplitHandAfterHitToolStrip1, ExitMenu, AdjustBettingToolStrip, BettingStrategyMenu,
-                CalcWagersToolStrip, CalcWagersMenu, PreSetWagersMenu, PreSetWagersToolStrip, AdjustPlayToolStrip1, BasicStrategyToolStrip1, SetBasicStrategyMenu, PlayStrategyMenu}
+                CalcWagersToolStrip, AdjustPlayToolStrip1, BasicStrategyToolStrip1, SetBasicStrategyMenu, PlayStrategyMenu}
             item.Enabled = False
         Next
         For Each control As Control In {Button1, Button6, NumericUpDown2, RadioButton1, RadioButton2, RadioButton3, RadioButton4}
@@ -101,12 +107,17 @@ Partial Public Class Form14
         Panel7.Visible = CardSimulation = "No"
         Chart2.Visible = Panel7.Visible
         Label19.Visible = Panel7.Visible
-        Panel7.BringToFront()
 
         L = -1
         CARDShuffle()
         ShoeShuffled = True
         RUNsimulation()
+        If IsDisposed Then
+            ' The window was closed in the run: under Mono the quit that Form1's closing posted was
+            ' taken by the run's DoEvents, so it is posted again, with Form1 gone from the context.
+            My.Application.ApplicationContext.MainForm = Nothing
+            Application.ExitThread()
+        End If
     End Sub
 
     ''' <summary>The bankroll, the start bet and the reference point of the loss limit and profit goal.</summary>
@@ -160,7 +171,7 @@ Partial Public Class Form14
                     If IsDisposed Then Exit Sub
                     Threading.Thread.Sleep(5)
                 Loop While Date.Now < until AndAlso SimStop = "No"
-                If CheckBox3.Checked AndAlso BETHAND1 > BALANCE AndAlso SimStop = "No" Then
+                If CheckBox3.Checked AndAlso BALANCE <= 0 AndAlso SimStop = "No" Then
                     ' A depleted bankroll ends the run and Start stays off until CheckBox3 is cleared.
                     STOPsimulation()
                     Button1.Enabled = False
@@ -170,14 +181,13 @@ Partial Public Class Form14
         If SimStop = "No" Then
             SimComplete = "Yes"
             STOPsimulation()
-            If RadioButton2.Checked AndAlso CheckBox3.Checked AndAlso BETHAND1 > BALANCE Then Button1.Enabled = False
+            If RadioButton2.Checked AndAlso CheckBox3.Checked AndAlso BALANCE <= 0 Then Button1.Enabled = False
         End If
         Button1.Text = "Continue"
         Button6.Enabled = True
         Panel7.Visible = True
         Chart2.Visible = True
         Label19.Visible = True
-        Panel7.BringToFront()
     End Sub
 
     ''' <summary>The next card from the shoe into a hand; a used-up shoe is shuffled again.</summary>

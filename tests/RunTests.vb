@@ -39,6 +39,66 @@ Public Class RunTests
     End Sub
 
     <Fact>
+    Public Sub AfterARunTheBetStrategyMenusOpenAgain()
+        Dim main = MainWindow()
+        main.TrackBar1.Value = 10
+        main.NumericUpDown2.Value = 1
+        main.Button1.PerformClick()
+        Assert.True(main.CalcWagersMenu.Enabled)
+        Assert.True(main.PreSetWagersMenu.Enabled)
+        Assert.True(main.PreSetWagersToolStrip.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub EscStopsARun()
+        Dim main = MainWindow()
+        main.TrackBar1.Value = 10
+        main.NumericUpDown2.Value = 50
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   If Module1_General.HandCount >= 2 Then
+                                       timer.Stop()
+                                       ' The key as the focused control takes it in from the window system.
+                                       Dim key = Message.Create(main.TrackBar1.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero)
+                                       GetType(Control).GetMethod("ProcessKeyMessage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.TrackBar1, {key})
+                                   End If
+                               End Sub
+        timer.Start()
+        main.Button1.PerformClick()
+        Assert.InRange(Module1_General.SimStopCount, 2, 10)
+        Assert.Equal("Continue", main.Button1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub TypedNumberToRunIsRun()
+        Dim main = MainWindow()
+        main.TrackBar1.Value = 10
+        ' Typed as a user types: the box re-formats "3" to itself, and then "5" is typed.
+        main.NumericUpDown2.Text = "3"
+        main.Button1.PerformClick()
+        main.NumericUpDown2.Text = "5"
+        main.Button6.PerformClick()
+        main.Button1.PerformClick()
+        Assert.Equal(5, Module1_General.HANDNU - 1)
+    End Sub
+
+    <Fact>
+    Public Sub ClearingBankrollDepletedGivesStartBackAfterADepletedStop()
+        Dim main = MainWindow()
+        main.TrackBar1.Value = 10
+        main.CheckBox3.Checked = True
+        main.NumericUpDown2.Value = 1
+        main.Button1.PerformClick()
+        ' From here every bet is far more than the balance holds.
+        Module1_General.MAXBET = 0
+        Module1_General.NextBetGreaterThanMax = 1000000
+        main.NumericUpDown2.Value = 3
+        main.Button1.PerformClick()
+        main.CheckBox3.Checked = False
+        Assert.True(main.Button1.Enabled)
+    End Sub
+
+    <Fact>
     Public Sub SimulationsRunToTheirStopConditions()
         Dim main = MainWindow()
         main.RadioButton1.Checked = True
