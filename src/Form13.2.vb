@@ -38,10 +38,10 @@ Partial Public Class Form13
         DomainUpDown3.Text = AddOrSubtractLossResultIn
         DomainUpDown4.Text = AddOrSubtractWinResultIn
 
+        NumericUpDown9.Value = Val(StartingBetIn)
         NumericUpDown8.Value = Val(MaximumBetIn)
         NumericUpDown62.Value = Val(MinimumBetIn)
         NumericUpDown1.Value = Val(MinimumBetIn1)
-        NumericUpDown9.Value = Val(StartingBetIn)
 
         NumericUpDown10c.Value = Val(LossLimitIn)
         NumericUpDown11c.Value = Val(ProfitGoalIn)

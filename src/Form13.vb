@@ -209,6 +209,7 @@ Partial Public Class Form13
     ''' next visit.
     ''' </summary>
     Private Sub ButtonFinished_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonFinished.Click
+        TAKEtypedNUMBERS(Me)
         ResetSimulation = "Yes"
         ToSimulationFrom = "InSim"
         NextFormLocation = Me.Location

@@ -60,14 +60,17 @@ Partial Class Form6
         End Try
     End Sub
 
-    'The steps' lists: "To Start" (not on the start bet, step 101), then the amounts 290 down to 1.
-    Private Shared Function StepAmounts(toStart As Boolean) As Object()
-        Dim items As New List(Of Object)
-        If toStart Then items.Add("To Start")
-        For amount = 290 To 1 Step -1
-            items.Add(amount.ToString())
+    'The steps' lists: the amounts 290 down to 1, then "To Start" (not on the start bet, step 101).
+    Private Shared Function StepAmounts(ByVal toStart As Boolean) As Object()
+        Dim items(289) As Object
+        If toStart Then
+            ReDim items(290)
+            items(290) = "To Start"
+        End If
+        For index = 0 To 289
+            items(index) = CStr(290 - index)
         Next
-        Return items.ToArray()
+        Return items
     End Function
 
     <System.Diagnostics.DebuggerStepThrough()> _
@@ -626,7 +629,6 @@ Partial Class Form6
         Me.NumericUpDown101.Items.AddRange(StepAmounts(False))
         Me.NumericUpDown101.ReadOnly = True
         Me.NumericUpDown101.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.NumericUpDown101.SelectedIndex = 289
         Me.NumericUpDown101.Location = New System.Drawing.Point(1, 118)
         Me.NumericUpDown101.Size = New System.Drawing.Size(62, 22)
         Me.Controls.Add(Me.NumericUpDown101)
@@ -5890,6 +5892,11 @@ Partial Class Form6
         Me.Name = "Form6"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Blackjack System Trainer"
+        'Every step starts on the amount 1, so that the first showing's DownButton moves it on to
+        '"To Start" (step 101, which has no "To Start", stays on 1).
+        For Each stepBox As System.Windows.Forms.Control In Me.Controls
+            If TypeOf stepBox Is System.Windows.Forms.DomainUpDown Then CType(stepBox, System.Windows.Forms.DomainUpDown).SelectedIndex = 289
+        Next
         Me.PanelLoss1.ResumeLayout(False)
         Me.PanelLoss2.ResumeLayout(False)
         Me.PanelLoss3.ResumeLayout(False)

@@ -9,15 +9,17 @@ Public Class CalculatedBetsTests
         Dim lossMult, lossAdd, winMult, winAdd, start As Decimal
         Answer("Form13", Sub(f)
                              Dim page = DirectCast(f, Form13)
-                             page.NumericUpDown9.Value = 5
                              page.RadioButton1.Checked = True
+                             ' Typed: the box takes "4" in and re-formats it to itself, so Mono leaves the "5" typed next unmarked.
+                             page.NumericUpDown9.Text = "4"
+                             page.NumericUpDown9.Text = "5"
+                             page.ButtonFinished.PerformClick()
                              lossMult = page.NumericUpDown12.Value : lossAdd = page.NumericUpDown5.Value
                              winMult = page.NumericUpDown4.Value : winAdd = page.NumericUpDown6.Value
                              start = page.NumericUpDown9.Value
-                             page.ButtonFinished.PerformClick()
                          End Sub)
         main.CalcWagersMenu.PerformClick()
-        Assert.Equal({2D, 0D, 0D, 5D}, {lossMult, lossAdd, winMult, winAdd})
+        Assert.Equal({2D, 0D, 0D, 5D, 5D}, {lossMult, lossAdd, winMult, winAdd, start})
         Assert.Equal("Yes", Module1_General.ResetSimulation)
         Assert.True(Module1_General.Martingale)
         Assert.True(main.Label57.Enabled)
@@ -37,17 +39,20 @@ Public Class CalculatedBetsTests
     <Fact>
     Public Sub CancelRestoresWhatThePageOpenedWith()
         Dim main = MainWindow()
-        Dim bankroll As Decimal, paroli As Boolean
+        Dim bankroll, maximum As Decimal, paroli As Boolean
         Answer("Form13", Sub(f)
                              Dim page = DirectCast(f, Form13)
                              bankroll = page.NumericUpDown7c.Value
+                             maximum = page.NumericUpDown8.Value
                              paroli = page.RadioButton2.Checked
                              page.RadioButton2.Checked = Not paroli
+                             page.NumericUpDown9.Value = maximum + 100           'pushes the maximum up
                              page.NumericUpDown7c.Value = bankroll + 100
                              page.ButtonCancel.PerformClick()
                          End Sub)
         main.CalcWagersToolStrip.PerformClick()
         Assert.Equal(bankroll, MyProject.Forms.Form13.NumericUpDown7c.Value)
+        Assert.Equal(maximum, MyProject.Forms.Form13.NumericUpDown8.Value)
         Assert.Equal(paroli, MyProject.Forms.Form13.RadioButton2.Checked)
         Assert.Equal("No", Module1_General.ResetSimulation)
         Assert.True(main.Enabled)

@@ -1,3 +1,5 @@
+Imports System.Collections.Generic
+Imports System.Linq
 Imports Blackjack_Simulation2.My
 
 ' The Pre-Set Bets page (Form6) as the main window opens it.
@@ -9,9 +11,9 @@ Public Class PreSetBetsTests
         Dim revealed, arrow, hiddenBefore As Boolean, color As Color
         Answer("Form6", Sub(f)
                             Dim page = DirectCast(f, Form6)
-                            page.NumericUpDown111.SelectedIndex = 288           'amount 3
+                            page.NumericUpDown111.SelectedIndex = 287           'amount 3
                             hiddenBefore = page.NumericUpDown113.Visible
-                            page.NumericUpDown112.SelectedIndex = 285           'amount 6
+                            page.NumericUpDown112.SelectedIndex = 284           'amount 6
                             revealed = page.NumericUpDown113.Visible
                             arrow = page.Arrow112.Visible
                             color = page.NumericUpDown113.BackColor
@@ -25,7 +27,7 @@ Public Class PreSetBetsTests
         Assert.True(revealed)
         Assert.True(arrow)
         Assert.Equal(Drawing.Color.GreenYellow, color)
-        Assert.Equal("285", Module1_General.PreSetStrategy(112))
+        Assert.Equal("284", Module1_General.PreSetStrategy(112))
         Assert.Equal("Loss", Module1_General.PrimaryProgression)
         Assert.Equal("StartBet", Module1_General.AfterWinLoss)
         Assert.Equal("Yes", Module1_General.ResetSimulation)
@@ -39,6 +41,31 @@ Public Class PreSetBetsTests
         Assert.Equal(40.0, Module1_General.LOSSLIMITINCR)
         Assert.Equal(10.0, Module1_General.INCRGOAL)
         Assert.Equal(100.0, Module1_General.BALANCE)
+    End Sub
+
+    <Fact>
+    Public Sub ResetGivesThePageAsItFirstOpens()
+        Dim main = MainWindow()
+        Dim opened As New Dictionary(Of String, String), reset As New Dictionary(Of String, String), revealed As Boolean
+        Answer("Form6", Sub(f)
+                            Dim page = DirectCast(f, Form6)
+                            For Each c As Control In page.Controls
+                                If TypeOf c Is DomainUpDown Then opened(c.Name) = c.Text
+                            Next
+                            page.NumericUpDown111.UpButton()                   'from "To Start" to 1
+                            page.NumericUpDown112.SelectedIndex = 280
+                            page.ButtonReset.PerformClick()
+                            For Each c As Control In page.Controls
+                                If TypeOf c Is DomainUpDown Then reset(c.Name) = c.Text
+                            Next
+                            revealed = page.NumericUpDown114.Visible Or page.NumericUpDown103.Visible
+                            page.ButtonCancel.PerformClick()
+                        End Sub)
+        main.PreSetWagersMenu.PerformClick()
+        Assert.Equal("1", opened("NumericUpDown101"))
+        Assert.Equal(89, opened.Values.Where(Function(t) t = "To Start").Count())
+        Assert.Equal(opened, reset)
+        Assert.False(revealed)
     End Sub
 
     <Fact>

@@ -73,7 +73,7 @@ Public Class RunTests
     Public Sub TypedNumberToRunIsRun()
         Dim main = MainWindow()
         main.TrackBar1.Value = 10
-        ' Typed as a user types: the box re-formats "3" to itself, and then "5" is typed.
+        ' Typed: the box takes "3" in and re-formats it to itself, so Mono leaves the "5" typed next unmarked.
         main.NumericUpDown2.Text = "3"
         main.Button1.PerformClick()
         main.NumericUpDown2.Text = "5"
@@ -189,7 +189,7 @@ Public Class RunTests
         Dim main = MainWindow()
         Dim page = MyProject.Forms.Form6
         page.NumericUpDown111.SelectedIndex = 280
-        page.NumericUpDown112.SelectedIndex = 0
+        page.NumericUpDown112.SelectedIndex = 290
         page.NumericUpDown102.SelectedIndex = 285
         For Each key In {101, 102, 111, 112}
             Module1_General.PreSetStrategyVis(key) = "True"
