@@ -1,8 +1,8 @@
 Partial Module Module1_General
     Private ReadOnly UpCards() As String = {"D2", "D3", "D4", "D5", "D6", "D7", "D8", "D9", "DT", "DA"}
     Private ReadOnly PairRows() As String = {"P22", "P33", "P44", "P55", "P66", "P77", "P88", "P99", "PTT", "PAA"}
-    ' Rows whose forbidden double or surrender stands instead of hitting: soft 18, 19 and hard 17.
-    Private ReadOnly StandRows() As String = {"PA7", "PA8", "PS18", "PS19", "SPA7", "SPA8", "SpPS18", "SpPS19", "P17", "PH17", "SP17", "SpPH17"}
+    ' Rows whose forbidden double stands instead of hitting: soft 18 and 19.
+    Private ReadOnly StandRows() As String = {"PA7", "PA8", "PS18", "PS19", "SPA7", "SPA8", "SpPS18", "SpPS19"}
 
     Private Function Cell(name As String) As String
         Return GetType(Module1_General).GetField(name).GetValue(Nothing)
@@ -54,11 +54,28 @@ Partial Module Module1_General
         Next
     End Sub
 
-    ''' <summary>A letter that the rules forbid in these rows becomes H, or S on soft 18, 19 and hard 17.</summary>
+    ''' <summary>
+    ''' A letter that the rules forbid in these rows changes. A D becomes H, or S on soft 18 and 19.
+    ''' An R becomes the row's letter against the next lower up-card that is not R (A looks at T),
+    ''' the play the chart gives without surrender; H where there is none.
+    ''' </summary>
     Private Sub Forbid(letter As String, rows As String)
         For Each row In rows.Split(" "c)
-            For Each up In UpCards
-                If Cell(row & up) = letter Then SetCell(row & up, If(Array.IndexOf(StandRows, row) >= 0, "S", "H"))
+            For c = 0 To 9
+                If Cell(row & UpCards(c)) = letter Then
+                    Dim play As String = "H"
+                    If letter = "R" Then
+                        For lower = c - 1 To 0 Step -1
+                            If Cell(row & UpCards(lower)) <> "R" Then
+                                play = Cell(row & UpCards(lower))
+                                Exit For
+                            End If
+                        Next
+                    ElseIf Array.IndexOf(StandRows, row) >= 0 Then
+                        play = "S"
+                    End If
+                    SetCell(row & UpCards(c), play)
+                End If
             Next
         Next
     End Sub

@@ -65,9 +65,11 @@ Public Class ChartTests
     End Sub
 
     <Fact>
-    Public Sub WithoutSurrenderTheSurrendersHitOrStand()
+    Public Sub WithoutSurrenderTheSurrendersPlayAsTheChartWithoutSurrender()
         MyProject.Forms.Form2.RadioButton7.Checked = True
         LoadChart("4Deck-DS17-Peek-EarlySurr.txt")
+        Assert.Equal("P", Module1_General.P88DT)
+        Assert.Equal("P", Module1_General.P88DA)
         Assert.Equal("H", Module1_General.P16DT)
         Assert.Equal("S", Module1_General.P17DA)
         Assert.Equal("H", Module1_General.SP16DT)
