@@ -3,25 +3,13 @@ Imports Blackjack_Simulation2.My
 
 ' The basic-strategy charts: the files, the cells the strategy subs read, and the rules on them.
 Public Class ChartTests
-    Implements IDisposable
 
-    Private Shared Sub LoadChart(file As String)
-        Dim lines = System.IO.File.ReadAllLines(file)
-        For i = 0 To 1109
-            ChartGrid.SetStrategy(i, lines(i))
-        Next
-        For i = 1110 To 1143 : Module1_General.PlayStrategy(i) = "-" : Next
-        Module1_General.SETplayOPTIONSperRULES()
-        Module1_General.PLAYstrategyTOarray()
-        Module1_General.SETplaySTRATEGYperRULES()
-    End Sub
-
-    Public Sub New()
-        LoadChart("4Deck-DS17-Peek-EarlySurr.txt")
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        MyProject.Forms.Form2 = Nothing
+    ' The program started anew with the game rules set, then File > Set Basic Strategy > OK.
+    Private Shared Sub SetBasicStrategy(rule As Action(Of Form2))
+        Dim main = MainWindow()
+        rule(MyProject.Forms.Form2)
+        Answer("Form11", Sub(f) DirectCast(f, Form11).Button1.PerformClick())
+        main.SetBasicStrategyMenu.PerformClick()
     End Sub
 
     <Fact>
@@ -36,19 +24,8 @@ Public Class ChartTests
     End Sub
 
     <Fact>
-    Public Sub DefaultChartGivesBasicStrategy()
-        Assert.Equal("R", Module1_General.P16DT)
-        Assert.Equal("P", Module1_General.P88D8)
-        Assert.Equal("D", Module1_General.PA7D3)
-        Assert.Equal("S", Module1_General.P12D4)
-        Assert.Equal("D", Module1_General.SP11D6)
-        Assert.Equal("H", Module1_General.SpPH11D6)   'no double after a hit by default
-    End Sub
-
-    <Fact>
     Public Sub ForbiddenSoftDoubleStands()
-        MyProject.Forms.Form2.CheckBox7.Checked = True
-        LoadChart("4Deck-DS17-Peek-EarlySurr.txt")
+        SetBasicStrategy(Sub(rules) rules.CheckBox7.Checked = True)
         Assert.Equal("S", Module1_General.PA7D3)
         Assert.Equal("H", Module1_General.PA2D5)
         Assert.Equal("D", Module1_General.PlayStrategy(150 + 3))
@@ -56,8 +33,7 @@ Public Class ChartTests
 
     <Fact>
     Public Sub WithoutSplitsAPairPlaysItsTotal()
-        MyProject.Forms.Form2.RadioButton8.Checked = True
-        LoadChart("4Deck-DS17-Peek-EarlySurr.txt")
+        SetBasicStrategy(Sub(rules) rules.RadioButton8.Checked = True)
         Assert.Equal("H", Module1_General.P88D8)
         Assert.Equal("S", Module1_General.P88D2)
         Assert.Equal("H", Module1_General.PAAD5)
@@ -66,8 +42,7 @@ Public Class ChartTests
 
     <Fact>
     Public Sub WithoutSurrenderTheSurrendersPlayAsTheChartWithoutSurrender()
-        MyProject.Forms.Form2.RadioButton7.Checked = True
-        LoadChart("4Deck-DS17-Peek-EarlySurr.txt")
+        SetBasicStrategy(Sub(rules) rules.RadioButton7.Checked = True)
         Assert.Equal("P", Module1_General.P88DT)
         Assert.Equal("P", Module1_General.P88DA)
         Assert.Equal("H", Module1_General.P16DT)

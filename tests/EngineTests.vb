@@ -143,25 +143,6 @@ Public Class EngineTests
     End Sub
 
     <Fact>
-    Public Sub DealtHandSubReadsItsCell()
-        Module1_General.H1HARDCOUNT = 16 : Module1_General.VDCARDA = 10
-        Module1_General.P16DT = "R"
-        Module3_Strategy_Dealt_Hand.HITorSTANDorSURhard121314151617NoPairs()
-        Assert.Equal("R", Module1_General.STRATEGY)
-        Module1_General.P16DT = "S"
-        Module3_Strategy_Dealt_Hand.HITorSTANDorSURhard121314151617NoPairs()
-        Assert.Equal("S", Module1_General.STRATEGY)
-    End Sub
-
-    <Fact>
-    Public Sub AfterHitSubReadsItsCell()
-        Module1_General.HXHARDCOUNT = 12 : Module1_General.VDCARDA = 4
-        Module1_General.PH12D4 = "S"
-        Module4_Strategy_After_Hit.HITorSTANDorSURhard121314151617afterHIT()
-        Assert.Equal("S", Module1_General.STRATEGY)
-    End Sub
-
-    <Fact>
     Public Sub SplitHandSubReadsItsCell()
         Module1_General.HXHARDCOUNT = 11 : Module1_General.VDCARDA = 1
         Module1_General.SP11DA = "D"

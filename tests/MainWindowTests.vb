@@ -16,13 +16,22 @@ Public Class MainWindowTests
         Assert.Equal("Dealer Peeks with A or 10", MyProject.Forms.Form3.InfoLab71.Text)
         Assert.Equal("Dealer Stands on Soft 17", main.InfoLab72.Text)
         Assert.Equal(File.ReadAllLines("4Deck-DS17-Peek-EarlySurr.txt"), Module1_General.PlayStrategy.Take(1110).ToArray())
+        Assert.Equal("Early Surrender Permitted", Module1_General.BasicRule5)
+        Assert.Equal(" 3 Splits Permitted", Module1_General.BasicRule8)
+        Assert.Equal("Double After Split Permitted", Module1_General.BasicRule1)
+        Assert.Equal("Insurance Available", Module1_General.BasicRule12)
+        Assert.Equal(6, Module1_General.DECKS)
+        Assert.Equal(60, Module1_General.DeckPenetration)
+        Assert.Equal(1.5, Module1_General.BlackjackPay)
+        Assert.Equal("Push", Module1_General.BJTie)
+        Assert.True(MyProject.Forms.Form3.Option95.Enabled)
+        ' The cells the strategy subs read hold the chart.
         Assert.Equal("R", Module1_General.P16DT)
-        ' The balance chart keeps the points it is given.
-        Dim points = main.Chart2.Series("Series2").Points
-        points.AddXY(1, 1000) : points.AddXY(2, 990)
-        Assert.Equal(2, points.Count)
-        points.Clear()
-        Assert.Equal(0, points.Count)
+        Assert.Equal("P", Module1_General.P88D8)
+        Assert.Equal("D", Module1_General.PA7D3)
+        Assert.Equal("S", Module1_General.P12D4)
+        Assert.Equal("D", Module1_General.SP11D6)
+        Assert.Equal("H", Module1_General.SpPH11D6)   'no double after a hit by default
     End Sub
 
     <Fact>

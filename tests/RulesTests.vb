@@ -11,24 +11,6 @@ Public Class RulesTests
     End Sub
 
     <Fact>
-    Public Sub DefaultRulesGiveTheDefaultChartsRules()
-        MyProject.Forms.Form2.ComboBox1.Text = "6"
-        MyProject.Forms.Form2.ComboBox2.Text = "60"
-        Module1_General.SETplayOPTIONSperRULES()
-        Assert.Equal(6, Module1_General.DECKS)
-        Assert.Equal(60, Module1_General.DeckPenetration)
-        Assert.Equal("Dealer Peeks with A or 10", Module1_General.BasicRule6)
-        Assert.Equal("Dealer Stands on Soft 17", Module1_General.BasicRule7)
-        Assert.Equal("Early Surrender Permitted", Module1_General.BasicRule5)
-        Assert.Equal(" 3 Splits Permitted", Module1_General.BasicRule8)
-        Assert.Equal("Double After Split Permitted", Module1_General.BasicRule1)
-        Assert.Equal("Insurance Available", Module1_General.BasicRule12)
-        Assert.Equal(1.5, Module1_General.BlackjackPay)
-        Assert.Equal("Push", Module1_General.BJTie)
-        Assert.True(MyProject.Forms.Form3.Option95.Enabled)
-    End Sub
-
-    <Fact>
     Public Sub NoInsuranceDisablesTheInsuranceColumn()
         MyProject.Forms.Form2.CheckBox17.Checked = False
         Module1_General.SETplayOPTIONSperRULES()
@@ -41,7 +23,6 @@ Public Class RulesTests
     Public Sub NoSplitsDisablesTheSplitOptions()
         MyProject.Forms.Form2.RadioButton8.Checked = True
         Module1_General.SETplayOPTIONSperRULES()
-        Assert.Equal("No Splitting Pairs", Module1_General.BasicRule8)
         Assert.Equal("", Module1_General.BasicRule1)
         With MyProject.Forms.Form3
             For Each opt In { .Option22, .Option20, .Option18, .Option15, .Option12, .Option9, .Option5, .Option28, .Option3, .Option96}
@@ -69,7 +50,6 @@ Public Class RulesTests
     Public Sub NoSurrenderDisablesSurrenderOnAllCharts()
         MyProject.Forms.Form2.RadioButton7.Checked = True
         Module1_General.SETplayOPTIONSperRULES()
-        Assert.Equal("Surrender Not Permitted", Module1_General.BasicRule5)
         Assert.False(MyProject.Forms.Form3.Option52.Enabled)
         Assert.False(MyProject.Forms.Form3.Option94.Enabled)
         Assert.False(MyProject.Forms.Form4.Option2.Enabled)

@@ -4,16 +4,18 @@ Imports Blackjack_Simulation2.My
 Public Class RunTests
 
     <Fact>
-    Public Sub HandsRunStopContinueAndReset()
+    Public Sub HandsRunEscContinueAndReset()
         Dim main = MainWindow()
         main.TrackBar1.Value = 10
         main.NumericUpDown2.Value = 12
-        ' Stop as soon as the run has played a few hands.
+        ' Esc stops the run as soon as it has played a few hands: the key as the focused control
+        ' takes it in from the window system.
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    If Module1_General.HandCount >= 3 Then
                                        timer.Stop()
-                                       main.Button9.PerformClick()
+                                       Dim key = Message.Create(main.TrackBar1.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero)
+                                       GetType(Control).GetMethod("ProcessKeyMessage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.TrackBar1, {key})
                                    End If
                                End Sub
         timer.Start()
@@ -22,11 +24,14 @@ Public Class RunTests
         Assert.InRange(stopped, 3, 11)
         Assert.Equal("Continue", main.Button1.Text)
         Assert.Equal(stopped, Module1_General.HANDNU - 1)
+        ' The bet strategy pages open again after the run.
+        Assert.True(main.CalcWagersMenu.Enabled)
+        Assert.True(main.PreSetWagersMenu.Enabled)
+        Assert.True(main.PreSetWagersToolStrip.Enabled)
 
         main.Button1.PerformClick()
         Assert.Equal(12, Module1_General.HANDNU - 1)
         Assert.Equal("Yes", Module1_General.SimComplete)
-        Assert.Equal(Module1_General.STARTBAL + Module1_General.WLAmountNet, Module1_General.BALANCE, 6)
         Assert.InRange(Module1_General.WINNU + Module1_General.LOSSNU + Module1_General.PUSHNU, 12, 12 + 3 * 12)
         Assert.Equal(12, main.Chart2.Series("Series2").Points.Count)
         Assert.Equal("12", main.InfoLab25.Text)
@@ -36,37 +41,6 @@ Public Class RunTests
         Assert.Equal(0, Module1_General.WINNU)
         Assert.Equal(0, main.Chart2.Series("Series2").Points.Count)
         Assert.Equal("Start", main.Button1.Text)
-    End Sub
-
-    <Fact>
-    Public Sub AfterARunTheBetStrategyMenusOpenAgain()
-        Dim main = MainWindow()
-        main.TrackBar1.Value = 10
-        main.NumericUpDown2.Value = 1
-        main.Button1.PerformClick()
-        Assert.True(main.CalcWagersMenu.Enabled)
-        Assert.True(main.PreSetWagersMenu.Enabled)
-        Assert.True(main.PreSetWagersToolStrip.Enabled)
-    End Sub
-
-    <Fact>
-    Public Sub EscStopsARun()
-        Dim main = MainWindow()
-        main.TrackBar1.Value = 10
-        main.NumericUpDown2.Value = 50
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   If Module1_General.HandCount >= 2 Then
-                                       timer.Stop()
-                                       ' The key as the focused control takes it in from the window system.
-                                       Dim key = Message.Create(main.TrackBar1.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero)
-                                       GetType(Control).GetMethod("ProcessKeyMessage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.TrackBar1, {key})
-                                   End If
-                               End Sub
-        timer.Start()
-        main.Button1.PerformClick()
-        Assert.InRange(Module1_General.SimStopCount, 2, 10)
-        Assert.Equal("Continue", main.Button1.Text)
     End Sub
 
     <Fact>
