@@ -9,32 +9,47 @@ Module ChartGrid
 
     Friend Class Row
         Public Caption As String, Start As Integer, Letters As String
-        Public Options As New Dictionary(Of String, Control)
+        ' The letters that the rules can forbid, each with the Option control they disable for it.
+        Public OptionLetters As String = "", OptionControls(2) As Control
     End Class
 
     ''' <summary>A row: its caption, first PlayStrategy index, letters ("" for a row shown only) and
     ''' pairs of a letter and the Option control that the rules disable for it.</summary>
-    Friend Function ChartRow(caption As String, start As Integer, letters As String, ParamArray options() As Object) As Row
-        Dim r As New Row With {.Caption = caption, .Start = start, .Letters = letters}
+    Friend Function CHARTrow(ByVal caption As String, ByVal start As Integer, ByVal letters As String, ByVal ParamArray options() As Object) As Row
+        Dim r As New Row
+        r.Caption = caption
+        r.Start = start
+        r.Letters = letters
         For i = 0 To options.Length - 1 Step 2
-            r.Options(options(i)) = options(i + 1)
+            r.OptionLetters = r.OptionLetters & options(i)
+            r.OptionControls(i \ 2) = options(i + 1)
         Next
         Return r
     End Function
 
-    Friend Sub BuildChart(form As Form, rows() As Row)
+    ''' <summary>A label of the grid, centred or (for a row's caption) on the right.</summary>
+    Private Function GRIDlabel(ByVal text As String, ByVal x As Integer, ByVal y As Integer, ByVal width As Integer, ByVal height As Integer, ByVal align As ContentAlignment) As Label
+        Dim lab As New Label
+        lab.Text = text
+        lab.Location = New Point(x, y)
+        lab.Size = New Size(width, height)
+        lab.TextAlign = align
+        Return lab
+    End Function
+
+    Friend Sub BUILDchart(ByVal form As Form, ByVal rows() As Row)
         Dim upCards() As String = {"2", "3", "4", "5", "6", "7", "8", "9", "T", "A"}
         For c = 0 To 9
-            form.Controls.Add(New Label With {.Text = upCards(c), .Location = New Point(CellLeft + CellWidth * c, CellTop - 14),
-                .Size = New Size(CellWidth - 2, 13), .TextAlign = ContentAlignment.MiddleCenter})
+            form.Controls.Add(GRIDlabel(upCards(c), CellLeft + CellWidth * c, CellTop - 14, CellWidth - 2, 13, ContentAlignment.MiddleCenter))
         Next
         For i = 0 To rows.Length - 1
             Dim y = CellTop + RowHeight * i
-            form.Controls.Add(New Label With {.Text = rows(i).Caption, .Location = New Point(4, y), .Size = New Size(CellLeft - 8, RowHeight - 1),
-                .TextAlign = ContentAlignment.MiddleRight})
+            form.Controls.Add(GRIDlabel(rows(i).Caption, 4, y, CellLeft - 8, RowHeight - 1, ContentAlignment.MiddleRight))
             For c = 0 To 9
-                Dim cell As New Label With {.Name = "Cell" & (rows(i).Start + c), .Tag = rows(i), .Location = New Point(CellLeft + CellWidth * c, y),
-                    .Size = New Size(CellWidth - 2, RowHeight - 1), .BorderStyle = BorderStyle.FixedSingle, .TextAlign = ContentAlignment.MiddleCenter}
+                Dim cell = GRIDlabel("", CellLeft + CellWidth * c, y, CellWidth - 2, RowHeight - 1, ContentAlignment.MiddleCenter)
+                cell.Name = "Cell" & (rows(i).Start + c)
+                cell.Tag = rows(i)
+                cell.BorderStyle = BorderStyle.FixedSingle
                 If rows(i).Letters <> "" Then AddHandler cell.Click, AddressOf Cell_Click
                 form.Controls.Add(cell)
             Next
@@ -42,7 +57,7 @@ Module ChartGrid
     End Sub
 
     ''' <summary>Shows every cell of the form with its letter on its colour.</summary>
-    Friend Sub FillChart(form As Form)
+    Friend Sub FILLchart(ByVal form As Form)
         For Each cell As Control In form.Controls
             If cell.Name.StartsWith("Cell") Then
                 cell.Text = PlayStrategy(CInt(cell.Name.Substring(4)))
@@ -51,21 +66,27 @@ Module ChartGrid
         Next
     End Sub
 
-    Friend Sub SetStrategy(index As Integer, letter As String)
+    Friend Sub SETstrategy(ByVal index As Integer, ByVal letter As String)
         PlayStrategy(index) = letter
         ColorCode = letter
         STRATEGYcolorCODE()
         StrategyColor(index) = ColorChange
     End Sub
 
-    Private Sub Cell_Click(sender As Object, e As EventArgs)
+    Private Sub Cell_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim cell = DirectCast(sender, Label), r = DirectCast(cell.Tag, Row)
         Dim index = CInt(cell.Name.Substring(4))
-        Dim k = r.Letters.IndexOf(If(PlayStrategy(index), "?"))
+        Dim current As String = PlayStrategy(index)
+        If current Is Nothing Then current = "?"
+        Dim k = r.Letters.IndexOf(current)
         For n = 1 To r.Letters.Length
             Dim letter = r.Letters((k + n + r.Letters.Length) Mod r.Letters.Length)
-            If Not r.Options.ContainsKey(letter) OrElse r.Options(letter).Enabled Then
-                SetStrategy(index, letter)
+            ' A letter whose Option control the rules disable is skipped.
+            Dim allowed As Boolean = True
+            Dim o = r.OptionLetters.IndexOf(letter)
+            If o >= 0 Then allowed = r.OptionControls(o).Enabled
+            If allowed Then
+                SETstrategy(index, letter)
                 Exit For
             End If
         Next

@@ -6,45 +6,70 @@ Partial Public Class Form14
 
     ''' <summary>One hand of the player (the dealt hand or a split hand), or the dealer's.</summary>
     Private Class Hand
-        Public Cards As New List(Of Integer), Names As New List(Of String), Images As New List(Of Image)
+        ' CardCount cards: at most 21, as 21 aces make 21.
+        Public Cards(21) As Integer, Names(21) As String, Images(21) As Image, CardCount As Integer
         Public Bet, Net As Double
         Public Doubled, Surrendered, Busted, SplitHand As Boolean
         Public Decision As String = ""
 
+        Sub ADDcard(ByVal value As Integer, ByVal name As String, ByVal picture As Image)
+            Cards(CardCount) = value
+            Names(CardCount) = name
+            Images(CardCount) = picture
+            CardCount = CardCount + 1
+        End Sub
+
         Function Low() As Integer
-            Return Cards.Sum()
+            Dim sum As Integer = 0
+            For c = 0 To CardCount - 1
+                sum = sum + Cards(c)
+            Next
+            Return sum
         End Function
 
         ''' <summary>The total with the first ace counted 11, as the decision subs take it.</summary>
         Function High() As Integer
-            Return If(Cards.Contains(1), Low() + 10, Low())
+            For c = 0 To CardCount - 1
+                If Cards(c) = 1 Then Return Low() + 10
+            Next
+            Return Low()
         End Function
 
         Function Total() As Integer
-            Return If(High() <= 21, High(), Low())
+            If High() <= 21 Then Return High()
+            Return Low()
         End Function
 
         Function Blackjack() As Boolean
-            Return Not SplitHand AndAlso Cards.Count = 2 AndAlso High() = 21
+            Return Not SplitHand And CardCount = 2 And High() = 21
         End Function
     End Class
 
     Private ReadOnly Ranks() As String = {"A", "2", "3", "4", "5", "6", "7", "8", "9", "10", "J", "Q", "K"}
     Private ReadOnly Suits() As String = {"♣", "♠", "♦", "♥"}
-    Private Hands As New List(Of Hand), Dealer As New Hand
+    ' The dealt hand and its split hands, HandsCount of them (at most 1 + 3 splits).
+    Private Hands(3) As Hand, HandsCount As Integer, Dealer As New Hand
     Private ShoeShuffled As Boolean
     Private ReferenceBalance, Insurance As Double
 
     Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton1.CheckedChanged
         ' Simulations run without cards, and the stop conditions under Panel10 show.
-        HandStepThru = If(RadioButton1.Checked, "No", "Yes")
+        If RadioButton1.Checked Then
+            HandStepThru = "No"
+        Else
+            HandStepThru = "Yes"
+        End If
         CardSimulation = HandStepThru
         Panel10.Visible = Not RadioButton1.Checked
         ResetSimulation = "Yes"
     End Sub
 
     Private Sub RadioButton3_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton3.CheckedChanged
-        BetStrategyToUse = If(RadioButton3.Checked, "Calculated", "Pre-Set")
+        If RadioButton3.Checked Then
+            BetStrategyToUse = "Calculated"
+        Else
+            BetStrategyToUse = "Pre-Set"
+        End If
         ResetSimulation = "Yes"
     End Sub
 
@@ -73,7 +98,7 @@ Partial Public Class Form14
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim reached As Integer
-        If Button1.Text <> "Continue" OrElse ResetSimulation = "Yes" Then
+        If Button1.Text <> "Continue" Or ResetSimulation = "Yes" Then
             RESETstatistics()
             SimulationCount = 0
             HandCount = 0
@@ -88,7 +113,11 @@ Partial Public Class Form14
         SimStop = "No"
         SimComplete = "No"
         BetStrategyUsing = BetStrategyToUse
-        CardSimulation = If(RadioButton1.Checked, "No", "Yes")
+        If RadioButton1.Checked Then
+            CardSimulation = "No"
+        Else
+            CardSimulation = "Yes"
+        End If
 
         ' The exact inverse of the stop routine.
         BetStrategyQuestion.Enabled = False
@@ -128,8 +157,10 @@ Partial Public Class Form14
         PresetPosition = 101
     End Sub
 
-    Private Function Counter() As Integer
-        Return If(RadioButton1.Checked, SimulationCount, HandCount)
+    ''' <summary>The count of the mode: simulations, or hands.</summary>
+    Private Function MODEcount() As Integer
+        If RadioButton1.Checked Then Return SimulationCount
+        Return HandCount
     End Function
 
     ''' <summary>
@@ -137,7 +168,7 @@ Partial Public Class Form14
     ''' window after every hand so Stop, Esc and closing work.
     ''' </summary>
     Private Sub RUNsimulation()
-        Do While SimStop = "No" AndAlso Counter() < SimulationLimit
+        Do While SimStop = "No" And MODEcount() < SimulationLimit
             If RadioButton1.Checked Then
                 ' One simulation: from the starting bankroll until a checked stop condition, or
                 ' until the balance can't cover the next bet.
@@ -150,9 +181,9 @@ Partial Public Class Form14
                     Application.DoEvents()
                     If IsDisposed Then Exit Sub
                     If SimStop = "Yes" Then Exit Do
-                    If (CheckBox2.Checked AndAlso LossLimitNumber > limits) OrElse (CheckBox3.Checked AndAlso BALANCE <= 0) OrElse
-                        (CheckBox4.Checked AndAlso bet <= MINBET) OrElse (CheckBox5.Checked AndAlso ProfitGoalNumber > goals) OrElse
-                        (CheckBox6.Checked AndAlso MAXBET > 0 AndAlso bet >= MAXBET) OrElse BETHAND1 > BALANCE Then Exit Do
+                    If (CheckBox2.Checked And LossLimitNumber > limits) Or (CheckBox3.Checked And BALANCE <= 0) Or
+                        (CheckBox4.Checked And bet <= MINBET) Or (CheckBox5.Checked And ProfitGoalNumber > goals) Or
+                        (CheckBox6.Checked And MAXBET > 0 And bet >= MAXBET) Or BETHAND1 > BALANCE Then Exit Do
                 Loop
                 If SimStop = "Yes" Then Exit Do
                 If BALANCE > STARTBAL Then BalGreaterBankrollCount += 1
@@ -170,8 +201,8 @@ Partial Public Class Form14
                     Application.DoEvents()
                     If IsDisposed Then Exit Sub
                     Threading.Thread.Sleep(5)
-                Loop While Date.Now < until AndAlso SimStop = "No"
-                If CheckBox3.Checked AndAlso BALANCE <= 0 AndAlso SimStop = "No" Then
+                Loop While Date.Now < until And SimStop = "No"
+                If CheckBox3.Checked And BALANCE <= 0 And SimStop = "No" Then
                     ' A depleted bankroll ends the run and Start stays off until CheckBox3 is cleared.
                     STOPsimulation()
                     Button1.Enabled = False
@@ -181,7 +212,7 @@ Partial Public Class Form14
         If SimStop = "No" Then
             SimComplete = "Yes"
             STOPsimulation()
-            If RadioButton2.Checked AndAlso CheckBox3.Checked AndAlso BALANCE <= 0 Then Button1.Enabled = False
+            If RadioButton2.Checked And CheckBox3.Checked And BALANCE <= 0 Then Button1.Enabled = False
         End If
         Button1.Text = "Continue"
         Button6.Enabled = True
@@ -191,29 +222,27 @@ Partial Public Class Form14
     End Sub
 
     ''' <summary>The next card from the shoe into a hand; a used-up shoe is shuffled again.</summary>
-    Private Sub Deal(h As Hand)
+    Private Sub DEALcard(ByVal h As Hand)
         If L + 1 >= DECKS * 52 Then
             CARDShuffle()
             L = -1
             ShoeShuffled = True
         End If
         CardDraw()
-        h.Cards.Add(VCARD)
-        h.Names.Add(Ranks(CARDNUM - 1) & Suits(CARDSUIT - 1))
-        h.Images.Add(CardName)
+        h.ADDcard(VCARD, Ranks(CARDNUM - 1) & Suits(CARDSUIT - 1), CardName)
     End Sub
 
     ''' <summary>
     ''' The play the chart gives for a hand's first two cards: the dealt-hand subs (Module3), or the
     ''' split-hand subs (Module5) for a split hand; a pair that may be split asks its pair row.
     ''' </summary>
-    Private Function FirstPlay(h As Hand) As String
+    Private Function FIRSTplay(ByVal h As Hand) As String
         Dim a = h.Cards(0), b = h.Cards(1), lo = h.Low(), hi = h.High()
         VH1CARD1 = a : VH1CARD2 = b
         H1LOCOUNT = lo : H1HICOUNT = hi : H1HARDCOUNT = lo
         HXLOCOUNT = lo : HXHICOUNT = hi : HXHARDCOUNT = lo
-        Dim canSplit = Hands.Count <= MaxNumberSplits AndAlso (a <> 1 OrElse Not h.SplitHand OrElse ResplitAces = "Yes")
-        If a = b AndAlso (canSplit OrElse Not h.SplitHand) Then
+        Dim canSplit = HandsCount <= MaxNumberSplits And (a <> 1 Or Not h.SplitHand Or ResplitAces = "Yes")
+        If a = b And (canSplit Or Not h.SplitHand) Then
             Select Case a
                 Case 1 : SPLITorHITAces()
                 Case 2, 3, 4 : HITorSPLITorSURorDDpairs234()
@@ -221,12 +250,12 @@ Partial Public Class Form14
                 Case 6, 7, 8 : HITorSTANDorSPLITorSURpairs678()
                 Case Else : STANDorSPLIT99TT()
             End Select
-            If STRATEGY = "P" AndAlso canSplit Then Return "P"
-            If Not h.SplitHand AndAlso STRATEGY <> "P" Then Return STRATEGY
+            If STRATEGY = "P" And canSplit Then Return "P"
+            If Not h.SplitHand And STRATEGY <> "P" Then Return STRATEGY
         End If
         STRATEGY = "S"
         If h.SplitHand Then
-            If hi <> lo AndAlso hi <= 21 Then
+            If hi <> lo And hi <= 21 Then
                 If hi = 12 Then HITorSTANDsoft12splithand() Else If hi <= 16 Then HITorDDsoft13141516splithand() Else If hi <= 19 Then HITorSTANDorDDsoft171819splithand()
             ElseIf lo <= 7 Then
                 HITorSURhard4567splithand()
@@ -235,7 +264,7 @@ Partial Public Class Form14
             ElseIf lo <= 17 Then
                 HITorSTANDorSURhard121314151617splithand()
             End If
-        ElseIf hi <> lo AndAlso hi <= 21 Then
+        ElseIf hi <> lo And hi <= 21 Then
             If hi = 12 Then STRATEGY = "H" Else If hi <= 16 Then HITorDDsoft13141516() Else If hi <= 19 Then HITorSTANDorDDsoft171819()
         ElseIf lo = 4 Then
             STRATEGY = "H"
@@ -249,28 +278,40 @@ Partial Public Class Form14
         Return STRATEGY
     End Function
 
-    ''' <summary>Plays one hand to its end: split, double, surrender, stand, or hit until the decider stops.</summary>
-    Private Sub PlayHand(h As Hand)
-        If h.SplitHand AndAlso h.Cards(0) = 1 AndAlso DrawToSplitAces = "No" AndAlso Not (h.Cards(1) = 1 AndAlso FirstPlay(h) = "P") Then
-            h.Decision = "STAND"     ' a split ace takes one card, unless it is split again
-            Return
+    ''' <summary>Plays hand i to its end: split, double, surrender, stand, or hit until the decider stops.</summary>
+    Private Sub PLAYhand(ByVal i As Integer)
+        Dim h = Hands(i)
+        If h.SplitHand And h.Cards(0) = 1 And DrawToSplitAces = "No" Then
+            ' A split ace takes one card, unless it is split again.
+            Dim splitAgain As Boolean = False
+            If h.Cards(1) = 1 Then splitAgain = FIRSTplay(h) = "P"
+            If Not splitAgain Then
+                h.Decision = "STAND"
+                Return
+            End If
         End If
-        Select Case FirstPlay(h)
+        Select Case FIRSTplay(h)
             Case "P"
                 SPLITNU += 1
-                Dim other As New Hand With {.Bet = h.Bet, .SplitHand = True}
-                other.Cards.Add(h.Cards(1)) : other.Names.Add(h.Names(1)) : other.Images.Add(h.Images(1))
-                h.Cards.RemoveAt(1) : h.Names.RemoveAt(1) : h.Images.RemoveAt(1)
+                Dim other As New Hand
+                other.Bet = h.Bet
+                other.SplitHand = True
+                other.ADDcard(h.Cards(1), h.Names(1), h.Images(1))
+                h.CardCount = 1
                 h.SplitHand = True
-                Hands.Insert(Hands.IndexOf(h) + 1, other)
-                Deal(h)
-                Deal(other)
-                PlayHand(h)
+                For k = HandsCount - 1 To i + 1 Step -1
+                    Hands(k + 1) = Hands(k)
+                Next
+                Hands(i + 1) = other
+                HandsCount = HandsCount + 1
+                DEALcard(h)
+                DEALcard(other)
+                PLAYhand(i)
                 Return
             Case "D"
                 h.Bet *= 2
                 h.Doubled = True
-                Deal(h)
+                DEALcard(h)
                 h.Decision = "DOUBLE"
                 Return
             Case "R"
@@ -282,17 +323,17 @@ Partial Public Class Form14
                 Return
         End Select
         Do
-            Deal(h)
+            DEALcard(h)
             HXLOCOUNT = h.Low() : HXHICOUNT = h.High()
             If HXLOCOUNT = HXHICOUNT Then HXHARDCOUNT = HXLOCOUNT
-            VHXCARD5 = If(h.Cards.Count >= 5, h.Cards(4), 0)
-            VHXCARD6 = If(h.Cards.Count >= 6, h.Cards(5), 0)
+            If h.CardCount >= 5 Then VHXCARD5 = h.Cards(4) Else VHXCARD5 = 0
+            If h.CardCount >= 6 Then VHXCARD6 = h.Cards(5) Else VHXCARD6 = 0
             If h.SplitHand Then SPLIThandPLAYERdrawDECIDEafterHIT() Else PLAYERdrawDECIDEafterHIT()
             h.Decision = DECISION
             If DECISION = "DOUBLE" Then
                 h.Bet *= 2
                 h.Doubled = True
-                Deal(h)
+                DEALcard(h)
             End If
             h.Surrendered = DECISION = "SURRENDER"
         Loop While DECISION = "HIT"
@@ -304,71 +345,91 @@ Partial Public Class Form14
     ''' </summary>
     Sub PLAYround()
         ' A new shuffle when the shoe is used to DeckPenetration %.
-        If Not ShoeShuffled AndAlso L + 1 >= DECKS * 52 * DeckPenetration / 100 Then
+        If Not ShoeShuffled And L + 1 >= DECKS * 52 * DeckPenetration / 100 Then
             CARDShuffle()
             L = -1
             ShoeShuffled = True
         End If
-        Label36.Visible = ShoeShuffled AndAlso CardSimulation = "Yes"
+        Label36.Visible = ShoeShuffled And CardSimulation = "Yes"
         ShoeShuffled = False
         Dim bet = BETHAND1
-        Hands = New List(Of Hand) From {New Hand With {.Bet = bet}}
+        Hands(0) = New Hand
+        Hands(0).Bet = bet
+        HandsCount = 1
         Dealer = New Hand
-        Deal(Hands(0)) : Deal(Dealer) : Deal(Hands(0)) : Deal(Dealer)
+        DEALcard(Hands(0)) : DEALcard(Dealer) : DEALcard(Hands(0)) : DEALcard(Dealer)
         VDCARDA = Dealer.Cards(0)
-        Dim first = Hands(0), dealerBJ = Dealer.Cards.Count = 2 AndAlso Dealer.High() = 21
-        Dim opening = FirstPlay(first)     'also sets the cards and counts INSURANCEbet reads
+        Dim first = Hands(0), dealerBJ = Dealer.Blackjack()
+        Dim opening = FIRSTplay(first)     'also sets the cards and counts INSURANCEbet reads
         Insurance = 0
-        If VDCARDA = 1 AndAlso InsuranceAvail = "Yes" AndAlso Not first.Blackjack() Then
+        If VDCARDA = 1 And InsuranceAvail = "Yes" And Not first.Blackjack() Then
             INSURANCEbet()
             If InsurStrategy = "Yes" Then Insurance = bet / 2
         End If
-        Dim peek = (DealerPeek = "WithAor10" AndAlso (VDCARDA = 1 OrElse VDCARDA = 10)) OrElse (DealerPeek = "WithAonly" AndAlso VDCARDA = 1)
-        Dim early = Surrender = "Yes" AndAlso SurrenderEarly = "Yes" AndAlso Not first.Blackjack() AndAlso opening = "R"
+        Dim peek = (DealerPeek = "WithAor10" And (VDCARDA = 1 Or VDCARDA = 10)) Or (DealerPeek = "WithAonly" And VDCARDA = 1)
+        Dim early = Surrender = "Yes" And SurrenderEarly = "Yes" And Not first.Blackjack() And opening = "R"
         If early Then
             first.Surrendered = True
             first.Decision = "SURRENDER"
         End If
-        If Not (peek AndAlso dealerBJ) AndAlso Not first.Blackjack() AndAlso Not early Then
+        If Not (peek And dealerBJ) And Not first.Blackjack() And Not early Then
             Dim i = 0
-            Do While i < Hands.Count
-                If Hands(i).Decision = "" Then PlayHand(Hands(i))
+            Do While i < HandsCount
+                If Hands(i).Decision = "" Then PLAYhand(i)
                 i += 1
             Loop
         End If
-        For Each h In Hands
-            h.Busted = h.Low() > 21
-        Next
         ' The dealer draws while a hand waits to be settled against the dealer's total.
-        If Not dealerBJ AndAlso Hands.Exists(Function(h) Not h.Busted AndAlso Not h.Surrendered AndAlso Not h.Blackjack()) Then
+        Dim waiting As Boolean = False
+        For n = 0 To HandsCount - 1
+            Hands(n).Busted = Hands(n).Low() > 21
+            If Not Hands(n).Busted And Not Hands(n).Surrendered And Not Hands(n).Blackjack() Then waiting = True
+        Next
+        If Not dealerBJ And waiting Then
             Do
                 DCOUNT1 = Dealer.Low() : DCOUNT2 = Dealer.High()
                 DEALERdrawDECISION()
-                If ResultDealer = "DRAW" Then Deal(Dealer)
+                If ResultDealer = "DRAW" Then DEALcard(Dealer)
             Loop While ResultDealer = "DRAW"
         Else
-            ResultDealer = If(dealerBJ, "BLACKJACK", "STAND")
+            If dealerBJ Then ResultDealer = "BLACKJACK" Else ResultDealer = "STAND"
             DCOUNT = Dealer.Total()
         End If
 
         ' Settlement of each hand.
-        Dim net As Double = If(dealerBJ, 2 * Insurance, -Insurance)
-        For Each h In Hands
+        Dim net As Double
+        If dealerBJ Then net = 2 * Insurance Else net = -Insurance
+        For n = 0 To HandsCount - 1
+            Dim h = Hands(n)
             If h.Surrendered Then
                 h.Net = -h.Bet / 2
             ElseIf h.Blackjack() Then
-                h.Net = If(Not dealerBJ, h.Bet * BlackjackPay, If(BJTie = "PlayerWin", h.Bet * BlackjackPay, If(BJTie = "PlayerLoss", -h.Bet, 0)))
+                If Not dealerBJ Or BJTie = "PlayerWin" Then
+                    h.Net = h.Bet * BlackjackPay
+                ElseIf BJTie = "PlayerLoss" Then
+                    h.Net = -h.Bet
+                Else
+                    h.Net = 0
+                End If
             ElseIf dealerBJ Then
                 ' Without a peek the original bet is lost, or every bet on the full no-peek rule.
-                h.Net = If(DealerPeek = "NoneLoseAllBetsOnBL", -h.Bet, If(h Is first, -bet, 0))
+                If DealerPeek = "NoneLoseAllBetsOnBL" Then
+                    h.Net = -h.Bet
+                ElseIf h Is first Then
+                    h.Net = -bet
+                Else
+                    h.Net = 0
+                End If
             ElseIf h.Busted Then
                 h.Net = -h.Bet
-            ElseIf ResultDealer = "BUST" OrElse h.Total() > DCOUNT Then
+            ElseIf ResultDealer = "BUST" Or h.Total() > DCOUNT Then
                 h.Net = h.Bet
             ElseIf h.Total() < DCOUNT Then
                 h.Net = -h.Bet
+            ElseIf TiesLost = "Yes" Then
+                h.Net = -h.Bet
             Else
-                h.Net = If(TiesLost = "Yes", -h.Bet, 0)
+                h.Net = 0
             End If
             net += h.Net
             BetTotal += h.Bet
@@ -389,10 +450,10 @@ Partial Public Class Form14
         If first.Blackjack() Then PlayerBJNumber += 1
         If dealerBJ Then DealerBJNumber += 1
         If ResultDealer = "BUST" Then DealerBustNumber += 1
-        PlayerBJRun = If(first.Blackjack(), PlayerBJRun + 1, 0)
-        DealerBJRun = If(dealerBJ, DealerBJRun + 1, 0)
-        DealerBustRun = If(ResultDealer = "BUST", DealerBustRun + 1, 0)
-        DealtHandBustRun = If(first.Busted, DealtHandBustRun + 1, 0)
+        If first.Blackjack() Then PlayerBJRun += 1 Else PlayerBJRun = 0
+        If dealerBJ Then DealerBJRun += 1 Else DealerBJRun = 0
+        If ResultDealer = "BUST" Then DealerBustRun += 1 Else DealerBustRun = 0
+        If first.Busted Then DealtHandBustRun += 1 Else DealtHandBustRun = 0
         If net > 0 Then
             Gains += 1 : GainRun += 1 : LossRun = 0
         ElseIf net < 0 Then
@@ -403,12 +464,12 @@ Partial Public Class Form14
         DealerBustRunMax = Math.Max(DealerBustRunMax, DealerBustRun) : DealtHandBustRunMax = Math.Max(DealtHandBustRunMax, DealtHandBustRun)
         Dim settled = WINNU + LOSSNU + PUSHNU
         WINPERCENT = 100 * WINNU / settled
-        DOUBLEWINPERCENT = If(DOUBLENU = 0, 0, 100 * DOUBLEWINNU / DOUBLENU)
+        If DOUBLENU = 0 Then DOUBLEWINPERCENT = 0 Else DOUBLEWINPERCENT = 100 * DOUBLEWINNU / DOUBLENU
         PLAYERBUSTPERCENT = 100 * PlayerBustNumber / settled
         DEALERBUSTPERCENT = 100 * DealerBustNumber / (HANDNU - 1)
         SURRENDERPERCENT = 100 * SurrenderNumber / settled
         InfoLab86.Text = Format(net, "###0.00")
-        InfoLab86.ForeColor = If(net < 0, Color.Red, Color.Black)
+        If net < 0 Then InfoLab86.ForeColor = Color.Red Else InfoLab86.ForeColor = Color.Black
         Chart2.Series("Series2").Points.AddXY(HANDNU - 1, BALANCE)
         NEXTbet(net)
     End Sub
@@ -420,27 +481,35 @@ Partial Public Class Form14
     Sub NEXTbet(net As Double)
         Dim bet = BETHAND1
         Dim limitReached = BALANCE <= ReferenceBalance - LOSSLIMITINCR, goalReached = BALANCE >= ReferenceBalance + INCRGOAL
-        If limitReached OrElse goalReached Then
+        If limitReached Or goalReached Then
             If limitReached Then LossLimitNumber += 1 Else ProfitGoalNumber += 1
-            InfoLab66.Text = If(limitReached, "Loss limit reached", "")
-            InfoLab64.Text = If(goalReached, "Profit goal reached", "")
+            If limitReached Then InfoLab66.Text = "Loss limit reached" Else InfoLab66.Text = ""
+            If goalReached Then InfoLab64.Text = "Profit goal reached" Else InfoLab64.Text = ""
             ReferenceBalance = BALANCE
-            bet = If(limitReached, AfterLossLimitBet, AfterWinGoalBet)
+            If limitReached Then bet = AfterLossLimitBet Else bet = AfterWinGoalBet
             PresetPosition = 101
         ElseIf BetStrategyUsing = "Pre-Set" Then
             If net <> 0 Then PresetPosition = NEXTstep(PresetPosition, (net < 0) = (PrimaryProgression = "Loss"))
             bet = Val(Form6.Controls.Find("NumericUpDown" & PresetPosition, False)(0).Text)
         ElseIf net <> 0 Then
-            Dim lossSide = net < 0
-            Dim byBet = If(lossSide, Form13.RadioButton6.Checked, Form13.RadioButton8.Checked)
-            Dim base = If(byBet, bet, Math.Abs(net))
-            Dim mult = If(lossSide, LossPreWagerMult, WinPreWagerMult), add = If(lossSide, LossPreWagerAdd, WinPreWagerAdd)
-            If If(lossSide, LossStrategy, WinStrategy).Contains("-") Then add = -add
-            bet = If(mult = 0, add, base * mult + add)
+            ' After a loss the loss formula, after a gain the gain formula, on the previous bet
+            ' (RadioButton6, RadioButton8) or on the net result.
+            Dim byBet As Boolean, mult, add As Double, formula As String
+            If net < 0 Then
+                byBet = Form13.RadioButton6.Checked
+                mult = LossPreWagerMult : add = LossPreWagerAdd : formula = LossStrategy
+            Else
+                byBet = Form13.RadioButton8.Checked
+                mult = WinPreWagerMult : add = WinPreWagerAdd : formula = WinStrategy
+            End If
+            Dim base As Double = Math.Abs(net)
+            If byBet Then base = bet
+            If formula.Contains("-") Then add = -add
+            If mult = 0 Then bet = add Else bet = base * mult + add
             If RoundUp Then bet = Math.Ceiling(bet)
             If RoundDown Then bet = Math.Floor(bet)
-            If lossSide AndAlso LossLimitNotExceed Then bet = Math.Min(bet, BALANCE - (ReferenceBalance - LOSSLIMITINCR))
-            If Not lossSide AndAlso ProfitGoalNotExceed Then bet = Math.Min(bet, ReferenceBalance + INCRGOAL - BALANCE)
+            If net < 0 And LossLimitNotExceed Then bet = Math.Min(bet, BALANCE - (ReferenceBalance - LOSSLIMITINCR))
+            If net > 0 And ProfitGoalNotExceed Then bet = Math.Min(bet, ReferenceBalance + INCRGOAL - BALANCE)
         End If
         If BetStrategyUsing <> "Pre-Set" Then
             If bet < MINBET Then bet = NextBetLessThanMin
@@ -455,17 +524,17 @@ Partial Public Class Form14
     ''' ends at its last step, a step not shown or a step showing "To Start", which go back to 101.
     ''' </summary>
     Function NEXTstep(position As Integer, primary As Boolean) As Integer
-        Dim row = If(position < 110, position - 100, (position - 100) \ 10), col = If(position < 110, 0, position Mod 10)
-        Dim target As Integer
+        Dim row, col, target As Integer
+        Form6.STEPplace(position, row, col)
         If primary Then
             If col = 9 Then Return 101
             target = 100 + 10 * row + col + 1
-        ElseIf AfterWinLoss = "StartBet" OrElse row = 9 Then
+        ElseIf AfterWinLoss = "StartBet" Or row = 9 Then
             Return 101
         Else
             target = 101 + row
         End If
-        If PreSetStrategyVis(target) <> "True" OrElse Form6.Controls.Find("NumericUpDown" & target, False)(0).Text = "To Start" Then Return 101
+        If PreSetStrategyVis(target) <> "True" Or Form6.Controls.Find("NumericUpDown" & target, False)(0).Text = "To Start" Then Return 101
         Return target
     End Function
 
@@ -477,9 +546,9 @@ Partial Public Class Form14
         InfoLab11.Text = Format(BetTotal, "###0.00")
         InfoLab55.Text = Format(PUSHNU, "###0")
         InfoLab12.Text = Format(WLAmountNet, "###0.00")
-        InfoLab12.ForeColor = If(WLAmountNet < 0, Color.Red, Color.Black)
+        If WLAmountNet < 0 Then InfoLab12.ForeColor = Color.Red Else InfoLab12.ForeColor = Color.Black
         InfoLab52.Text = Format(BALANCE, "###0.00")
-        InfoLab52.ForeColor = If(BALANCE < STARTBAL, Color.Red, Color.Black)
+        If BALANCE < STARTBAL Then InfoLab52.ForeColor = Color.Red Else InfoLab52.ForeColor = Color.Black
         InfoLab1.Text = Format(BankRoll, "###0.00")
         InfoLab83.Text = Format(BETINITL, "###0")
         InfoLab84.Text = Format(MINBET, "###0")
@@ -516,9 +585,15 @@ Partial Public Class Form14
             New Label() {Label71, Label71, InfoLab8, Label2, PcardCntLab82, PcardCntLab81, Label30, InfoLab4, Label33, InfoLab15},
             New Label() {Label69, Label69, InfoLab9, Label7, PcardCntLab94, PcardCntLab93, Label31, InfoLab5, Label34, InfoLab16},
             New Label() {Label81, Label81, InfoLab10, Label8, DcardCntLab51, DcardCntLab58, Label26, Label26, Label26, InfoLab17}}
-        For n = 0 To Math.Min(Hands.Count, 4)
-            Dim h = If(n = Math.Min(Hands.Count, 4), Dealer, Hands(n)), k = If(h Is Dealer, 4, n)
-            For c = 0 To Math.Min(h.Cards.Count, 9) - 1
+        For n = 0 To HandsCount
+            ' The player's hands, then the dealer's in the last row of labels.
+            Dim h As Hand, k As Integer
+            If n = HandsCount Then
+                h = Dealer : k = 4
+            Else
+                h = Hands(n) : k = n
+            End If
+            For c = 0 To Math.Min(h.CardCount, 9) - 1
                 cards(k)(c).Text = h.Names(c)
                 cards(k)(c).Image = h.Images(c)
                 cards(k)(c).Visible = True
@@ -529,17 +604,23 @@ Partial Public Class Form14
             others(k)(4).Text = h.Low()
             others(k)(5).Text = h.High()
             If h Is Dealer Then
-                InfoLab10.Text = If(Dealer.Cards.Count = 2 AndAlso Dealer.High() = 21, "Dealer Blackjack", "")
-                InfoLab17.Text = If(ResultDealer = "BUST", "BUST", Dealer.Total().ToString)
+                If Dealer.Blackjack() Then InfoLab10.Text = "Dealer Blackjack" Else InfoLab10.Text = ""
+                If ResultDealer = "BUST" Then InfoLab17.Text = "BUST" Else InfoLab17.Text = Dealer.Total().ToString
                 Label46.Visible = Insurance > 0
                 InfoLab92.Visible = Label46.Visible
                 Label45.Visible = Label46.Visible
                 InfoLab93.Visible = Label46.Visible
                 InfoLab92.Text = Format(Insurance, "###0.00")
-                InfoLab93.Text = Format(If(Dealer.Blackjack(), 2 * Insurance, -Insurance), "###0.00")
+                If Dealer.Blackjack() Then InfoLab93.Text = Format(2 * Insurance, "###0.00") Else InfoLab93.Text = Format(-Insurance, "###0.00")
             Else
                 others(k)(2).Text = Format(h.Bet, "###0.00")
-                others(k)(7).Text = If(h.Blackjack(), "BLACKJACK", If(h.Busted, "BUST", h.Decision))
+                If h.Blackjack() Then
+                    others(k)(7).Text = "BLACKJACK"
+                ElseIf h.Busted Then
+                    others(k)(7).Text = "BUST"
+                Else
+                    others(k)(7).Text = h.Decision
+                End If
                 others(k)(9).Text = Format(h.Net, "###0.00")
             End If
         Next

@@ -4,7 +4,16 @@
 ''' </summary>
 Partial Public Class Form6
 
-    Private Sub ShowControl(name As String)
+    ''' <summary>The row and column of step key: 10r is the head of row r (column 0), 1rc column c.</summary>
+    Friend Sub STEPplace(ByVal key As Integer, ByRef row As Integer, ByRef col As Integer)
+        If key < 110 Then
+            row = key - 100 : col = 0
+        Else
+            row = (key - 100) \ 10 : col = key Mod 10
+        End If
+    End Sub
+
+    Private Sub SHOWcontrol(ByVal name As String)
         Dim found = Controls.Find(name, True)
         If found.Length > 0 Then found(0).Visible = True
     End Sub
@@ -30,11 +39,11 @@ Partial Public Class Form6
             NumericUpDown187.SelectedItemChanged, NumericUpDown188.SelectedItemChanged, NumericUpDown189.SelectedItemChanged, NumericUpDown191.SelectedItemChanged, NumericUpDown192.SelectedItemChanged, NumericUpDown193.SelectedItemChanged, _
             NumericUpDown194.SelectedItemChanged, NumericUpDown195.SelectedItemChanged, NumericUpDown196.SelectedItemChanged, NumericUpDown197.SelectedItemChanged, NumericUpDown198.SelectedItemChanged, NumericUpDown199.SelectedItemChanged
         Dim stepBox = DirectCast(sender, DomainUpDown)
-        If stepBox.Text = "To Start" OrElse Not stepBox.Visible Then Exit Sub
-        Dim key = CInt(stepBox.Name.Substring(13))
-        Dim row = If(key < 110, key - 100, (key - 100) \ 10), col = If(key < 110, 0, key Mod 10)
-        If col < 9 Then ShowControl("NumericUpDown" & (100 + 10 * row + col + 1))
-        If col = 0 AndAlso row < 9 Then ShowControl("NumericUpDown" & (101 + row))
+        If stepBox.Text = "To Start" Or Not stepBox.Visible Then Exit Sub
+        Dim key = CInt(stepBox.Name.Substring(13)), row, col As Integer
+        STEPplace(key, row, col)
+        If col < 9 Then SHOWcontrol("NumericUpDown" & (100 + 10 * row + col + 1))
+        If col = 0 And row < 9 Then SHOWcontrol("NumericUpDown" & (101 + row))
     End Sub
 
     ''' <summary>
@@ -60,22 +69,23 @@ Partial Public Class Form6
             NumericUpDown191.VisibleChanged, NumericUpDown192.VisibleChanged, NumericUpDown193.VisibleChanged, NumericUpDown194.VisibleChanged, NumericUpDown195.VisibleChanged, NumericUpDown196.VisibleChanged, _
             NumericUpDown197.VisibleChanged
         Dim stepBox = DirectCast(sender, DomainUpDown)
-        If Form6VisibilityChanged = "No" AndAlso stepBox.Visible Then
-            Dim key = CInt(stepBox.Name.Substring(13))
-            Dim row = If(key < 110, key - 100, (key - 100) \ 10), col = If(key < 110, 0, key Mod 10)
+        If Form6VisibilityChanged = "No" And stepBox.Visible Then
+            Dim key = CInt(stepBox.Name.Substring(13)), row, col As Integer
+            STEPplace(key, row, col)
             stepBox.BackColor = Color.GreenYellow
             If col = 0 Then
-                ShowControl("ArrowLossDown" & (row - 1))
-                ShowControl("LineLossDown" & (row - 1))
+                SHOWcontrol("ArrowLossDown" & (row - 1))
+                SHOWcontrol("LineLossDown" & (row - 1))
             Else
-                Dim previous = If(col = 1, 100 + row, key - 1)
-                ShowControl("Arrow" & previous)
-                ShowControl("Line" & previous)
-                ShowControl("Line" & key)
-                ShowControl("ArrowUp" & key)
-                ShowControl("LineLoss" & row & "1" & col)
-                ShowControl("LineLossLeft" & row)
-                ShowControl("ArrowLossLeft" & row)
+                Dim previous = key - 1
+                If col = 1 Then previous = 100 + row
+                SHOWcontrol("Arrow" & previous)
+                SHOWcontrol("Line" & previous)
+                SHOWcontrol("Line" & key)
+                SHOWcontrol("ArrowUp" & key)
+                SHOWcontrol("LineLoss" & row & "1" & col)
+                SHOWcontrol("LineLossLeft" & row)
+                SHOWcontrol("ArrowLossLeft" & row)
                 Dim lossLine = Controls.Find("LineLoss" & row, True)(0)
                 lossLine.Visible = True
                 lossLine.Location = New Point(35, stepBox.Top + 30)

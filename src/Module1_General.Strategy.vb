@@ -4,53 +4,56 @@ Partial Module Module1_General
     ' Rows whose forbidden double stands instead of hitting: soft 18 and 19.
     Private ReadOnly StandRows() As String = {"PA7", "PA8", "PS18", "PS19", "SPA7", "SPA8", "SpPS18", "SpPS19"}
 
-    Private Function Cell(name As String) As String
+    Private Function CELLvalue(ByVal name As String) As String
         Return GetType(Module1_General).GetField(name).GetValue(Nothing)
     End Function
 
-    Private Sub SetCell(name As String, value As String)
+    Private Sub SETcell(ByVal name As String, ByVal value As String)
         GetType(Module1_General).GetField(name).SetValue(Nothing, value)
     End Sub
 
-    ''' <summary>
-    ''' Every chart row that the strategy subs read, with the PlayStrategy index of its 2 up-card
-    ''' (the chart file layout: dealt hand, after hit, split hand, split hand after hit).
-    ''' </summary>
-    Private Function CellRows() As Dictionary(Of String, Integer)
-        Dim rows As New Dictionary(Of String, Integer)
-        For t = 5 To 17 : rows("P" & t) = 10 * (t - 5) : Next
-        For t = 2 To 8 : rows("PA" & t) = 150 + 10 * (t - 2) : rows("SPA" & t) = 770 + 10 * (t - 2) : Next
-        For i = 0 To 9 : rows(PairRows(i)) = 240 + 10 * i : Next
-        For t = 6 To 17 : rows("PH" & t) = 340 + 10 * (t - 6) : rows("SpPH" & t) = 860 + 10 * (t - 6) : Next
-        For t = 13 To 19 : rows("PS" & t) = 500 + 10 * (t - 13) : rows("SpPS" & t) = 1020 + 10 * (t - 13) : Next
-        For t = 4 To 17 : rows("SP" & t) = 590 + 10 * (t - 4) : Next
-        rows("SPAA") = 760
-        Return rows
-    End Function
-
     ''' <summary>The 34 insurance cells, in the dealt chart's row order (PlayStrategy(1110 ... 1143)).</summary>
-    Private Function InsuranceCells() As List(Of String)
-        Dim cells As New List(Of String)
-        For t = 5 To 19 : cells.Add("IP" & t & "DA") : Next
-        For t = 2 To 9 : cells.Add("IPA" & t & "DA") : Next
-        cells.Add("IPATDA")
-        For Each p In PairRows : cells.Add("I" & p & "DA") : Next
+    Private Function INSURANCEcells() As String()
+        Dim cells(33) As String
+        For t = 5 To 19 : cells(t - 5) = "IP" & t & "DA" : Next
+        For t = 2 To 9 : cells(13 + t) = "IPA" & t & "DA" : Next
+        cells(23) = "IPATDA"
+        For i = 0 To 9 : cells(24 + i) = "I" & PairRows(i) & "DA" : Next
         Return cells
     End Function
 
+    ''' <summary>Copies one chart row, from PlayStrategy(start) (its 2 up-card) on, into its cells.</summary>
+    Private Sub COPYrow(ByVal row As String, ByVal start As Integer)
+        For c = 0 To 9
+            SETcell(row & UpCards(c), PlayStrategy(start + c))
+        Next
+    End Sub
+
     ''' <summary>
-    ''' Copies the chart in use, PlayStrategy, into the cell variables that the strategy subs read,
-    ''' and the 34 insurance codes into the IP cells.
+    ''' Copies the chart in use, PlayStrategy, into the cell variables that the strategy subs read
+    ''' (every row they read, by the chart file layout: dealt hand, after hit, split hand, split
+    ''' hand after hit), and the 34 insurance codes into the IP cells.
     ''' </summary>
     Sub PLAYstrategyTOarray()
-        For Each row In CellRows()
-            For c = 0 To 9
-                SetCell(row.Key & UpCards(c), PlayStrategy(row.Value + c))
-            Next
+        For t = 5 To 17 : COPYrow("P" & t, 10 * (t - 5)) : Next
+        For t = 2 To 8
+            COPYrow("PA" & t, 150 + 10 * (t - 2))
+            COPYrow("SPA" & t, 770 + 10 * (t - 2))
         Next
-        Dim insurance = InsuranceCells()
+        For i = 0 To 9 : COPYrow(PairRows(i), 240 + 10 * i) : Next
+        For t = 6 To 17
+            COPYrow("PH" & t, 340 + 10 * (t - 6))
+            COPYrow("SpPH" & t, 860 + 10 * (t - 6))
+        Next
+        For t = 13 To 19
+            COPYrow("PS" & t, 500 + 10 * (t - 13))
+            COPYrow("SpPS" & t, 1020 + 10 * (t - 13))
+        Next
+        For t = 4 To 17 : COPYrow("SP" & t, 590 + 10 * (t - 4)) : Next
+        COPYrow("SPAA", 760)
+        Dim insurance = INSURANCEcells()
         For k = 0 To 33
-            SetCell(insurance(k), PlayStrategy(1110 + k))
+            SETcell(insurance(k), PlayStrategy(1110 + k))
         Next
     End Sub
 
@@ -59,22 +62,22 @@ Partial Module Module1_General
     ''' An R becomes the row's letter against the next lower up-card that is not R (A looks at T),
     ''' the play the chart gives without surrender; H where there is none.
     ''' </summary>
-    Private Sub Forbid(letter As String, rows As String)
+    Private Sub FORBIDplay(ByVal letter As String, ByVal rows As String)
         For Each row In rows.Split(" "c)
             For c = 0 To 9
-                If Cell(row & UpCards(c)) = letter Then
+                If CELLvalue(row & UpCards(c)) = letter Then
                     Dim play As String = "H"
                     If letter = "R" Then
                         For lower = c - 1 To 0 Step -1
-                            If Cell(row & UpCards(lower)) <> "R" Then
-                                play = Cell(row & UpCards(lower))
+                            If CELLvalue(row & UpCards(lower)) <> "R" Then
+                                play = CELLvalue(row & UpCards(lower))
                                 Exit For
                             End If
                         Next
                     ElseIf Array.IndexOf(StandRows, row) >= 0 Then
                         play = "S"
                     End If
-                    SetCell(row & UpCards(c), play)
+                    SETcell(row & UpCards(c), play)
                 End If
             Next
         Next
@@ -86,7 +89,7 @@ Partial Module Module1_General
     ''' </summary>
     Sub SETplaySTRATEGYperRULES()
         If InsuranceAvail = "No" Then
-            For Each name In InsuranceCells() : SetCell(name, "-") : Next
+            For Each name In INSURANCEcells() : SETcell(name, "-") : Next
         End If
 
         ' Without splits a pair plays as the total of its two cards.
@@ -95,8 +98,12 @@ Partial Module Module1_General
             Dim noPair() As String = {"H", "", "", "", "", "", "", "", "S", "H"}
             For i = 0 To 9
                 For c = 0 To 9
-                    If Cell(PairRows(i) & UpCards(c)) = "P" Then
-                        SetCell(PairRows(i) & UpCards(c), If(sameTotal(i) < 0, noPair(i), PlayStrategy(sameTotal(i) + c)))
+                    If CELLvalue(PairRows(i) & UpCards(c)) = "P" Then
+                        If sameTotal(i) < 0 Then
+                            SETcell(PairRows(i) & UpCards(c), noPair(i))
+                        Else
+                            SETcell(PairRows(i) & UpCards(c), PlayStrategy(sameTotal(i) + c))
+                        End If
                     End If
                 Next
             Next
@@ -105,26 +112,26 @@ Partial Module Module1_General
         Const AfterHitHard = "PH6 PH7 PH8 PH12 PH13 PH14 PH15 PH16 PH17"
         Const SplitHard = "SP4 SP5 SP6 SP7 SP8 SP12 SP13 SP14 SP15 SP16 SP17"
         Const SplitAfterHitHard = "SpPH6 SpPH7 SpPH8 SpPH12 SpPH13 SpPH14 SpPH15 SpPH16 SpPH17"
-        If Surrender = "No" Then Forbid("R", "P5 P6 P7 P8 P12 P13 P14 P15 P16 P17 P22 P33 P44 P66 P77 P88 " & AfterHitHard & " " & SplitHard & " " & SplitAfterHitHard)
-        If SurrenderOnAny = "No" Then Forbid("R", AfterHitHard & " " & SplitAfterHitHard)
-        If SurrenderAfterSplit = "No" Then Forbid("R", SplitHard & " " & SplitAfterHitHard)
+        If Surrender = "No" Then FORBIDplay("R", "P5 P6 P7 P8 P12 P13 P14 P15 P16 P17 P22 P33 P44 P66 P77 P88 " & AfterHitHard & " " & SplitHard & " " & SplitAfterHitHard)
+        If SurrenderOnAny = "No" Then FORBIDplay("R", AfterHitHard & " " & SplitAfterHitHard)
+        If SurrenderAfterSplit = "No" Then FORBIDplay("R", SplitHard & " " & SplitAfterHitHard)
 
         ' Form3 tests the 10-11 rule first, the other charts the 9-11 rule, as their options do.
         If DblOnly1011 = "Yes" Then
-            Forbid("D", "P8 P9 P44")
+            FORBIDplay("D", "P8 P9 P44")
         ElseIf DblOnly91011 = "Yes" Then
-            Forbid("D", "P8 P44")
+            FORBIDplay("D", "P8 P44")
         End If
         If DblOnly91011 = "Yes" Then
-            Forbid("D", "PH8 SP8 SpPH8")
+            FORBIDplay("D", "PH8 SP8 SpPH8")
         ElseIf DblOnly1011 = "Yes" Then
-            Forbid("D", "PH8 PH9 SP8 SP9 SpPH8 SpPH9")
+            FORBIDplay("D", "PH8 PH9 SP8 SP9 SpPH8 SpPH9")
         End If
         Const AfterHitSoft = "PS13 PS14 PS15 PS16 PS17 PS18 PS19"
         Const SplitAfterHitSoft = "SpPS13 SpPS14 SpPS15 SpPS16 SpPS17 SpPS18 SpPS19"
         Const SplitSoft = "SPA2 SPA3 SPA4 SPA5 SPA6 SPA7 SPA8"
-        If DoubleOnSoft = "No" Then Forbid("D", "PA2 PA3 PA4 PA5 PA6 PA7 PA8 " & AfterHitSoft & " " & SplitSoft & " " & SplitAfterHitSoft)
-        If DoubleAfterDraw = "No" Then Forbid("D", "PH8 PH9 PH10 PH11 SpPH8 SpPH9 SpPH10 SpPH11 " & AfterHitSoft & " " & SplitAfterHitSoft)
-        If DoubleAfterSplit = "No" Then Forbid("D", "SP8 SP9 SP10 SP11 SpPH8 SpPH9 SpPH10 SpPH11 " & SplitSoft & " " & SplitAfterHitSoft)
+        If DoubleOnSoft = "No" Then FORBIDplay("D", "PA2 PA3 PA4 PA5 PA6 PA7 PA8 " & AfterHitSoft & " " & SplitSoft & " " & SplitAfterHitSoft)
+        If DoubleAfterDraw = "No" Then FORBIDplay("D", "PH8 PH9 PH10 PH11 SpPH8 SpPH9 SpPH10 SpPH11 " & AfterHitSoft & " " & SplitAfterHitSoft)
+        If DoubleAfterSplit = "No" Then FORBIDplay("D", "SP8 SP9 SP10 SP11 SpPH8 SpPH9 SpPH10 SpPH11 " & SplitSoft & " " & SplitAfterHitSoft)
     End Sub
 End Module
