@@ -13,7 +13,7 @@ Partial Public Class Form13
     ''' ArgumentOutOfRangeException.
     ''' </summary>
     Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCancel.Click
-        ResetSimulation = "No"
+        TAKEtypedNUMBERS(Me)
         ToSimulationFrom = "InSim"
         ToStrategyPageFirstTime = "No"
         NextFormLocation = Me.Location

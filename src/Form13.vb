@@ -209,7 +209,6 @@ Partial Public Class Form13
     ''' next visit.
     ''' </summary>
     Private Sub ButtonFinished_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonFinished.Click
-        TAKEtypedNUMBERS(Me)
         ResetSimulation = "Yes"
         ToSimulationFrom = "InSim"
         NextFormLocation = Me.Location
@@ -715,5 +714,10 @@ Partial Public Class Form13
 
     Private Sub Form13_ShownOnce(sender As Object, e As EventArgs) Handles Me.Shown
         shownOnce = True
+    End Sub
+
+    ''' <summary>Each number box takes the number it shows as it is left.</summary>
+    Private Sub NumericUpDowns_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDown1.LostFocus, NumericUpDown2.LostFocus, NumericUpDown3.LostFocus, NumericUpDown4.LostFocus, NumericUpDown5.LostFocus, NumericUpDown6.LostFocus, NumericUpDown7.LostFocus, NumericUpDown8.LostFocus, NumericUpDown9.LostFocus, NumericUpDown10.LostFocus, NumericUpDown12.LostFocus, NumericUpDown62.LostFocus, NumericUpDown7c.LostFocus, NumericUpDown10c.LostFocus, NumericUpDown11c.LostFocus
+        TAKEtypedNUMBERS(sender)
     End Sub
 End Class

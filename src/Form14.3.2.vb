@@ -534,6 +534,7 @@ YESpeek:
         BalGreaterBankrollCount = 0
         BalGreaterBankrollPercent = 0.0
         Button1.Text = "Start"
+        Button1.Enabled = True
         Button6.Enabled = False
         Chart2.Series("Series2").Points.Clear()
         Chart2.Hide()

@@ -83,6 +83,11 @@ Partial Public Class Form14
         Panel7.Visible = False
     End Sub
 
+    ''' <summary>NUMBER TO RUN takes the number it shows as it is left; Start takes it on Enter.</summary>
+    Private Sub NumericUpDown2_LostFocus(sender As Object, e As EventArgs) Handles NumericUpDown2.LostFocus
+        TAKEtypedNUMBERS(NumericUpDown2)
+    End Sub
+
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
         STOPsimulation()
     End Sub
@@ -203,7 +208,8 @@ Partial Public Class Form14
                     Threading.Thread.Sleep(5)
                 Loop While Date.Now < until And SimStop = "No"
                 If CheckBox3.Checked And BALANCE <= 0 And SimStop = "No" Then
-                    ' A depleted bankroll ends the run and Start stays off until CheckBox3 is cleared.
+                    ' A depleted bankroll ends the run and Start stays off until CheckBox3 is cleared
+                    ' or a reset restores the bankroll.
                     STOPsimulation()
                     Button1.Enabled = False
                 End If

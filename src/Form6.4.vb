@@ -11,8 +11,6 @@ Partial Public Class Form6
 
         ' These flags are plain strings, so the exact spelling and case must match wherever they
         ' are tested.
-        ResetSimulation = "No"
-
         ToSimulationFrom = "InSim"
 
         ' Closes both help panels so they are not still open when the form is shown again.
@@ -99,6 +97,7 @@ Partial Public Class Form6
         NumericUpDown7.Text = InPreSetStrategyBank
         NumericUpDown11.Text = InPreSetStrategyLossLimit
         NumericUpDown10.Text = InPreSetStrategyGoal
+        TAKEtypedNUMBERS(Me)
 
         ' Grid cell index = 100 + 10 * row + column, with row 0-9 and column 1-9. For example, row
         ' 3 column 4 is 134. Indices ending in 0 are never grid cells, so the grid uses 90 slots.

@@ -93,4 +93,9 @@ Partial Public Class Form6
             End If
         End If
     End Sub
+
+    ''' <summary>Each number box takes the number it shows as it is left.</summary>
+    Private Sub NumericUpDowns_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDown7.LostFocus, NumericUpDown10.LostFocus, NumericUpDown11.LostFocus
+        TAKEtypedNUMBERS(sender)
+    End Sub
 End Class

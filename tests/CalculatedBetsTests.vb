@@ -4,36 +4,48 @@ Imports Blackjack_Simulation2.My
 Public Class CalculatedBetsTests
 
     <Fact>
-    Public Sub MartingaleFinishedReachesTheRun()
+    Public Sub TypedEntriesCountInTheirOrderAndCancelKeepsThePendingReset()
         Dim main = MainWindow()
-        Dim lossMult, lossAdd, winMult, winAdd, start As Decimal
+        main.TrackBar1.Value = 10
+        main.NumericUpDown2.Value = 1
+        main.Button1.PerformClick()
+        Dim lossMult, lossAdd, winMult, winAdd As Decimal
         Answer("Form13", Sub(f)
                              Dim page = DirectCast(f, Form13)
                              page.RadioButton1.Checked = True
-                             ' Typed: the box takes "4" in and re-formats it to itself, so Mono leaves the "5" typed next unmarked.
-                             page.NumericUpDown9.Text = "4"
-                             page.NumericUpDown9.Text = "5"
+                             TypeInto(page.NumericUpDown9, "20")
+                             TypeInto(page.NumericUpDown8, "150")
+                             page.ButtonFinished.Focus()
+                             page.ButtonFinished.PerformClick()
+                         End Sub)
+        main.CalcWagersMenu.PerformClick()
+        ' Typed later: a start bet under the saved one, then a maximum under the saved start bet.
+        Answer("Form13", Sub(f)
+                             Dim page = DirectCast(f, Form13)
+                             TypeInto(page.NumericUpDown9, "5")
+                             TypeInto(page.NumericUpDown8, "8")
+                             page.ButtonFinished.Focus()
                              page.ButtonFinished.PerformClick()
                              lossMult = page.NumericUpDown12.Value : lossAdd = page.NumericUpDown5.Value
                              winMult = page.NumericUpDown4.Value : winAdd = page.NumericUpDown6.Value
-                             start = page.NumericUpDown9.Value
                          End Sub)
         main.CalcWagersMenu.PerformClick()
-        Assert.Equal({2D, 0D, 0D, 5D, 5D}, {lossMult, lossAdd, winMult, winAdd, start})
-        Assert.Equal("Yes", Module1_General.ResetSimulation)
+        Assert.Equal({2D, 0D, 0D, 5D}, {lossMult, lossAdd, winMult, winAdd})
         Assert.True(Module1_General.Martingale)
         Assert.True(main.Label57.Enabled)
         Assert.True(main.Enabled)
 
-        ' The main window's reset reads the page into the values the run uses.
-        Answer("Form11", Sub(f) DirectCast(f, Form11).Button1.PerformClick())
-        main.SetBasicStrategyMenu.PerformClick()
-        Assert.Equal(start, CDec(Module1_General.BETINITL))
+        ' A Cancel after the Finished leaves its reset pending: Continue starts from the new bets.
+        Answer("Form13", Sub(f) DirectCast(f, Form13).ButtonCancel.PerformClick())
+        main.CalcWagersToolStrip.PerformClick()
+        main.Button1.PerformClick()
+        Assert.Equal(5.0, Module1_General.BETINITL)
+        Assert.Equal(8.0, Module1_General.MAXBET)
         Assert.Equal("BETxA+B", Module1_General.LossStrategy)
         Assert.Equal(2.0, Module1_General.LossPreWagerMult)
         Assert.Equal(0.0, Module1_General.WinPreWagerMult)
         Assert.Equal(5.0, Module1_General.WinPreWagerAdd)
-        Assert.Equal(CDbl(MyProject.Forms.Form13.NumericUpDown7c.Value), Module1_General.BALANCE)
+        Assert.Equal(CDbl(MyProject.Forms.Form13.NumericUpDown7c.Value), Module1_General.STARTBAL)
     End Sub
 
     <Fact>
@@ -47,14 +59,15 @@ Public Class CalculatedBetsTests
                              paroli = page.RadioButton2.Checked
                              page.RadioButton2.Checked = Not paroli
                              page.NumericUpDown9.Value = maximum + 100           'pushes the maximum up
-                             page.NumericUpDown7c.Value = bankroll + 100
+                             ' Typed and still in the box, as when Esc presses Cancel.
+                             page.NumericUpDown7c.Controls(1).Text = CStr(bankroll + 100)
                              page.ButtonCancel.PerformClick()
                          End Sub)
         main.CalcWagersToolStrip.PerformClick()
         Assert.Equal(bankroll, MyProject.Forms.Form13.NumericUpDown7c.Value)
+        Assert.Equal(CStr(bankroll), MyProject.Forms.Form13.NumericUpDown7c.Text)
         Assert.Equal(maximum, MyProject.Forms.Form13.NumericUpDown8.Value)
         Assert.Equal(paroli, MyProject.Forms.Form13.RadioButton2.Checked)
-        Assert.Equal("No", Module1_General.ResetSimulation)
         Assert.True(main.Enabled)
     End Sub
 

@@ -16,6 +16,15 @@ Friend Module Dialogs
         timer.Start()
     End Sub
 
+    ''' <summary>
+    ''' Types a number into a box as a keyboard does: the box gets the focus and its text box the
+    ''' text, which Mono takes in only when it has marked the change as the user's.
+    ''' </summary>
+    Sub TypeInto(box As NumericUpDown, text As String)
+        box.Focus()
+        box.Controls(1).Text = text
+    End Sub
+
     ''' <summary>The program started anew, as it starts: Form1 shows Form14 with the default rules.</summary>
     Function MainWindow() As Form14
         With Blackjack_Simulation2.My.MyProject.Forms

@@ -19,7 +19,12 @@ Public Class PreSetBetsTests
                             color = page.NumericUpDown113.BackColor
                             page.RadioButton3.Checked = True
                             page.RadioButton1.Checked = True
-                            page.NumericUpDown11.Value = 40
+                            ' The loss limit typed, then emptied; the goal typed, then 0.
+                            TypeInto(page.NumericUpDown11, "40")
+                            TypeInto(page.NumericUpDown10, "30")
+                            TypeInto(page.NumericUpDown11, "")
+                            TypeInto(page.NumericUpDown10, "0")
+                            page.ButtonFinished.Focus()
                             page.ButtonFinished.PerformClick()
                         End Sub)
         main.PreSetWagersMenu.PerformClick()
@@ -39,7 +44,7 @@ Public Class PreSetBetsTests
         main.SetBasicStrategyMenu.PerformClick()
         Assert.Equal(1.0, Module1_General.BETINITL)
         Assert.Equal(40.0, Module1_General.LOSSLIMITINCR)
-        Assert.Equal(10.0, Module1_General.INCRGOAL)
+        Assert.Equal(1.0, Module1_General.INCRGOAL)
         Assert.Equal(100.0, Module1_General.BALANCE)
     End Sub
 
@@ -72,6 +77,7 @@ Public Class PreSetBetsTests
     Public Sub CancelRestoresTheSteps()
         Dim main = MainWindow()
         Dim before As Integer
+        main.RadioButton4.Checked = True                                'a reset pending
         Answer("Form6", Sub(f)
                             Dim page = DirectCast(f, Form6)
                             before = page.NumericUpDown111.SelectedIndex
@@ -82,7 +88,7 @@ Public Class PreSetBetsTests
         main.PreSetWagersToolStrip.PerformClick()
         Assert.Equal(before, MyProject.Forms.Form6.NumericUpDown111.SelectedIndex)
         Assert.Equal(Module1_General.InPrimaryProgression, Module1_General.PrimaryProgression)
-        Assert.Equal("No", Module1_General.ResetSimulation)
+        Assert.Equal("Yes", Module1_General.ResetSimulation)
         Assert.True(main.Enabled)
     End Sub
 End Class

@@ -57,19 +57,25 @@ Public Class RunTests
     End Sub
 
     <Fact>
-    Public Sub ClearingBankrollDepletedGivesStartBackAfterADepletedStop()
+    Public Sub ResetOrClearingBankrollDepletedGivesStartBackAfterADepletedStop()
         Dim main = MainWindow()
         main.TrackBar1.Value = 10
         main.CheckBox3.Checked = True
-        main.NumericUpDown2.Value = 1
-        main.Button1.PerformClick()
-        ' From here every bet is far more than the balance holds.
-        Module1_General.MAXBET = 0
-        Module1_General.NextBetGreaterThanMax = 1000000
-        main.NumericUpDown2.Value = 3
-        main.Button1.PerformClick()
+        Deplete(main)
+        Assert.False(main.Button1.Enabled)
+        main.Button6.PerformClick()
+        Assert.True(main.Button1.Enabled)
+        Deplete(main)
         main.CheckBox3.Checked = False
         Assert.True(main.Button1.Enabled)
+    End Sub
+
+    ''' <summary>A hand from the start, then one more on a balance far below 0.</summary>
+    Private Sub Deplete(main As Form14)
+        main.NumericUpDown2.Value = 1
+        main.Button1.PerformClick()
+        Module1_General.BALANCE = -1000000
+        main.Button1.PerformClick()
     End Sub
 
     <Fact>
