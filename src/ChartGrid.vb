@@ -20,7 +20,7 @@ Module ChartGrid
         r.Caption = caption
         r.Start = start
         r.Letters = letters
-        For i = 0 To options.Length - 1 Step 2
+        For i As Integer = 0 To options.Length - 1 Step 2
             r.OptionLetters = r.OptionLetters & options(i)
             r.OptionControls(i \ 2) = options(i + 1)
         Next
@@ -39,14 +39,14 @@ Module ChartGrid
 
     Friend Sub BUILDchart(ByVal form As Form, ByVal rows() As Row)
         Dim upCards() As String = {"2", "3", "4", "5", "6", "7", "8", "9", "T", "A"}
-        For c = 0 To 9
+        For c As Integer = 0 To 9
             form.Controls.Add(GRIDlabel(upCards(c), CellLeft + CellWidth * c, CellTop - 14, CellWidth - 2, 13, ContentAlignment.MiddleCenter))
         Next
-        For i = 0 To rows.Length - 1
-            Dim y = CellTop + RowHeight * i
+        For i As Integer = 0 To rows.Length - 1
+            Dim y As Integer = CellTop + RowHeight * i
             form.Controls.Add(GRIDlabel(rows(i).Caption, 4, y, CellLeft - 8, RowHeight - 1, ContentAlignment.MiddleRight))
-            For c = 0 To 9
-                Dim cell = GRIDlabel("", CellLeft + CellWidth * c, y, CellWidth - 2, RowHeight - 1, ContentAlignment.MiddleCenter)
+            For c As Integer = 0 To 9
+                Dim cell As Label = GRIDlabel("", CellLeft + CellWidth * c, y, CellWidth - 2, RowHeight - 1, ContentAlignment.MiddleCenter)
                 cell.Name = "Cell" & (rows(i).Start + c)
                 cell.Tag = rows(i)
                 cell.BorderStyle = BorderStyle.FixedSingle
@@ -74,16 +74,16 @@ Module ChartGrid
     End Sub
 
     Private Sub Cell_Click(ByVal sender As Object, ByVal e As EventArgs)
-        Dim cell = DirectCast(sender, Label), r = DirectCast(cell.Tag, Row)
-        Dim index = CInt(cell.Name.Substring(4))
+        Dim cell As Label = CType(sender, Label), r As Row = CType(cell.Tag, Row)
+        Dim index As Integer = CInt(cell.Name.Substring(4))
         Dim current As String = PlayStrategy(index)
         If current Is Nothing Then current = "?"
-        Dim k = r.Letters.IndexOf(current)
-        For n = 1 To r.Letters.Length
-            Dim letter = r.Letters((k + n + r.Letters.Length) Mod r.Letters.Length)
+        Dim k As Integer = r.Letters.IndexOf(current)
+        For n As Integer = 1 To r.Letters.Length
+            Dim letter As Char = r.Letters((k + n + r.Letters.Length) Mod r.Letters.Length)
             ' A letter whose Option control the rules disable is skipped.
             Dim allowed As Boolean = True
-            Dim o = r.OptionLetters.IndexOf(letter)
+            Dim o As Integer = r.OptionLetters.IndexOf(letter)
             If o >= 0 Then allowed = r.OptionControls(o).Enabled
             If allowed Then
                 SETstrategy(index, letter)

@@ -14,7 +14,7 @@ Public Class Form1
 
     Private Sub Form1_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Me.Hide()
-        Dim screen = System.Windows.Forms.Screen.PrimaryScreen.WorkingArea
+        Dim screen As Rectangle = System.Windows.Forms.Screen.PrimaryScreen.WorkingArea
         NextFormLocation = New Point(Math.Max(0, (screen.Width - 980) \ 2), Math.Max(0, (screen.Height - 708) \ 2))
         Form14.Show()
     End Sub

@@ -9,7 +9,7 @@ Public Class Form11
     End Sub
 
     Private Sub Button_Click(sender As Object, e As EventArgs) Handles Button1.Click, Button2.Click, Button3.Click
-        MessageResponse = DirectCast(sender, Button).Text
+        MessageResponse = CType(sender, Button).Text
         Me.Close()
     End Sub
 End Class

@@ -21,7 +21,7 @@ Partial Public Class Form14
 
         Function Low() As Integer
             Dim sum As Integer = 0
-            For c = 0 To CardCount - 1
+            For c As Integer = 0 To CardCount - 1
                 sum = sum + Cards(c)
             Next
             Return sum
@@ -29,7 +29,7 @@ Partial Public Class Form14
 
         ''' <summary>The total with the first ace counted 11, as the decision subs take it.</summary>
         Function High() As Integer
-            For c = 0 To CardCount - 1
+            For c As Integer = 0 To CardCount - 1
                 If Cards(c) = 1 Then Return Low() + 10
             Next
             Return Low()
@@ -178,9 +178,9 @@ Partial Public Class Form14
                 ' One simulation: from the starting bankroll until a checked stop condition, or
                 ' until the balance can't cover the next bet.
                 NEWbankroll()
-                Dim limits = LossLimitNumber, goals = ProfitGoalNumber
+                Dim limits As Integer = LossLimitNumber, goals As Integer = ProfitGoalNumber
                 Do
-                    Dim bet = BETHAND1
+                    Dim bet As Double = BETHAND1
                     PLAYround()
                     SHOWstatistics()
                     Application.DoEvents()
@@ -191,17 +191,17 @@ Partial Public Class Form14
                         (CheckBox6.Checked And MAXBET > 0 And bet >= MAXBET) Or BETHAND1 > BALANCE Then Exit Do
                 Loop
                 If SimStop = "Yes" Then Exit Do
-                If BALANCE > STARTBAL Then BalGreaterBankrollCount += 1
-                SimulationCount += 1
+                If BALANCE > STARTBAL Then BalGreaterBankrollCount = BalGreaterBankrollCount + 1
+                SimulationCount = SimulationCount + 1
                 BalGreaterBankrollPercent = 100 * BalGreaterBankrollCount / SimulationCount
             Else
                 CLEARcardsANDdata()
                 PLAYround()
                 SHOWhands()
                 SHOWstatistics()
-                HandCount += 1
+                HandCount = HandCount + 1
                 ' The delay between hands: TrackBar1 10 to 70, in hundredths of a second.
-                Dim until = Date.Now.AddMilliseconds(10 * TrackBar1.Value)
+                Dim until As Date = Date.Now.AddMilliseconds(10 * TrackBar1.Value)
                 Do
                     Application.DoEvents()
                     If IsDisposed Then Exit Sub
@@ -243,11 +243,11 @@ Partial Public Class Form14
     ''' split-hand subs (Module5) for a split hand; a pair that may be split asks its pair row.
     ''' </summary>
     Private Function FIRSTplay(ByVal h As Hand) As String
-        Dim a = h.Cards(0), b = h.Cards(1), lo = h.Low(), hi = h.High()
+        Dim a As Integer = h.Cards(0), b As Integer = h.Cards(1), lo As Integer = h.Low(), hi As Integer = h.High()
         VH1CARD1 = a : VH1CARD2 = b
         H1LOCOUNT = lo : H1HICOUNT = hi : H1HARDCOUNT = lo
         HXLOCOUNT = lo : HXHICOUNT = hi : HXHARDCOUNT = lo
-        Dim canSplit = HandsCount <= MaxNumberSplits And (a <> 1 Or Not h.SplitHand Or ResplitAces = "Yes")
+        Dim canSplit As Boolean = HandsCount <= MaxNumberSplits And (a <> 1 Or Not h.SplitHand Or ResplitAces = "Yes")
         If a = b And (canSplit Or Not h.SplitHand) Then
             Select Case a
                 Case 1 : SPLITorHITAces()
@@ -286,7 +286,7 @@ Partial Public Class Form14
 
     ''' <summary>Plays hand i to its end: split, double, surrender, stand, or hit until the decider stops.</summary>
     Private Sub PLAYhand(ByVal i As Integer)
-        Dim h = Hands(i)
+        Dim h As Hand = Hands(i)
         If h.SplitHand And h.Cards(0) = 1 And DrawToSplitAces = "No" Then
             ' A split ace takes one card, unless it is split again.
             Dim splitAgain As Boolean = False
@@ -298,14 +298,14 @@ Partial Public Class Form14
         End If
         Select Case FIRSTplay(h)
             Case "P"
-                SPLITNU += 1
+                SPLITNU = SPLITNU + 1
                 Dim other As New Hand
                 other.Bet = h.Bet
                 other.SplitHand = True
                 other.ADDcard(h.Cards(1), h.Names(1), h.Images(1))
                 h.CardCount = 1
                 h.SplitHand = True
-                For k = HandsCount - 1 To i + 1 Step -1
+                For k As Integer = HandsCount - 1 To i + 1 Step -1
                     Hands(k + 1) = Hands(k)
                 Next
                 Hands(i + 1) = other
@@ -315,7 +315,7 @@ Partial Public Class Form14
                 PLAYhand(i)
                 Return
             Case "D"
-                h.Bet *= 2
+                h.Bet = h.Bet * 2
                 h.Doubled = True
                 DEALcard(h)
                 h.Decision = "DOUBLE"
@@ -337,7 +337,7 @@ Partial Public Class Form14
             If h.SplitHand Then SPLIThandPLAYERdrawDECIDEafterHIT() Else PLAYERdrawDECIDEafterHIT()
             h.Decision = DECISION
             If DECISION = "DOUBLE" Then
-                h.Bet *= 2
+                h.Bet = h.Bet * 2
                 h.Doubled = True
                 DEALcard(h)
             End If
@@ -358,36 +358,36 @@ Partial Public Class Form14
         End If
         Label36.Visible = ShoeShuffled And CardSimulation = "Yes"
         ShoeShuffled = False
-        Dim bet = BETHAND1
+        Dim bet As Double = BETHAND1
         Hands(0) = New Hand
         Hands(0).Bet = bet
         HandsCount = 1
         Dealer = New Hand
         DEALcard(Hands(0)) : DEALcard(Dealer) : DEALcard(Hands(0)) : DEALcard(Dealer)
         VDCARDA = Dealer.Cards(0)
-        Dim first = Hands(0), dealerBJ = Dealer.Blackjack()
-        Dim opening = FIRSTplay(first)     'also sets the cards and counts INSURANCEbet reads
+        Dim first As Hand = Hands(0), dealerBJ As Boolean = Dealer.Blackjack()
+        Dim opening As String = FIRSTplay(first)     'also sets the cards and counts INSURANCEbet reads
         Insurance = 0
         If VDCARDA = 1 And InsuranceAvail = "Yes" And Not first.Blackjack() Then
             INSURANCEbet()
             If InsurStrategy = "Yes" Then Insurance = bet / 2
         End If
-        Dim peek = (DealerPeek = "WithAor10" And (VDCARDA = 1 Or VDCARDA = 10)) Or (DealerPeek = "WithAonly" And VDCARDA = 1)
-        Dim early = Surrender = "Yes" And SurrenderEarly = "Yes" And Not first.Blackjack() And opening = "R"
+        Dim peek As Boolean = (DealerPeek = "WithAor10" And (VDCARDA = 1 Or VDCARDA = 10)) Or (DealerPeek = "WithAonly" And VDCARDA = 1)
+        Dim early As Boolean = Surrender = "Yes" And SurrenderEarly = "Yes" And Not first.Blackjack() And opening = "R"
         If early Then
             first.Surrendered = True
             first.Decision = "SURRENDER"
         End If
         If Not (peek And dealerBJ) And Not first.Blackjack() And Not early Then
-            Dim i = 0
+            Dim i As Integer = 0
             Do While i < HandsCount
                 If Hands(i).Decision = "" Then PLAYhand(i)
-                i += 1
+                i = i + 1
             Loop
         End If
         ' The dealer draws while a hand waits to be settled against the dealer's total.
         Dim waiting As Boolean = False
-        For n = 0 To HandsCount - 1
+        For n As Integer = 0 To HandsCount - 1
             Hands(n).Busted = Hands(n).Low() > 21
             If Not Hands(n).Busted And Not Hands(n).Surrendered And Not Hands(n).Blackjack() Then waiting = True
         Next
@@ -405,8 +405,8 @@ Partial Public Class Form14
         ' Settlement of each hand.
         Dim net As Double
         If dealerBJ Then net = 2 * Insurance Else net = -Insurance
-        For n = 0 To HandsCount - 1
-            Dim h = Hands(n)
+        For n As Integer = 0 To HandsCount - 1
+            Dim h As Hand = Hands(n)
             If h.Surrendered Then
                 h.Net = -h.Bet / 2
             ElseIf h.Blackjack() Then
@@ -437,38 +437,38 @@ Partial Public Class Form14
             Else
                 h.Net = 0
             End If
-            net += h.Net
-            BetTotal += h.Bet
-            If h.Net > 0 Then WINNU += 1 Else If h.Net < 0 Then LOSSNU += 1 Else PUSHNU += 1
+            net = net + h.Net
+            BetTotal = BetTotal + h.Bet
+            If h.Net > 0 Then WINNU = WINNU + 1 Else If h.Net < 0 Then LOSSNU = LOSSNU + 1 Else PUSHNU = PUSHNU + 1
             If h.Doubled Then
-                DOUBLENU += 1
-                If h.Net > 0 Then DOUBLEWINNU += 1 Else If h.Net < 0 Then DOUBLELOSSNU += 1
+                DOUBLENU = DOUBLENU + 1
+                If h.Net > 0 Then DOUBLEWINNU = DOUBLEWINNU + 1 Else If h.Net < 0 Then DOUBLELOSSNU = DOUBLELOSSNU + 1
             End If
-            If h.Busted Then PlayerBustNumber += 1
-            If h.Surrendered Then SurrenderNumber += 1
+            If h.Busted Then PlayerBustNumber = PlayerBustNumber + 1
+            If h.Surrendered Then SurrenderNumber = SurrenderNumber + 1
         Next
-        BetTotal += Insurance
+        BetTotal = BetTotal + Insurance
 
         ' The statistics of the round.
-        HANDNU += 1
-        WLAmountNet += net
-        BALANCE += net
-        If first.Blackjack() Then PlayerBJNumber += 1
-        If dealerBJ Then DealerBJNumber += 1
-        If ResultDealer = "BUST" Then DealerBustNumber += 1
-        If first.Blackjack() Then PlayerBJRun += 1 Else PlayerBJRun = 0
-        If dealerBJ Then DealerBJRun += 1 Else DealerBJRun = 0
-        If ResultDealer = "BUST" Then DealerBustRun += 1 Else DealerBustRun = 0
-        If first.Busted Then DealtHandBustRun += 1 Else DealtHandBustRun = 0
+        HANDNU = HANDNU + 1
+        WLAmountNet = WLAmountNet + net
+        BALANCE = BALANCE + net
+        If first.Blackjack() Then PlayerBJNumber = PlayerBJNumber + 1
+        If dealerBJ Then DealerBJNumber = DealerBJNumber + 1
+        If ResultDealer = "BUST" Then DealerBustNumber = DealerBustNumber + 1
+        If first.Blackjack() Then PlayerBJRun = PlayerBJRun + 1 Else PlayerBJRun = 0
+        If dealerBJ Then DealerBJRun = DealerBJRun + 1 Else DealerBJRun = 0
+        If ResultDealer = "BUST" Then DealerBustRun = DealerBustRun + 1 Else DealerBustRun = 0
+        If first.Busted Then DealtHandBustRun = DealtHandBustRun + 1 Else DealtHandBustRun = 0
         If net > 0 Then
-            Gains += 1 : GainRun += 1 : LossRun = 0
+            Gains = Gains + 1 : GainRun = GainRun + 1 : LossRun = 0
         ElseIf net < 0 Then
-            Losses += 1 : LossRun += 1 : GainRun = 0
+            Losses = Losses + 1 : LossRun = LossRun + 1 : GainRun = 0
         End If
         GainRunMax = Math.Max(GainRunMax, GainRun) : LossRunMax = Math.Max(LossRunMax, LossRun)
         PlayerBJRunMax = Math.Max(PlayerBJRunMax, PlayerBJRun) : DealerBJRunMax = Math.Max(DealerBJRunMax, DealerBJRun)
         DealerBustRunMax = Math.Max(DealerBustRunMax, DealerBustRun) : DealtHandBustRunMax = Math.Max(DealtHandBustRunMax, DealtHandBustRun)
-        Dim settled = WINNU + LOSSNU + PUSHNU
+        Dim settled As Integer = WINNU + LOSSNU + PUSHNU
         WINPERCENT = 100 * WINNU / settled
         If DOUBLENU = 0 Then DOUBLEWINPERCENT = 0 Else DOUBLEWINPERCENT = 100 * DOUBLEWINNU / DOUBLENU
         PLAYERBUSTPERCENT = 100 * PlayerBustNumber / settled
@@ -485,10 +485,10 @@ Partial Public Class Form14
     ''' A hand with a 0.00 net result keeps the bet.
     ''' </summary>
     Sub NEXTbet(net As Double)
-        Dim bet = BETHAND1
-        Dim limitReached = BALANCE <= ReferenceBalance - LOSSLIMITINCR, goalReached = BALANCE >= ReferenceBalance + INCRGOAL
+        Dim bet As Double = BETHAND1
+        Dim limitReached As Boolean = BALANCE <= ReferenceBalance - LOSSLIMITINCR, goalReached As Boolean = BALANCE >= ReferenceBalance + INCRGOAL
         If limitReached Or goalReached Then
-            If limitReached Then LossLimitNumber += 1 Else ProfitGoalNumber += 1
+            If limitReached Then LossLimitNumber = LossLimitNumber + 1 Else ProfitGoalNumber = ProfitGoalNumber + 1
             If limitReached Then InfoLab66.Text = "Loss limit reached" Else InfoLab66.Text = ""
             If goalReached Then InfoLab64.Text = "Profit goal reached" Else InfoLab64.Text = ""
             ReferenceBalance = BALANCE
@@ -591,7 +591,7 @@ Partial Public Class Form14
             New Label() {Label71, Label71, InfoLab8, Label2, PcardCntLab82, PcardCntLab81, Label30, InfoLab4, Label33, InfoLab15},
             New Label() {Label69, Label69, InfoLab9, Label7, PcardCntLab94, PcardCntLab93, Label31, InfoLab5, Label34, InfoLab16},
             New Label() {Label81, Label81, InfoLab10, Label8, DcardCntLab51, DcardCntLab58, Label26, Label26, Label26, InfoLab17}}
-        For n = 0 To HandsCount
+        For n As Integer = 0 To HandsCount
             ' The player's hands, then the dealer's in the last row of labels.
             Dim h As Hand, k As Integer
             If n = HandsCount Then
@@ -599,12 +599,12 @@ Partial Public Class Form14
             Else
                 h = Hands(n) : k = n
             End If
-            For c = 0 To Math.Min(h.CardCount, 9) - 1
+            For c As Integer = 0 To Math.Min(h.CardCount, 9) - 1
                 cards(k)(c).Text = h.Names(c)
                 cards(k)(c).Image = h.Images(c)
                 cards(k)(c).Visible = True
             Next
-            For Each lab In others(k)
+            For Each lab As Label In others(k)
                 lab.Visible = True
             Next
             others(k)(4).Text = h.Low()

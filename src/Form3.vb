@@ -42,7 +42,7 @@ Public Class Form3
             CHARTrow("T,T", 320, "PS", "P", Option3), _
             CHARTrow("A,A", 330, "PH", "P", Option96)
         })
-        For k = 1 To 34
+        For k As Integer = 1 To 34
             AddHandler Controls("Insur" & k).Click, AddressOf Insur_Click
         Next
     End Sub
@@ -54,8 +54,8 @@ Public Class Form3
 
     ''' <summary>The 34 insurance codes PlayStrategy(1110 ... 1143), "-" while insurance is not available.</summary>
     Private Sub FILLinsurance()
-        For k = 1 To 34
-            Dim ins = Controls("Insur" & k)
+        For k As Integer = 1 To 34
+            Dim ins As Control = Controls("Insur" & k)
             If ins.Enabled Then ins.Text = PlayStrategy(1109 + k) Else ins.Text = "-"
             ColorCode = ins.Text
             STRATEGYcolorCODE()
@@ -64,7 +64,7 @@ Public Class Form3
     End Sub
 
     Private Sub Insur_Click(sender As Object, e As EventArgs)
-        Dim k = CInt(DirectCast(sender, Control).Name.Substring(5))
+        Dim k As Integer = CInt(CType(sender, Control).Name.Substring(5))
         If PlayStrategy(1109 + k) = "I" Then SETstrategy(1109 + k, "-") Else SETstrategy(1109 + k, "I")
         PLAYstrategyTOarray()
         SETplaySTRATEGYperRULES()
@@ -81,7 +81,7 @@ Public Class Form3
             InsuranceAll = "Yes"
             code = "I"
         End If
-        For k = 1110 To 1143
+        For k As Integer = 1110 To 1143
             SETstrategy(k, code)
         Next
         PLAYstrategyTOarray()

@@ -67,7 +67,7 @@ Partial Class Form6
             ReDim items(290)
             items(290) = "To Start"
         End If
-        For index = 0 To 289
+        For index As Integer = 0 To 289
             items(index) = CStr(290 - index)
         Next
         Return items

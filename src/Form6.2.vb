@@ -786,8 +786,8 @@ Partial Public Class Form6
         ' Referring to Form14 by its class name uses the Visual Basic default instance, which is
         ' created on first access if it does not yet exist.
         ' Which steps are shown, so the run knows where each row ends.
-        For key = 101 To 199
-            Dim found = Controls.Find("NumericUpDown" & key, False)
+        For key As Integer = 101 To 199
+            Dim found() As Control = Controls.Find("NumericUpDown" & key, False)
             If found.Length > 0 Then PreSetStrategyVis(key) = found(0).Visible.ToString
         Next
         Form14.Label57.Enabled = True

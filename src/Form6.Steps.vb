@@ -14,7 +14,7 @@ Partial Public Class Form6
     End Sub
 
     Private Sub SHOWcontrol(ByVal name As String)
-        Dim found = Controls.Find(name, True)
+        Dim found() As Control = Controls.Find(name, True)
         If found.Length > 0 Then found(0).Visible = True
     End Sub
 
@@ -38,9 +38,9 @@ Partial Public Class Form6
             NumericUpDown181.SelectedItemChanged, NumericUpDown182.SelectedItemChanged, NumericUpDown183.SelectedItemChanged, NumericUpDown184.SelectedItemChanged, NumericUpDown185.SelectedItemChanged, NumericUpDown186.SelectedItemChanged, _
             NumericUpDown187.SelectedItemChanged, NumericUpDown188.SelectedItemChanged, NumericUpDown189.SelectedItemChanged, NumericUpDown191.SelectedItemChanged, NumericUpDown192.SelectedItemChanged, NumericUpDown193.SelectedItemChanged, _
             NumericUpDown194.SelectedItemChanged, NumericUpDown195.SelectedItemChanged, NumericUpDown196.SelectedItemChanged, NumericUpDown197.SelectedItemChanged, NumericUpDown198.SelectedItemChanged, NumericUpDown199.SelectedItemChanged
-        Dim stepBox = DirectCast(sender, DomainUpDown)
+        Dim stepBox As DomainUpDown = CType(sender, DomainUpDown)
         If stepBox.Text = "To Start" Or Not stepBox.Visible Then Exit Sub
-        Dim key = CInt(stepBox.Name.Substring(13)), row, col As Integer
+        Dim key As Integer = CInt(stepBox.Name.Substring(13)), row, col As Integer
         STEPplace(key, row, col)
         If col < 9 Then SHOWcontrol("NumericUpDown" & (100 + 10 * row + col + 1))
         If col = 0 And row < 9 Then SHOWcontrol("NumericUpDown" & (101 + row))
@@ -68,16 +68,16 @@ Partial Public Class Form6
             NumericUpDown184.VisibleChanged, NumericUpDown185.VisibleChanged, NumericUpDown186.VisibleChanged, NumericUpDown187.VisibleChanged, NumericUpDown188.VisibleChanged, NumericUpDown189.VisibleChanged, _
             NumericUpDown191.VisibleChanged, NumericUpDown192.VisibleChanged, NumericUpDown193.VisibleChanged, NumericUpDown194.VisibleChanged, NumericUpDown195.VisibleChanged, NumericUpDown196.VisibleChanged, _
             NumericUpDown197.VisibleChanged
-        Dim stepBox = DirectCast(sender, DomainUpDown)
+        Dim stepBox As DomainUpDown = CType(sender, DomainUpDown)
         If Form6VisibilityChanged = "No" And stepBox.Visible Then
-            Dim key = CInt(stepBox.Name.Substring(13)), row, col As Integer
+            Dim key As Integer = CInt(stepBox.Name.Substring(13)), row, col As Integer
             STEPplace(key, row, col)
             stepBox.BackColor = Color.GreenYellow
             If col = 0 Then
                 SHOWcontrol("ArrowLossDown" & (row - 1))
                 SHOWcontrol("LineLossDown" & (row - 1))
             Else
-                Dim previous = key - 1
+                Dim previous As Integer = key - 1
                 If col = 1 Then previous = 100 + row
                 SHOWcontrol("Arrow" & previous)
                 SHOWcontrol("Line" & previous)
@@ -86,7 +86,7 @@ Partial Public Class Form6
                 SHOWcontrol("LineLoss" & row & "1" & col)
                 SHOWcontrol("LineLossLeft" & row)
                 SHOWcontrol("ArrowLossLeft" & row)
-                Dim lossLine = Controls.Find("LineLoss" & row, True)(0)
+                Dim lossLine As Control = Controls.Find("LineLoss" & row, True)(0)
                 lossLine.Visible = True
                 lossLine.Location = New Point(35, stepBox.Top + 30)
                 lossLine.Width = 86 * col - 3

@@ -15,16 +15,16 @@ Partial Module Module1_General
     ''' <summary>The 34 insurance cells, in the dealt chart's row order (PlayStrategy(1110 ... 1143)).</summary>
     Private Function INSURANCEcells() As String()
         Dim cells(33) As String
-        For t = 5 To 19 : cells(t - 5) = "IP" & t & "DA" : Next
-        For t = 2 To 9 : cells(13 + t) = "IPA" & t & "DA" : Next
+        For t As Integer = 5 To 19 : cells(t - 5) = "IP" & t & "DA" : Next
+        For t As Integer = 2 To 9 : cells(13 + t) = "IPA" & t & "DA" : Next
         cells(23) = "IPATDA"
-        For i = 0 To 9 : cells(24 + i) = "I" & PairRows(i) & "DA" : Next
+        For i As Integer = 0 To 9 : cells(24 + i) = "I" & PairRows(i) & "DA" : Next
         Return cells
     End Function
 
     ''' <summary>Copies one chart row, from PlayStrategy(start) (its 2 up-card) on, into its cells.</summary>
     Private Sub COPYrow(ByVal row As String, ByVal start As Integer)
-        For c = 0 To 9
+        For c As Integer = 0 To 9
             SETcell(row & UpCards(c), PlayStrategy(start + c))
         Next
     End Sub
@@ -35,24 +35,24 @@ Partial Module Module1_General
     ''' hand after hit), and the 34 insurance codes into the IP cells.
     ''' </summary>
     Sub PLAYstrategyTOarray()
-        For t = 5 To 17 : COPYrow("P" & t, 10 * (t - 5)) : Next
-        For t = 2 To 8
+        For t As Integer = 5 To 17 : COPYrow("P" & t, 10 * (t - 5)) : Next
+        For t As Integer = 2 To 8
             COPYrow("PA" & t, 150 + 10 * (t - 2))
             COPYrow("SPA" & t, 770 + 10 * (t - 2))
         Next
-        For i = 0 To 9 : COPYrow(PairRows(i), 240 + 10 * i) : Next
-        For t = 6 To 17
+        For i As Integer = 0 To 9 : COPYrow(PairRows(i), 240 + 10 * i) : Next
+        For t As Integer = 6 To 17
             COPYrow("PH" & t, 340 + 10 * (t - 6))
             COPYrow("SpPH" & t, 860 + 10 * (t - 6))
         Next
-        For t = 13 To 19
+        For t As Integer = 13 To 19
             COPYrow("PS" & t, 500 + 10 * (t - 13))
             COPYrow("SpPS" & t, 1020 + 10 * (t - 13))
         Next
-        For t = 4 To 17 : COPYrow("SP" & t, 590 + 10 * (t - 4)) : Next
+        For t As Integer = 4 To 17 : COPYrow("SP" & t, 590 + 10 * (t - 4)) : Next
         COPYrow("SPAA", 760)
-        Dim insurance = INSURANCEcells()
-        For k = 0 To 33
+        Dim insurance() As String = INSURANCEcells()
+        For k As Integer = 0 To 33
             SETcell(insurance(k), PlayStrategy(1110 + k))
         Next
     End Sub
@@ -63,12 +63,12 @@ Partial Module Module1_General
     ''' the play the chart gives without surrender; H where there is none.
     ''' </summary>
     Private Sub FORBIDplay(ByVal letter As String, ByVal rows As String)
-        For Each row In rows.Split(" "c)
-            For c = 0 To 9
+        For Each row As String In rows.Split(" "c)
+            For c As Integer = 0 To 9
                 If CELLvalue(row & UpCards(c)) = letter Then
                     Dim play As String = "H"
                     If letter = "R" Then
-                        For lower = c - 1 To 0 Step -1
+                        For lower As Integer = c - 1 To 0 Step -1
                             If CELLvalue(row & UpCards(lower)) <> "R" Then
                                 play = CELLvalue(row & UpCards(lower))
                                 Exit For
@@ -89,15 +89,15 @@ Partial Module Module1_General
     ''' </summary>
     Sub SETplaySTRATEGYperRULES()
         If InsuranceAvail = "No" Then
-            For Each name In INSURANCEcells() : SETcell(name, "-") : Next
+            For Each name As String In INSURANCEcells() : SETcell(name, "-") : Next
         End If
 
         ' Without splits a pair plays as the total of its two cards.
         If MaxNumberSplits = 0 Then
             Dim sameTotal() As Integer = {-1, 10, 30, 50, 70, 90, 110, 130, -1, -1}
             Dim noPair() As String = {"H", "", "", "", "", "", "", "", "S", "H"}
-            For i = 0 To 9
-                For c = 0 To 9
+            For i As Integer = 0 To 9
+                For c As Integer = 0 To 9
                     If CELLvalue(PairRows(i) & UpCards(c)) = "P" Then
                         If sameTotal(i) < 0 Then
                             SETcell(PairRows(i) & UpCards(c), noPair(i))
@@ -109,9 +109,9 @@ Partial Module Module1_General
             Next
         End If
 
-        Const AfterHitHard = "PH6 PH7 PH8 PH12 PH13 PH14 PH15 PH16 PH17"
-        Const SplitHard = "SP4 SP5 SP6 SP7 SP8 SP12 SP13 SP14 SP15 SP16 SP17"
-        Const SplitAfterHitHard = "SpPH6 SpPH7 SpPH8 SpPH12 SpPH13 SpPH14 SpPH15 SpPH16 SpPH17"
+        Const AfterHitHard As String = "PH6 PH7 PH8 PH12 PH13 PH14 PH15 PH16 PH17"
+        Const SplitHard As String = "SP4 SP5 SP6 SP7 SP8 SP12 SP13 SP14 SP15 SP16 SP17"
+        Const SplitAfterHitHard As String = "SpPH6 SpPH7 SpPH8 SpPH12 SpPH13 SpPH14 SpPH15 SpPH16 SpPH17"
         If Surrender = "No" Then FORBIDplay("R", "P5 P6 P7 P8 P12 P13 P14 P15 P16 P17 P22 P33 P44 P66 P77 P88 " & AfterHitHard & " " & SplitHard & " " & SplitAfterHitHard)
         If SurrenderOnAny = "No" Then FORBIDplay("R", AfterHitHard & " " & SplitAfterHitHard)
         If SurrenderAfterSplit = "No" Then FORBIDplay("R", SplitHard & " " & SplitAfterHitHard)
@@ -127,9 +127,9 @@ Partial Module Module1_General
         ElseIf DblOnly1011 = "Yes" Then
             FORBIDplay("D", "PH8 PH9 SP8 SP9 SpPH8 SpPH9")
         End If
-        Const AfterHitSoft = "PS13 PS14 PS15 PS16 PS17 PS18 PS19"
-        Const SplitAfterHitSoft = "SpPS13 SpPS14 SpPS15 SpPS16 SpPS17 SpPS18 SpPS19"
-        Const SplitSoft = "SPA2 SPA3 SPA4 SPA5 SPA6 SPA7 SPA8"
+        Const AfterHitSoft As String = "PS13 PS14 PS15 PS16 PS17 PS18 PS19"
+        Const SplitAfterHitSoft As String = "SpPS13 SpPS14 SpPS15 SpPS16 SpPS17 SpPS18 SpPS19"
+        Const SplitSoft As String = "SPA2 SPA3 SPA4 SPA5 SPA6 SPA7 SPA8"
         If DoubleOnSoft = "No" Then FORBIDplay("D", "PA2 PA3 PA4 PA5 PA6 PA7 PA8 " & AfterHitSoft & " " & SplitSoft & " " & SplitAfterHitSoft)
         If DoubleAfterDraw = "No" Then FORBIDplay("D", "PH8 PH9 PH10 PH11 SpPH8 SpPH9 SpPH10 SpPH11 " & AfterHitSoft & " " & SplitAfterHitSoft)
         If DoubleAfterSplit = "No" Then FORBIDplay("D", "SP8 SP9 SP10 SP11 SpPH8 SpPH9 SpPH10 SpPH11 " & SplitSoft & " " & SplitAfterHitSoft)
