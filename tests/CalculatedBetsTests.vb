@@ -15,8 +15,7 @@ Public Class CalculatedBetsTests
                              page.RadioButton1.Checked = True
                              TypeInto(page.NumericUpDown9, "20")
                              TypeInto(page.NumericUpDown8, "150")
-                             page.ButtonFinished.Focus()
-                             page.ButtonFinished.PerformClick()
+                             ClickOn(page.ButtonFinished)
                          End Sub)
         main.CalcWagersMenu.PerformClick()
         ' Typed later: a start bet under the saved one, then a maximum under the saved start bet.
@@ -24,8 +23,7 @@ Public Class CalculatedBetsTests
                              Dim page = DirectCast(f, Form13)
                              TypeInto(page.NumericUpDown9, "5")
                              TypeInto(page.NumericUpDown8, "8")
-                             page.ButtonFinished.Focus()
-                             page.ButtonFinished.PerformClick()
+                             ClickOn(page.ButtonFinished)
                              lossMult = page.NumericUpDown12.Value : lossAdd = page.NumericUpDown5.Value
                              winMult = page.NumericUpDown4.Value : winAdd = page.NumericUpDown6.Value
                          End Sub)

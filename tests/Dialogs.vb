@@ -25,6 +25,12 @@ Friend Module Dialogs
         box.Controls(1).Text = text
     End Sub
 
+    ''' <summary>Clicks a button as the mouse does: the button takes the focus, then the click.</summary>
+    Sub ClickOn(button As Button)
+        button.Focus()
+        button.PerformClick()
+    End Sub
+
     ''' <summary>The program started anew, as it starts: Form1 shows Form14 with the default rules.</summary>
     Function MainWindow() As Form14
         With Blackjack_Simulation2.My.MyProject.Forms
