@@ -278,8 +278,8 @@ Partial Public Class Form13
         ' moved.
         NumericUpDown62.Value = 1
         NumericUpDown1.Value = 1
-        NumericUpDown8.Value = 10
         NumericUpDown9.Value = 1
+        NumericUpDown8.Value = 10
         NumericUpDown10c.Value = 10
         NumericUpDown11c.Value = 10
         NumericUpDown7c.Value = 100

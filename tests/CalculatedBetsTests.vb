@@ -76,6 +76,7 @@ Public Class CalculatedBetsTests
         Answer("Form13", Sub(f)
                              Dim page = DirectCast(f, Form13)
                              page.RadioButton3.Checked = True
+                             page.NumericUpDown9.Value = 20                      'above the default maximum
                              page.ButtonReset.PerformClick()
                              values = {page.NumericUpDown7c.Value, page.NumericUpDown9.Value, page.NumericUpDown8.Value, page.NumericUpDown10c.Value, page.NumericUpDown12.Value}
                              userSetup = page.RadioButton5.Checked
