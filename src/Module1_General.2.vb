@@ -286,7 +286,7 @@ hardpathpph:
             If 17 < DCOUNT2 And DCOUNT2 < 22 Then
                 DCOUNT = DCOUNT2
                 ResultDealer = "STAND"
-            ElseIf 17 < DCOUNT1 And DCOUNT1 < 22 Then
+            ElseIf 16 < DCOUNT1 And DCOUNT1 < 22 Then
                 DCOUNT = DCOUNT1
                 ResultDealer = "STAND"
             Else
