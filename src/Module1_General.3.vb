@@ -276,9 +276,9 @@ Partial Module Module1_General
             DblAnyHard = "No"
         End If
 
-        ' DblOnly1011 is tested before DblOnly91011, so when both flags are "Yes" the 10,11
-        ' restriction decides the Form3 options.
-        If DblOnly1011 = "Yes" Then 'dims double situations other than 10 and 11 hard combinations
+        ' DblOnly1011 is tested first but only counts when DblOnly91011 is not "Yes", so when both
+        ' flags are "Yes" the 9,10,11 restriction decides the Form3 options.
+        If DblOnly1011 = "Yes" And DblOnly91011 <> "Yes" Then 'dims double situations other than 10 and 11 hard combinations
             Form3.Option30.Enabled = False
             Form3.Option32.Enabled = True
             Form3.Option34.Enabled = True
@@ -327,8 +327,8 @@ Partial Module Module1_General
         ' Every Form4 double option stays disabled unless DoubleAfterDraw is "Yes". Only then do
         ' the hard and soft limits narrow them further.
         If DoubleAfterDraw = "Yes" Then 'dims all draw double hard conditions
-            ' Here DblOnly91011 is tested first, the reverse of the Form3 order above. The
-            ' difference matters only when both flags are "Yes".
+            ' Here DblOnly91011 is tested first, the reverse of the Form3 order above. Both give
+            ' the 9,10,11 limit when both flags are "Yes".
             If DblOnly91011 = "Yes" Then 'dims double hard 8 draw and pair 8s selection
                 Form4.Option10.Enabled = False
                 Form4.Option9.Enabled = True

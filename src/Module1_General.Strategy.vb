@@ -116,8 +116,8 @@ Partial Module Module1_General
         If SurrenderOnAny = "No" Then FORBIDplay("R", AfterHitHard & " " & SplitAfterHitHard)
         If SurrenderAfterSplit = "No" Then FORBIDplay("R", SplitHard & " " & SplitAfterHitHard)
 
-        ' Form3 tests the 10-11 rule first, the other charts the 9-11 rule, as their options do.
-        If DblOnly1011 = "Yes" Then
+        ' With both rules checked the 9-11 rule decides, as on the charts' options.
+        If DblOnly1011 = "Yes" And DblOnly91011 <> "Yes" Then
             FORBIDplay("D", "P8 P9 P44")
         ElseIf DblOnly91011 = "Yes" Then
             FORBIDplay("D", "P8 P44")

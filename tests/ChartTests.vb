@@ -32,6 +32,17 @@ Public Class ChartTests
     End Sub
 
     <Fact>
+    Public Sub WithBothHardDoubleLimitsTheHard9StillDoubles()
+        SetBasicStrategy(Sub(rules)
+                             rules.CheckBox8.Checked = True
+                             rules.CheckBox9.Checked = True
+                         End Sub)
+        Assert.Equal("Double on Hard 9,10,11 Only", Module1_General.BasicRule4)
+        Assert.True(MyProject.Forms.Form3.Option30.Enabled)
+        Assert.Equal("D", Module1_General.P9D5)
+    End Sub
+
+    <Fact>
     Public Sub WithoutSplitsAPairPlaysItsTotal()
         SetBasicStrategy(Sub(rules) rules.RadioButton8.Checked = True)
         Assert.Equal("H", Module1_General.P88D8)
