@@ -231,14 +231,14 @@ Partial Public Class Form13
 
     End Sub
 
-    Private Sub ButtonReset_MouseHover1(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonReset.MouseHover
+    Private Sub ButtonReset_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonReset.MouseHover
         Dim formBackColor As Color
         ResetTip.Visible = True
         ButtonReset.BackColor = Color.Fuchsia
 
     End Sub
 
-    Private Sub ButtonReset_MouseLeave1(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonReset.MouseLeave
+    Private Sub ButtonReset_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonReset.MouseLeave
         Dim formBackColor As Color
         ResetTip.Visible = False
         ButtonReset.BackColor = Color.Violet

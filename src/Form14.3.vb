@@ -201,7 +201,7 @@ Partial Public Class Form14
         HelpOnStartClose.BorderStyle = BorderStyle.FixedSingle
     End Sub
 
-    Private Sub StratHelpCloseButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles HelpOnStartClose.MouseLeave
+    Private Sub HelpOnStartClose_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles HelpOnStartClose.MouseLeave
         HelpOnStartClose.BorderStyle = BorderStyle.None
     End Sub
 

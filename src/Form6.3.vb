@@ -5,7 +5,7 @@ Partial Public Class Form6
     ''' MouseHover fires only after the pointer has rested over the button, so the tip and the
     ''' Fuchsia colour appear after a short delay. MouseLeave below undoes both at once.
     ''' </summary>
-    Private Sub ButtonReset_MouseHover1(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonReset.MouseHover
+    Private Sub ButtonReset_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonReset.MouseHover
         ResetTip.Visible = True
         ButtonReset.BackColor = Color.Fuchsia
     End Sub
@@ -14,7 +14,7 @@ Partial Public Class Form6
     ''' Violet is the colour the button returns to after every hover. If the button's normal colour
     ''' is changed elsewhere, change it here too, or the first hover will swap it to Violet.
     ''' </summary>
-    Private Sub ButtonReset_MouseLeave1(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonReset.MouseLeave
+    Private Sub ButtonReset_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonReset.MouseLeave
         ResetTip.Visible = False
         ButtonReset.BackColor = Color.Violet
     End Sub
