@@ -21,13 +21,32 @@ Partial Public Class Form13
         Question1HelpPanel.Visible = False
         Question2HelpPanel.Visible = False
 
-        ' Setting this raises the NumericUpDown5 clamp handler. It reads NumericUpDown12,
-        ' NumericUpDown62 and NumericUpDown8 before those are restored a few lines down, so the
-        ' clamp uses the limits currently on screen.
-        NumericUpDown5.Value = Val(AddFactorLossIn)
-        NumericUpDown6.Value = Val(AddFactorWinIn)
+        ' Each of these writes raises CheckedChanged when the state actually changes. The handlers
+        ' for RadioButton1 to RadioButton5 reassign NumericUpDown62 and NumericUpDown1 and clear or
+        ' set the check boxes, the first four also the factor boxes, so this block comes first and
+        ' the saved values below are written over what they set.
+        RadioButton1.Checked = MartingaleIn
+        RadioButton2.Checked = ParoliIn
+        RadioButton3.Checked = DAlembertIn
+        RadioButton4.Checked = OscarsGrindIn
+        RadioButton5.Checked = UserSetUpIn
+
+        RadioButton6.Checked = CalcBetAfterLossBaseOnInitialBetIn
+        RadioButton7.Checked = CalcBetAfterLossBaseOnResultIn
+        RadioButton8.Checked = CalcBetAfterGainBaseOnInitialBetIn
+        RadioButton9.Checked = CalcBetAfterGainBaseOnResultIn
+
+        NumericUpDown9.Value = Val(StartingBetIn)
+        NumericUpDown8.Value = Val(MaximumBetIn)
+        NumericUpDown62.Value = Val(MinimumBetIn)
+        NumericUpDown1.Value = Val(MinimumBetIn1)
+
+        ' The bets and multipliers are restored before the add amounts: setting an add amount raises
+        ' its clamp handler, which reads the multiplier, NumericUpDown62 and NumericUpDown8.
         NumericUpDown12.Value = Val(MultiplyFactorLossIn)
         NumericUpDown4.Value = Val(MultiplyFactorWinIn)
+        NumericUpDown5.Value = Val(AddFactorLossIn)
+        NumericUpDown6.Value = Val(AddFactorWinIn)
         DomainUpDown1.Text = AddOrSubtractLossIn
         DomainUpDown2.Text = AddOrSubtractWinIn
 
@@ -37,11 +56,6 @@ Partial Public Class Form13
         NumericUpDown7.Value = Val(MultiplyFactorWinResultIn)
         DomainUpDown3.Text = AddOrSubtractLossResultIn
         DomainUpDown4.Text = AddOrSubtractWinResultIn
-
-        NumericUpDown9.Value = Val(StartingBetIn)
-        NumericUpDown8.Value = Val(MaximumBetIn)
-        NumericUpDown62.Value = Val(MinimumBetIn)
-        NumericUpDown1.Value = Val(MinimumBetIn1)
 
         NumericUpDown10c.Value = Val(LossLimitIn)
         NumericUpDown11c.Value = Val(ProfitGoalIn)
@@ -53,21 +67,6 @@ Partial Public Class Form13
         ' CheckBox4 next clears CheckBox3, and only CheckBox4 stays checked.
         CheckBox3.Checked = RoundUpIn
         CheckBox4.Checked = RoundDownIn
-
-        ' Each of these writes raises CheckedChanged when the state actually changes. The handlers
-        ' for RadioButton1 to RadioButton4 reassign the factor boxes, NumericUpDown62 and
-        ' NumericUpDown1, and clear or set the check boxes. Reordering this block therefore
-        ' changes which values end up shown.
-        RadioButton1.Checked = MartingaleIn
-        RadioButton2.Checked = ParoliIn
-        RadioButton3.Checked = DAlembertIn
-        RadioButton4.Checked = OscarsGrindIn
-        RadioButton5.Checked = UserSetUpIn
-
-        RadioButton6.Checked = CalcBetAfterLossBaseOnInitialBetIn
-        RadioButton7.Checked = CalcBetAfterLossBaseOnResultIn
-        RadioButton8.Checked = CalcBetAfterGainBaseOnInitialBetIn
-        RadioButton9.Checked = CalcBetAfterGainBaseOnResultIn
 
         ' Focus is parked on Label6 before hiding, so no input box keeps it.
         Label6.Focus()

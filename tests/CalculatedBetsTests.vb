@@ -49,6 +49,14 @@ Public Class CalculatedBetsTests
     <Fact>
     Public Sub CancelRestoresWhatThePageOpenedWith()
         Dim main = MainWindow()
+        Answer("Form13", Sub(f)
+                             Dim page = DirectCast(f, Form13)
+                             page.NumericUpDown9.Value = 5
+                             page.NumericUpDown62.Value = 2
+                             page.CheckBox1.Checked = True
+                             page.ButtonFinished.PerformClick()
+                         End Sub)
+        main.CalcWagersToolStrip.PerformClick()
         Dim bankroll, maximum As Decimal, paroli As Boolean
         Answer("Form13", Sub(f)
                              Dim page = DirectCast(f, Form13)
@@ -66,6 +74,9 @@ Public Class CalculatedBetsTests
         Assert.Equal(CStr(bankroll), MyProject.Forms.Form13.NumericUpDown7c.Text)
         Assert.Equal(maximum, MyProject.Forms.Form13.NumericUpDown8.Value)
         Assert.Equal(paroli, MyProject.Forms.Form13.RadioButton2.Checked)
+        ' The progression's handler and the loss add amount's clamp leave the saved values alone.
+        Assert.Equal({0D, 2D}, {MyProject.Forms.Form13.NumericUpDown5.Value, MyProject.Forms.Form13.NumericUpDown62.Value})
+        Assert.True(MyProject.Forms.Form13.CheckBox1.Checked)
         Assert.True(main.Enabled)
     End Sub
 
